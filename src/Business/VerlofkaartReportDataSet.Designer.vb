@@ -1,0 +1,132 @@
+Namespace Business
+Partial Public Class VerlofkaartReportDataSet
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class MonthViewDataTable
+        Inherits Global.System.Data.TypedTableBase(Of MonthViewRow)
+        
+        Private columnYear As Global.System.Object
+        
+        Private columnMonth As Global.System.Object
+        
+        Private columnMonthName1 As Global.System.Object
+        
+        Private columnMonthName2 As Global.System.Object
+        
+        Private column1 As Global.System.Object
+        
+        Private column2 As Global.System.Object
+        
+        Private column3 As Global.System.Object
+        
+        Private column4 As Global.System.Object
+        
+        Private column5 As Global.System.Object
+        
+        Private column6 As Global.System.Object
+        
+        Private column7 As Global.System.Object
+        
+        Private column8 As Global.System.Object
+        
+        Private column9 As Global.System.Object
+        
+        Private column10 As Global.System.Object
+        
+        Private column11 As Global.System.Object
+        
+        Private column12 As Global.System.Object
+        
+        Private column13 As Global.System.Object
+        
+        Private column14 As Global.System.Object
+        
+        Private column15 As Global.System.Object
+        
+        Private column16 As Global.System.Object
+        
+        Private column17 As Global.System.Object
+        
+        Private column18 As Global.System.Object
+        
+        Private column19 As Global.System.Object
+        
+        Private column20 As Global.System.Object
+        
+        Private column21 As Global.System.Object
+        
+        Private column22 As Global.System.Object
+        
+        Private column23 As Global.System.Object
+        
+        Private column24 As Global.System.Object
+        
+        Private column25 As Global.System.Object
+        
+        Private column26 As Global.System.Object
+        
+        Private column27 As Global.System.Object
+        
+        Private column28 As Global.System.Object
+        
+        Private column29 As Global.System.Object
+        
+        Private column30 As Global.System.Object
+        
+        Private column31 As Global.System.Object
+        
+        Private columnTotaalMaand As Global.System.Object
+        
+        Private columnSaldoUren As Global.System.Object
+        
+        Private columnSaldoDagen As Global.System.Object
+        
+        Private columnWerknemerId As Global.System.Object
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnYear = MyBase.Columns("Year")
+            Me.columnMonth = MyBase.Columns("Month")
+            Me.columnMonthName1 = MyBase.Columns("MonthName1")
+            Me.columnMonthName2 = MyBase.Columns("MonthName2")
+            Me.column1 = MyBase.Columns("1")
+            Me.column2 = MyBase.Columns("2")
+            Me.column3 = MyBase.Columns("3")
+            Me.column4 = MyBase.Columns("4")
+            Me.column5 = MyBase.Columns("5")
+            Me.column6 = MyBase.Columns("6")
+            Me.column7 = MyBase.Columns("7")
+            Me.column8 = MyBase.Columns("8")
+            Me.column9 = MyBase.Columns("9")
+            Me.column10 = MyBase.Columns("10")
+            Me.column11 = MyBase.Columns("11")
+            Me.column12 = MyBase.Columns("12")
+            Me.column13 = MyBase.Columns("13")
+            Me.column14 = MyBase.Columns("14")
+            Me.column15 = MyBase.Columns("15")
+            Me.column16 = MyBase.Columns("16")
+            Me.column17 = MyBase.Columns("17")
+            Me.column18 = MyBase.Columns("18")
+            Me.column19 = MyBase.Columns("19")
+            Me.column20 = MyBase.Columns("20")
+            Me.column21 = MyBase.Columns("21")
+            Me.column22 = MyBase.Columns("22")
+            Me.column23 = MyBase.Columns("23")
+            Me.column24 = MyBase.Columns("24")
+            Me.column25 = MyBase.Columns("25")
+            Me.column26 = MyBase.Columns("26")
+            Me.column27 = MyBase.Columns("27")
+            Me.column28 = MyBase.Columns("28")
+            Me.column29 = MyBase.Columns("29")
+            Me.column30 = MyBase.Columns("30")
+            Me.column31 = MyBase.Columns("31")
+            Me.columnTotaalMaand = MyBase.Columns("TotaalMaand")
+            Me.columnSaldoUren = MyBase.Columns("SaldoUren")
+            Me.columnSaldoDagen = MyBase.Columns("SaldoDagen")
+            Me.columnWerknemerId = MyBase.Columns("WerknemerId")
+        End Sub
+    End Class
+    
+End Class
+End Namespace

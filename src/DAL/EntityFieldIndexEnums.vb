@@ -1,0 +1,124 @@
+Namespace DAL
+    ''' <summary>
+    ''' Values are positional, starting at 0, so inserting or reordering members shifts every later
+    ''' value.
+    ''' </summary>
+    Public Enum EntityType
+        AdministratieInstellingenEntity
+        AfdelingEntity
+        BoekjaarEntity
+        FeestdagEntity
+        MutatieEntity
+        MutatieTypeEntity
+        SysteemInstellingenEntity
+        VestigingEntity
+        WerknemerEntity
+    End Enum
+
+    ''' <summary>
+    ''' Member order sets each field's zero-based index, so members must not be reordered or
+    ''' inserted in the middle.
+    ''' </summary>
+    Public Enum AdministratieInstellingenFieldIndex
+        Id
+        Bedrijfsnaam
+        BedrijfsLogo
+        UrenMaandag
+        UrenDinsdag
+        UrenWoensdag
+        UrenDonderdag
+        UrenVrijdag
+        UrenZaterdag
+        UrenZondag
+        VrijeUren
+        BoekjaarBeginmaand
+        AdvUren
+        ''' <summary>
+        ''' This stays last, so its value equals the number of fields before it: 13 here.
+        ''' </summary>
+        AmountOfFields
+    End Enum
+
+    Public Enum AfdelingFieldIndex
+        Id
+        Naam
+        ''' <summary>
+        ''' Id is 0 and Naam is 1, so this is 2.
+        ''' </summary>
+        AmountOfFields
+    End Enum
+
+    Public Enum BoekjaarFieldIndex
+        Id
+        Omschrijving
+        Begindatum
+        Einddatum
+        AmountOfFields
+    End Enum
+
+    Public Enum FeestdagFieldIndex
+        Id
+        Omschrijving
+        Datum
+        AmountOfFields
+    End Enum
+
+    Public Enum MutatieFieldIndex
+        Id
+        WerknemerId
+        MutatieTypeId
+        Datum
+        Uren
+        Omschrijving
+        Vervaldatum
+        AmountOfFields
+    End Enum
+
+    Public Enum MutatieTypeFieldIndex
+        Id
+        Sorteernummer
+        Naam
+        Opbouw
+        Adv
+        AmountOfFields
+    End Enum
+
+    Public Enum SysteemInstellingenFieldIndex
+        Id
+        VersionAppMin
+        VersionDb
+        AmountOfFields
+    End Enum
+
+    Public Enum VestigingFieldIndex
+        Id
+        Naam
+        AmountOfFields
+    End Enum
+
+    Public Enum WerknemerFieldIndex
+        Id
+        Code
+        Voorletters
+        Tussenvoegsel
+        Achternaam
+        Voornaam
+        VestigingId
+        AfdelingId
+        UrenMaandag
+        UrenDinsdag
+        UrenWoensdag
+        UrenDonderdag
+        UrenVrijdag
+        UrenZaterdag
+        UrenZondag
+        VrijeUrenStandaard
+        VrijeUrenExtra
+        NietActief
+        DatumInDienst
+        DatumUitDienst
+        Memo
+        AdvUren
+        AmountOfFields
+    End Enum
+End Namespace
