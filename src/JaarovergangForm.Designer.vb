@@ -1,5 +1,21 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class JaarovergangForm
     Inherits DevExpress.XtraEditors.XtraForm
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
 
     'NOTE: The following procedure is required by the Windows Form Designer
     <System.Diagnostics.DebuggerStepThrough()>
@@ -464,4 +480,40 @@ Partial Public Class JaarovergangForm
         Me.ResumeLayout(False)
 
     End Sub
+    Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
+    Friend WithEvents Bar1 As DevExpress.XtraBars.Bar
+    Friend WithEvents SaldoAdvAfboekenBarButtonItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents VerwerkenBarButtonItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents LayoutControl1 As DevExpress.XtraLayout.LayoutControl
+    Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource
+    Friend WithEvents JaarovergangDataSet1 As Verlofregistratie.Business.JaarovergangDataSet
+    Friend WithEvents BandedGridView1 As DevExpress.XtraGrid.Views.BandedGrid.BandedGridView
+    Friend WithEvents GridBand1 As DevExpress.XtraGrid.Views.BandedGrid.GridBand
+    Friend WithEvents colWerknemerId As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colCode As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colNaam As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colVestiging As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colAfdeling As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents GridBand2 As DevExpress.XtraGrid.Views.BandedGrid.GridBand
+    Friend WithEvents colVerlofEindsaldoVorigJaar As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colVerlofStamOpbouwStandaard As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colVerlofStamOpbouwExtra As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colVerlofOpbouwStandaard As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colVerlofOpbouwStandaardBovenwettelijk As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colVerlofOpbouwExtra As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colVerlofBeginsaldoNieuwJaar As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents GridBand3 As DevExpress.XtraGrid.Views.BandedGrid.GridBand
+    Friend WithEvents colAdvEindsaldoVorigJaarVoorWijziging As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colAdvAantalAfboekenVorigJaar As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colAdvEindsaldoVorigJaar As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colAdvStamOpbouw As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colAdvOpbouw As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colAdvBeginsaldoNieuwJaar As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents LayoutControlGroup1 As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents LayoutControlItem1 As DevExpress.XtraLayout.LayoutControlItem
 End Class

@@ -1,5 +1,21 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class MainForm
 	Inherits DevExpress.XtraEditors.XtraForm
+
+	'Form overrides dispose to clean up the component list.
+	<System.Diagnostics.DebuggerNonUserCode()> _
+	Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+		Try
+			If disposing AndAlso components IsNot Nothing Then
+				components.Dispose()
+			End If
+		Finally
+			MyBase.Dispose(disposing)
+		End Try
+	End Sub
+
+	'Required by the Windows Form Designer
+	Private components As System.ComponentModel.IContainer
 
 	'NOTE: The following procedure is required by the Windows Form Designer
 	'It can be modified using the Windows Form Designer.  
@@ -375,4 +391,19 @@ Partial Class MainForm
 		ResumeLayout(False)
 
 	End Sub
+	Friend WithEvents DefaultBarManager As DevExpress.XtraBars.BarManager
+	Friend WithEvents StandardBar As DevExpress.XtraBars.Bar
+	Friend WithEvents DemoBarStaticItem As DevExpress.XtraBars.BarStaticItem
+	Friend WithEvents LicenseOwnerBarStaticItem As DevExpress.XtraBars.BarStaticItem
+	Friend WithEvents InfoBarStaticItem As DevExpress.XtraBars.BarStaticItem
+	Friend WithEvents StatusBar As DevExpress.XtraBars.Bar
+	Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+	Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+	Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+	Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+	Friend WithEvents DockManager1 As DevExpress.XtraBars.Docking.DockManager
+	Friend WithEvents SkinRepositoryItemLookUpEdit As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+	Friend WithEvents NavigatieBarControl As DevExpress.XtraNavBar.NavBarControl
+	Friend WithEvents ImageCollection1 As DevExpress.Utils.ImageCollection
+	Friend WithEvents TabbedMdiManager As DevExpress.XtraTabbedMdi.XtraTabbedMdiManager
 End Class

@@ -10,8 +10,30 @@ Imports DevExpress.XtraReports
 
 #End Region
 
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class TotaaloverzichtVakantiedagenReport
     Inherits DevExpress.XtraReports.UI.XtraReport
+
+    'Report overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Designer
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+    End Sub
 
 #Region "Class Member Declarations"
     Private WithEvents PageFooter As DevExpress.XtraReports.UI.PageFooterBand

@@ -1,5 +1,21 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class VakantieplannerForm
     Inherits DevExpress.XtraEditors.XtraForm
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -465,4 +481,39 @@ Partial Class VakantieplannerForm
         Me.ResumeLayout(False)
 
     End Sub
+    Friend WithEvents fieldUren As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents fieldIsWeekend As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents fieldIsFeestdag As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents LayoutControl1 As DevExpress.XtraLayout.LayoutControl
+    Friend WithEvents PivotGridControl1 As DevExpress.XtraPivotGrid.PivotGridControl
+    Friend WithEvents VakantieplannerDataSet1 As Verlofregistratie.Business.VakantieplannerDataSet
+    Friend WithEvents fieldJaar As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents fieldMaand As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents fieldDag As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents fieldVestiging As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents fieldAfdeling As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents fieldWerknemerCode As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents fieldWerknemerNaam As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents LayoutControlGroup1 As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents LayoutControlItem1 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
+    Friend WithEvents Bar1 As DevExpress.XtraBars.Bar
+    Friend WithEvents BoekjaarBarEditItem As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents RepositoryItemLookUpEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents BoekjaarEntityCollection As Verlofregistratie.DAL.HelperClasses.EntityCollection
+    Friend WithEvents EenheidBarEditItem As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents RepositoryItemImageComboBox1 As DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox
+    Friend WithEvents ReloadBarButtonItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents PrintPreviewBarButtonItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents PrintBarButtonItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ExcelBarButtonItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarDockControlTop As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents BarDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents BarDockControlLeft As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents BarDockControlRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents RepositoryItemLookUpEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents RepositoryItemDateEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemDateEdit
+    Friend WithEvents RepositoryItemDateEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemDateEdit
+    Friend WithEvents PrintingSystem1 As DevExpress.XtraPrinting.PrintingSystem
+    Friend WithEvents PrintableComponentLink1 As DevExpress.XtraPrinting.PrintableComponentLink
 End Class

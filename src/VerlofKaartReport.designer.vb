@@ -1,5 +1,27 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class VerlofkaartReport
     Inherits DevExpress.XtraReports.UI.XtraReport
+
+    'Report overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Designer
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+    End Sub
 
     Friend WithEvents XrTableCell107 As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents XrTableRow4 As DevExpress.XtraReports.UI.XRTableRow

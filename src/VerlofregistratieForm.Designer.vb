@@ -1,5 +1,27 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class VerlofregistratieForm
     Inherits DevExpress.XtraEditors.XtraForm
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Designer
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+    End Sub
 
     Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
     Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
@@ -16,7 +38,7 @@ Partial Class VerlofregistratieForm
     Friend WithEvents PrintTotaalBarButtonItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents TotaalPrintBarButtonItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents StandardBar As DevExpress.XtraBars.Bar
-    Private WithEvents BoekjaarEntityCollection As LLBLGenDataAccessLayer.EntityCollections.BoekjaarEntityCollection
+    Private WithEvents BoekjaarEntityCollection As DAL.HelperClasses.EntityCollection
     Friend WithEvents PrintAdvKaartBarButtonItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents colOverzichtOpgebouwd As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents colOverzichtSoortAdv As DevExpress.XtraGrid.Columns.GridColumn
@@ -27,7 +49,7 @@ Partial Class VerlofregistratieForm
     Friend WithEvents UrenVrijdagTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents UrenMaandagTextEdit As DevExpress.XtraEditors.TextEdit
     Private WithEvents DeleteRowRepositoryItemButtonEdit As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit
-    Private WithEvents MutatiesEntityCollection As LLBLGenDataAccessLayer.EntityCollections.MutatiesEntityCollection
+    Private WithEvents MutatiesEntityCollection As DAL.HelperClasses.EntityCollection
     Friend WithEvents colId As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents colWerknemerId As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents colDatum As DevExpress.XtraGrid.Columns.GridColumn

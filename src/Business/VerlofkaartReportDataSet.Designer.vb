@@ -1,7 +1,39 @@
 Namespace Business
+<Global.System.Serializable(),  _
+ Global.System.ComponentModel.ToolboxItem(True),  _
+ Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet"),  _
+ Global.System.Xml.Serialization.XmlRootAttribute("VerlofkaartReportDataSet"),  _
+ Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema")>  _
 Partial Public Class VerlofkaartReportDataSet
     Inherits Global.System.Data.DataSet
     
+    Private tableMonthView As MonthViewDataTable
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Public Sub New()
+        MyBase.New
+        Me.BeginInit
+        Me.InitClass
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Public ReadOnly Property MonthView() As MonthViewDataTable
+        Get
+            Return Me.tableMonthView
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Sub InitClass()
+        Me.DataSetName = "VerlofkaartReportDataSet"
+        Me.tableMonthView = New MonthViewDataTable()
+        MyBase.Tables.Add(Me.tableMonthView)
+    End Sub
+    
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class MonthViewDataTable
         Inherits Global.System.Data.TypedTableBase(Of MonthViewRow)
         
@@ -125,6 +157,49 @@ Partial Public Class VerlofkaartReportDataSet
             Me.columnSaldoUren = MyBase.Columns("SaldoUren")
             Me.columnSaldoDagen = MyBase.Columns("SaldoDagen")
             Me.columnWerknemerId = MyBase.Columns("WerknemerId")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "MonthView"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function NewMonthViewRow() As MonthViewRow
+            Return CType(Me.NewRow,MonthViewRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub AddMonthViewRow(ByVal row As MonthViewRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New MonthViewDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New MonthViewRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(MonthViewRow)
+        End Function
+    End Class
+    
+    Partial Public Class MonthViewRow
+        Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
         End Sub
     End Class
     
