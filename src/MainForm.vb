@@ -32,4 +32,38 @@ Partial Public Class MainForm
     Friend WithEvents JaaropbouwNavBarItem As DevExpress.XtraNavBar.NavBarItem
     Friend WithEvents RapportageDiversenNavBarItem As DevExpress.XtraNavBar.NavBarItem
     Friend WithEvents HelpNavBarItem As DevExpress.XtraNavBar.NavBarItem
+
+    ''' <summary>
+    ''' Shows a screen as an MDI child, one of each kind: an open one comes to the front.
+    ''' </summary>
+    Friend Function ShowChild(Of T As {Form, New})() As T
+        Dim child = MdiChildren.OfType(Of T)().FirstOrDefault()
+        If child Is Nothing Then
+            child = New T()
+            child.MdiParent = Me
+            child.Show()
+        End If
+        child.Activate()
+        Return child
+    End Function
+
+    Private Sub RegistratieNavBarItem_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles RegistratieNavBarItem.LinkClicked
+        ShowChild(Of VerlofregistratieForm)()
+    End Sub
+
+    Private Sub JaaropbouwNavBarItem_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles JaaropbouwNavBarItem.LinkClicked
+        ShowChild(Of JaarovergangForm)()
+    End Sub
+
+    Private Sub WerknemersNavBarItem_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles WerknemersNavBarItem.LinkClicked
+        ShowChild(Of WerknemerForm)()
+    End Sub
+
+    Private Sub AdministratieInstellingenNavBarItem_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles AdministratieInstellingenNavBarItem.LinkClicked
+        ShowChild(Of AdministratieInstellingenForm)()
+    End Sub
+
+    Private Sub RapportageVakantieplannerNavBarItem_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles RapportageVakantieplannerNavBarItem.LinkClicked
+        ShowChild(Of VakantieplannerForm)()
+    End Sub
 End Class

@@ -19,6 +19,21 @@ Namespace DevExpress.XtraEditors
         Inherits Form
     End Class
 
+    ''' <summary>
+    ''' Shows a message box. A test sets Answer to reply without a window; the text shown last stays in LastText.
+    ''' </summary>
+    Public NotInheritable Class XtraMessageBox
+        Public Shared Property Answer As DialogResult?
+        Public Shared Property LastText As String
+
+        Public Shared Function Show(text As String, Optional caption As String = "", Optional buttons As MessageBoxButtons = MessageBoxButtons.OK,
+                                    Optional icon As MessageBoxIcon = MessageBoxIcon.None) As DialogResult
+            LastText = text
+            If Answer.HasValue Then Return Answer.Value
+            Return MessageBox.Show(text, caption, buttons, icon)
+        End Function
+    End Class
+
     Public Enum ImageLocation
         [Default]
         MiddleCenter
