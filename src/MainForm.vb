@@ -66,4 +66,33 @@ Partial Public Class MainForm
     Private Sub RapportageVakantieplannerNavBarItem_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles RapportageVakantieplannerNavBarItem.LinkClicked
         ShowChild(Of VakantieplannerForm)()
     End Sub
+
+    Private Sub DbVoorbeeldNavBarItem_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles DbVoorbeeldNavBarItem.LinkClicked
+        DatabaseGebruiken(True)
+    End Sub
+
+    Private Sub DbLiveNavBarItem_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles DbLiveNavBarItem.LinkClicked
+        DatabaseGebruiken(False)
+    End Sub
+
+    Private Sub DatabaseNavBarItem_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles DatabaseNavBarItem.LinkClicked
+        Using dialog As New OpenFileDialog With {.Title = "Live database", .FileName = DAL.DatabaseSpecific.DataAccessAdapter.LiveDatabasePad,
+                                                 .CheckFileExists = False, .Filter = "Database (*.db)|*.db|Alle bestanden (*.*)|*.*"}
+            If dialog.ShowDialog(Me) = DialogResult.OK Then DatabaseGebruiken(False, dialog.FileName)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Closes the child screens, then uses the sample database or the live one (at livePad when given).
+    ''' False, and no switch, when a screen stays open.
+    ''' </summary>
+    Friend Function DatabaseGebruiken(voorbeeld As Boolean, Optional livePad As String = Nothing) As Boolean
+        For Each child In MdiChildren
+            child.Close()
+        Next
+        If MdiChildren.Length > 0 Then Return False
+        If livePad IsNot Nothing Then DAL.DatabaseSpecific.DataAccessAdapter.LiveDatabasePad = livePad
+        DAL.DatabaseSpecific.DataAccessAdapter.VoorbeeldDatabaseGebruiken = voorbeeld
+        Return True
+    End Function
 End Class

@@ -1,0 +1,140 @@
+Imports Verlofregistratie.DAL.DatabaseSpecific
+Imports Verlofregistratie.DAL.EntityClasses
+Imports Verlofregistratie.DAL.FactoryClasses
+Imports Verlofregistratie.DAL.HelperClasses
+
+Public Class DataLayerTests
+    Private Shared Function Ophalen(factory As SD.LLBLGen.Pro.ORMSupportClasses.IEntityFactory2) As EntityCollection
+        Dim collection As New EntityCollection(factory)
+        Using adapter As New DataAccessAdapter()
+            adapter.FetchEntityCollection(collection)
+        End Using
+        Return collection
+    End Function
+
+    <Fact>
+    Public Sub EntityIsSavedFetchedChangedAndDeletedInTheDatabaseFile()
+        TestDatabase.Leeg()
+        Dim werknemer As New WerknemerEntity With {.Code = "W010", .Achternaam = "Smit", .UrenMaandag = 7.5D, .NietActief = True,
+                                                   .DatumInDienst = New Date(2020, 2, 3, 9, 30, 0), .AfdelingId = 2}
+        Using adapter As New DataAccessAdapter()
+            adapter.SaveEntity(werknemer)
+        End Using
+        Assert.True(werknemer.Id > 0)
+        Assert.False(werknemer.IsNew Or werknemer.IsDirty)
+
+        Dim gelezen As New WerknemerEntity With {.Id = werknemer.Id}
+        Using adapter As New DataAccessAdapter()
+            Assert.True(adapter.FetchEntity(gelezen))
+        End Using
+        Assert.Equal({"W010", "Smit", Nothing}, {gelezen.Code, gelezen.Achternaam, gelezen.Voornaam})
+        Assert.Equal(7.5D, gelezen.UrenMaandag)
+        Assert.True(gelezen.NietActief)
+        Assert.Equal(New Date(2020, 2, 3, 9, 30, 0), gelezen.DatumInDienst.Value)
+        Assert.Null(gelezen.DatumUitDienst)
+        Assert.Equal(2, gelezen.AfdelingId)
+        Assert.Null(gelezen.VestigingId)
+        Assert.False(gelezen.IsNew Or gelezen.IsDirty)
+
+        gelezen.Achternaam = "Smits"
+        Assert.True(gelezen.IsDirty)
+        Using adapter As New DataAccessAdapter()
+            adapter.SaveEntity(gelezen)
+        End Using
+        Assert.Equal("Smits", Ophalen(New WerknemerEntityFactory()).Cast(Of WerknemerEntity)().Single().Achternaam)
+
+        Using adapter As New DataAccessAdapter()
+            Assert.True(adapter.DeleteEntity(gelezen))
+            Assert.False(adapter.FetchEntity(New WerknemerEntity With {.Id = werknemer.Id}))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SaveEntityCollectionSavesOnlyNewAndChangedEntities()
+        TestDatabase.Voorbeeld()
+        Dim vestigingen = Ophalen(New VestigingEntityFactory())
+        DirectCast(vestigingen(1), VestigingEntity).Naam = "Utrecht-Noord"
+        Dim nieuw = DirectCast(CType(vestigingen, ComponentModel.IBindingList).AddNew(), VestigingEntity)
+        nieuw.Naam = "Rotterdam"
+        Using adapter As New DataAccessAdapter()
+            Assert.Equal(2, adapter.SaveEntityCollection(vestigingen))
+            Assert.Equal(0, adapter.SaveEntityCollection(vestigingen))
+        End Using
+        Assert.Equal({"Amsterdam", "Utrecht-Noord", "Rotterdam"},
+                     Ophalen(New VestigingEntityFactory()).Cast(Of VestigingEntity)().Select(Function(v) v.Naam))
+    End Sub
+
+    <Fact>
+    Public Sub NewDatabaseGetsTheSixMutatieTypesOnly()
+        TestDatabase.Leeg()
+        Dim typen = Ophalen(New MutatieTypeEntityFactory()).Cast(Of MutatieTypeEntity)().ToList()
+        Assert.True(IO.File.Exists(DataAccessAdapter.LiveDatabasePad))
+        Assert.Equal({1, 2, 3, 4, 5, 6}, typen.Select(Function(t) t.Id))
+        Assert.Equal({1, 2, 3, 5}, typen.Where(Function(t) t.Opbouw).Select(Function(t) t.Id))
+        Assert.Equal({5, 6}, typen.Where(Function(t) t.Adv).Select(Function(t) t.Id))
+        Assert.Empty(Ophalen(New WerknemerEntityFactory()))
+    End Sub
+
+    <Fact>
+    Public Sub SampleDatabaseGetsItsWerknemers()
+        TestDatabase.Voorbeeld()
+        Dim werknemers = Ophalen(New WerknemerEntityFactory()).Cast(Of WerknemerEntity)().ToList()
+        Assert.Equal(DataAccessAdapter.VoorbeeldDatabasePad, DataAccessAdapter.DatabasePad)
+        Assert.Equal({"W001", "W002", "W003", "W004"}, werknemers.Select(Function(w) w.Code))
+        Assert.Equal({"W004"}, werknemers.Where(Function(w) w.NietActief).Select(Function(w) w.Code))
+        Assert.Equal(0D, werknemers(1).UrenWoensdag)
+    End Sub
+
+    <Fact>
+    Public Sub DbItemsCloseTheChildScreensAndSwitchTheDatabase()
+        TestDatabase.Voorbeeld()
+        TestDatabase.Leeg()
+        Using main As New MainForm()
+            main.Show()
+            Dim scherm As New Form With {.MdiParent = main}
+            scherm.Show()
+            main.DbVoorbeeldNavBarItem.PerformClick()
+            Assert.True(scherm.IsDisposed)
+            Assert.True(DataAccessAdapter.VoorbeeldDatabaseGebruiken)
+            Assert.Equal(4, Ophalen(New WerknemerEntityFactory()).Count)
+
+            scherm = New Form With {.MdiParent = main}
+            scherm.Show()
+            main.DbLiveNavBarItem.PerformClick()
+            Assert.Empty(main.MdiChildren)
+            Assert.False(DataAccessAdapter.VoorbeeldDatabaseGebruiken)
+            Assert.Empty(Ophalen(New WerknemerEntityFactory()))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ScreenThatStaysOpenKeepsTheDatabaseInUse()
+        TestDatabase.Leeg()
+        Using main As New MainForm()
+            main.Show()
+            Dim scherm As New Form With {.MdiParent = main}
+            Dim weigeren As FormClosingEventHandler = Sub(s, e) e.Cancel = True
+            AddHandler scherm.FormClosing, weigeren
+            scherm.Show()
+            main.DbVoorbeeldNavBarItem.PerformClick()
+            Assert.False(DataAccessAdapter.VoorbeeldDatabaseGebruiken)
+            Assert.False(main.DatabaseGebruiken(False, "ander.db"))
+            Assert.NotEqual("ander.db", DataAccessAdapter.LiveDatabasePad)
+            Assert.Single(main.MdiChildren)
+            RemoveHandler scherm.FormClosing, weigeren
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ChosenLiveFileIsMadeAndUsed()
+        TestDatabase.Voorbeeld()
+        Dim pad = IO.Path.Combine(IO.Path.GetDirectoryName(DataAccessAdapter.VoorbeeldDatabasePad), "gekozen", "live.db")
+        Using main As New MainForm()
+            main.Show()
+            Assert.True(main.DatabaseGebruiken(False, pad))
+        End Using
+        Assert.Equal(pad, DataAccessAdapter.DatabasePad)
+        Assert.Equal(6, Ophalen(New MutatieTypeEntityFactory()).Count)
+        Assert.True(IO.File.Exists(pad))
+    End Sub
+End Class
