@@ -323,9 +323,9 @@ Partial Class VakantieplannerForm
         '
         Me.RepositoryItemLookUpEdit2.AutoHeight = False
         Me.RepositoryItemLookUpEdit2.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
-        Me.RepositoryItemLookUpEdit2.Columns.AddRange(New DevExpress.XtraEditors.Controls.LookUpColumnInfo() {New DevExpress.XtraEditors.Controls.LookUpColumnInfo("Id", "Id", 29, DevExpress.Utils.FormatType.Numeric, "", False, DevExpress.Utils.HorzAlignment.Far), New DevExpress.XtraEditors.Controls.LookUpColumnInfo("Naam", "Naam", 100, DevExpress.Utils.FormatType.None, "", True, DevExpress.Utils.HorzAlignment.Near), New DevExpress.XtraEditors.Controls.LookUpColumnInfo("Start", "Start", 75, DevExpress.Utils.FormatType.DateTime, "dd-MM-yyyy", True, DevExpress.Utils.HorzAlignment.Far, DevExpress.Data.ColumnSortOrder.Ascending), New DevExpress.XtraEditors.Controls.LookUpColumnInfo("Eind", "Eind", 75, DevExpress.Utils.FormatType.DateTime, "dd-MM-yyyy", True, DevExpress.Utils.HorzAlignment.Far)})
+        Me.RepositoryItemLookUpEdit2.Columns.AddRange(New DevExpress.XtraEditors.Controls.LookUpColumnInfo() {New DevExpress.XtraEditors.Controls.LookUpColumnInfo("Id", "Id", 29, DevExpress.Utils.FormatType.Numeric, "", False, DevExpress.Utils.HorzAlignment.Far), New DevExpress.XtraEditors.Controls.LookUpColumnInfo("Omschrijving", "Naam", 100, DevExpress.Utils.FormatType.None, "", True, DevExpress.Utils.HorzAlignment.Near), New DevExpress.XtraEditors.Controls.LookUpColumnInfo("Begindatum", "Start", 75, DevExpress.Utils.FormatType.DateTime, "dd-MM-yyyy", True, DevExpress.Utils.HorzAlignment.Far, DevExpress.Data.ColumnSortOrder.Ascending), New DevExpress.XtraEditors.Controls.LookUpColumnInfo("Einddatum", "Eind", 75, DevExpress.Utils.FormatType.DateTime, "dd-MM-yyyy", True, DevExpress.Utils.HorzAlignment.Far)})
         Me.RepositoryItemLookUpEdit2.DataSource = Me.BoekjaarEntityCollection
-        Me.RepositoryItemLookUpEdit2.DisplayMember = "Naam"
+        Me.RepositoryItemLookUpEdit2.DisplayMember = "Omschrijving"
         Me.RepositoryItemLookUpEdit2.Name = "RepositoryItemLookUpEdit2"
         Me.RepositoryItemLookUpEdit2.PopupWidth = 250
         '
@@ -346,6 +346,7 @@ Partial Class VakantieplannerForm
         '
         Me.EenheidBarEditItem.Caption = "Eenheid"
         Me.EenheidBarEditItem.Edit = Me.RepositoryItemImageComboBox1
+        Me.EenheidBarEditItem.EditValue = "Uren"
         Me.EenheidBarEditItem.Id = 11
         Me.EenheidBarEditItem.Name = "EenheidBarEditItem"
         Me.EenheidBarEditItem.PaintStyle = DevExpress.XtraBars.BarItemPaintStyle.Caption
@@ -355,6 +356,7 @@ Partial Class VakantieplannerForm
         '
         Me.RepositoryItemImageComboBox1.AutoHeight = False
         Me.RepositoryItemImageComboBox1.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.RepositoryItemImageComboBox1.Items.AddRange(New DevExpress.XtraEditors.Controls.ImageComboBoxItem() {New DevExpress.XtraEditors.Controls.ImageComboBoxItem("Uren", "Uren"), New DevExpress.XtraEditors.Controls.ImageComboBoxItem("Dagen", "Dagen")})
         Me.RepositoryItemImageComboBox1.Name = "RepositoryItemImageComboBox1"
         '
         'ReloadBarButtonItem

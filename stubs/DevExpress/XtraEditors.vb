@@ -141,7 +141,7 @@ Namespace DevExpress.XtraEditors
         End Function
     End Class
 
-    ''' <summary>A drop-down list over Properties.DataSource: shows DisplayMember, its EditValue is the ValueMember.</summary>
+    ''' <summary>A drop-down list over Properties.DataSource: shows DisplayMember, its EditValue is the ValueMember (the item when that is empty).</summary>
     Public Class LookUpEdit
         Inherits ComboBox
 
@@ -181,6 +181,8 @@ Namespace DevExpress.XtraEditors
             m_showing = True
             If m_value Is Nothing OrElse IsDBNull(m_value) OrElse DataManager Is Nothing Then
                 SelectedIndex = -1
+            ElseIf ValueMember = "" Then
+                SelectedItem = m_value
             Else
                 SelectedValue = m_value
             End If

@@ -1,0 +1,128 @@
+Imports Verlofregistratie.Business
+Imports Verlofregistratie.DAL.DatabaseSpecific
+Imports Verlofregistratie.DAL.EntityClasses
+
+Public Class VakantieplannerFormTests
+    Private ReadOnly Jaar As Integer = Date.Today.Year
+    Private ReadOnly Werkdag As Date = EersteOpOfNa(New Date(Jaar, 9, 9), DayOfWeek.Wednesday)
+    Private ReadOnly Zaterdag As Date = EersteOpOfNa(New Date(Jaar, 6, 10), DayOfWeek.Saturday)
+    Private ReadOnly Kerstdag As New Date(Jaar, 12, 25)
+
+    Private Shared Function EersteOpOfNa(datum As Date, dag As DayOfWeek) As Date
+        Return datum.AddDays((dag - datum.DayOfWeek + 7) Mod 7)
+    End Function
+
+    ''' <summary>The sample database with W001's leave on a weekday (and ADV), a Saturday and Christmas, and W004's (inactive) leave.</summary>
+    Private Sub VoorbeeldMetVerlof()
+        TestDatabase.Voorbeeld()
+        Opnemen(1, MutatieSoort.Opgenomen, Werkdag, 8)
+        Opnemen(1, MutatieSoort.OpgenomenAdv, Werkdag, 8)
+        Opnemen(1, MutatieSoort.Opgenomen, Zaterdag, 4)
+        Opnemen(1, MutatieSoort.Opgenomen, Kerstdag, 8)
+        Opnemen(4, MutatieSoort.Opgenomen, Werkdag, 8)
+    End Sub
+
+    Private Shared Sub Opnemen(werknemerId As Integer, soort As MutatieSoort, datum As Date, uren As Decimal)
+        Using adapter As New DataAccessAdapter()
+            adapter.SaveEntity(New MutatieEntity With {.WerknemerId = werknemerId, .MutatieTypeId = soort, .Datum = datum, .Uren = uren, .Omschrijving = "Test"})
+        End Using
+    End Sub
+
+    Private Shared Function Planner() As VakantieplannerForm
+        Dim form As New VakantieplannerForm()
+        form.Show()
+        form.BoekjaarBarEditItem.EditValue = form.BoekjaarEntityCollection(0)
+        Return form
+    End Function
+
+    Private Shared Function Rij(form As VakantieplannerForm, code As String, datum As Date) As VakantieplannerDataSet.VakantieplannerRow
+        Return form.VakantieplannerDataSet1.Vakantieplanner.Single(Function(r) r.WerknemerCode = code AndAlso r.ArgumentAsDate = datum)
+    End Function
+
+    <Fact>
+    Public Sub ChoosingTheBoekjaarFillsARowPerActiveWerknemerPerDayWithTheLeaveTaken()
+        VoorbeeldMetVerlof()
+        Using form = Planner()
+            Assert.All(form.RepositoryItemLookUpEdit2.Columns.Select(Function(c) c.FieldName).Concat({form.RepositoryItemLookUpEdit2.DisplayMember}),
+                       Sub(naam) Assert.NotNull(GetType(BoekjaarEntity).GetProperty(naam)))
+            Dim dagen = If(Date.IsLeapYear(Jaar), 366, 365)
+            Assert.Equal(3 * dagen, form.VakantieplannerDataSet1.Vakantieplanner.Count)
+            Assert.DoesNotContain(form.VakantieplannerDataSet1.Vakantieplanner, Function(r) r.WerknemerCode = "W004")
+            Dim week = Rij(form, "W001", Werkdag), weekend = Rij(form, "W001", Zaterdag), feest = Rij(form, "W001", Kerstdag)
+            Assert.Equal({"Amsterdam", "Administratie", "Jan Jansen"}, {week.Vestiging, week.Afdeling, week.WerknemerNaam})
+            Assert.Equal({8D, 4D, 8D}, {week.Uren, weekend.Uren, feest.Uren})
+            Assert.Equal({False, True}, {week.IsWeekend, weekend.IsWeekend})
+            Assert.Equal({False, True}, {week.IsFeestdag, feest.IsFeestdag})
+            Assert.Equal(0D, Rij(form, "W003", Werkdag).Uren)
+            Assert.Equal(3, form.PivotGridControl1.Rows.Count)
+            Assert.Equal(4 + dagen, form.PivotGridControl1.Columns.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheUnitDaysShowsTheLeaveInTheWerknemersWorkingDays()
+        VoorbeeldMetVerlof()
+        Using form = Planner()
+            form.EenheidBarEditItem.EditValue = "Dagen"
+            Assert.Equal({1D, 0.5D}, {Rij(form, "W001", Werkdag).Uren, Rij(form, "W001", Zaterdag).Uren})
+            form.EenheidBarEditItem.EditValue = "Uren"
+            Assert.Equal(8D, Rij(form, "W001", Werkdag).Uren)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ReloadShowsLeaveAddedSinceAndNoBoekjaarEmptiesThePlanner()
+        VoorbeeldMetVerlof()
+        Using form = Planner()
+            Opnemen(2, MutatieSoort.Opgenomen, Werkdag.AddDays(1), 6)
+            form.ReloadBarButtonItem.PerformClick()
+            Assert.Equal(6D, Rij(form, "W002", Werkdag.AddDays(1)).Uren)
+            form.BoekjaarBarEditItem.EditValue = Nothing
+            Assert.Equal(0, form.VakantieplannerDataSet1.Vakantieplanner.Count)
+            Assert.Equal(0, form.PivotGridControl1.Rows.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ExportAndPrintShowThePlannersFigures()
+        VoorbeeldMetVerlof()
+        Dim pad = IO.Path.GetTempFileName()
+        Dim open = Application.OpenForms.Cast(Of Form)().ToList()
+        Using form = Planner()
+            form.PivotGridControl1.ExportToXls(pad)
+            Dim regels = IO.File.ReadAllLines(pad).Select(Function(r) r.Split(ControlChars.Tab)).ToList()
+            Assert.Equal({"Vestiging", "Afdeling", "Code", "Naam", "01-01"}, regels(0).Take(5))
+            Dim jan = regels.Single(Function(r) r(2) = "W001")
+            Assert.Equal({"Amsterdam", "Administratie", "W001", "Jan Jansen"}, jan.Take(4))
+            Assert.Equal({"8", "4", "0"}, {Werkdag, Zaterdag, Werkdag.AddDays(1)}.Select(Function(d) jan(Array.IndexOf(regels(0), d.ToString("dd-MM")))))
+            form.PrintPreviewBarButtonItem.PerformClick()
+            Dim preview = Application.OpenForms.OfType(Of DevExpress.XtraPrinting.PrintPreviewWindow)().Single()
+            Assert.Contains("Verlofoverzicht werknemer", preview.PagesText)
+            Assert.Contains(DevExpress.XtraPrinting.PrintableComponentLink.GridText(form.PivotGridControl1), preview.PagesText)
+            form.PrintBarButtonItem.PerformClick()
+            Dim afdruk = New IO.DirectoryInfo(IO.Path.Combine(IO.Path.GetTempPath(), "Verlofregistratie")).GetFiles("Verlofoverzicht werknemer *").OrderBy(Function(f) f.LastWriteTime).Last()
+            Assert.Equal(form.PrintingSystem1.Pages(0), IO.File.ReadAllText(afdruk.FullName))
+            For Each venster In Application.OpenForms.Cast(Of Form)().Except(open).Where(Function(f) f IsNot form).ToList()
+                venster.Close()
+            Next
+        End Using
+        IO.File.Delete(pad)
+    End Sub
+
+    <Fact>
+    Public Sub ABoekjaarOverTwoCalendarYearsGetsItsDaysInOrderWithTheYearInTheHeaders()
+        TestDatabase.Voorbeeld()
+        Dim boekjaar As New BoekjaarEntity With {.Omschrijving = "Gebroken", .Begindatum = New Date(Jaar, 7, 1), .Einddatum = New Date(Jaar + 1, 6, 30)}
+        Using adapter As New DataAccessAdapter()
+            adapter.SaveEntity(boekjaar)
+        End Using
+        Using form As New VakantieplannerForm()
+            form.Show()
+            form.BoekjaarBarEditItem.EditValue = form.BoekjaarEntityCollection.Cast(Of BoekjaarEntity)().Single(Function(b) b.Omschrijving = "Gebroken")
+            Dim koppen = form.PivotGridControl1.Columns.Cast(Of DataGridViewColumn)().Skip(4).Select(Function(c) c.HeaderText).ToList()
+            Assert.Equal((New Date(Jaar + 1, 7, 1) - New Date(Jaar, 7, 1)).Days, koppen.Count)
+            Assert.Equal({"01-07-" & Jaar, "31-12-" & Jaar, "01-01-" & (Jaar + 1), "30-06-" & (Jaar + 1)},
+                         {koppen.First(), koppen(183), koppen(184), koppen.Last()})
+        End Using
+    End Sub
+End Class
