@@ -141,6 +141,7 @@ Partial Public Class JaarovergangForm
         Me.GridControl1.TabIndex = 4
         Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.BandedGridView1})
         'BindingSource1
+        Me.BindingSource1.DataMember = "Jaarovergang"
         Me.BindingSource1.DataSource = Me.JaarovergangDataSet1
         'JaarovergangDataSet1
         Me.JaarovergangDataSet1.DataSetName = "JaarovergangDataSet"

@@ -161,6 +161,9 @@ Partial Public Class JaarovergangDataSet
             Me.columnAdvStamOpbouw.DefaultValue = CType(0,Decimal)
             Me.columnAdvOpbouw.DefaultValue = CType(0,Decimal)
             Me.columnAdvBeginSaldo.DefaultValue = CType(0,Decimal)
+            Me.columnVerlofBeginSaldo.Expression = "VerlofEindSaldo + VerlofOpbouwStandaard + VerlofOpbouwStandaardBovenwettelijk + VerlofOpbouwExtra"
+            Me.columnAdvEindsaldo.Expression = "AdvEindsaldoVorigJaarVoorWijziging - vAdvieskaartAfboekingen"
+            Me.columnAdvBeginSaldo.Expression = "AdvEindsaldo + AdvOpbouw"
         End Sub
     End Class
     

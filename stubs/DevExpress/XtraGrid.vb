@@ -194,6 +194,13 @@ Namespace DevExpress.XtraGrid.Views.Base
 
     Public Class ColumnView
         Inherits BaseView
+        ''' <summary>Ends the grid's cell edit and posts its current row to the data source.</summary>
+        Public Sub UpdateCurrentRow()
+            If GridControl Is Nothing OrElse GridControl.DataSource Is Nothing Then Return
+            GridControl.EndEdit()
+            GridControl.BindingContext(GridControl.DataSource).EndCurrentEdit()
+        End Sub
+
         Public ReadOnly Property Columns As New GridColumnCollection()
         Public ReadOnly Property SortInfo As New DevExpress.Utils.ItemCollection(Of GridColumnSortInfo)()
         Public ReadOnly Property OptionsBehavior As New OptionsBehavior()
