@@ -471,14 +471,41 @@ Namespace DevExpress.XtraEditors.DXErrorProvider
         End Sub
     End Class
 
+    Public Enum ConditionOperator
+        None
+        IsNotBlank
+    End Enum
+
+    ''' <summary>A condition on a control's EditValue; IsNotBlank: not Nothing, DBNull or blank text.</summary>
+    Public Class ConditionValidationRule
+        Public Property ConditionOperator As ConditionOperator
+        Public Property ErrorText As String = ""
+        Public Function Validate(control As Control) As Boolean
+            Dim value = CallByName(control, "EditValue", CallType.Get)
+            Return ConditionOperator <> ConditionOperator.IsNotBlank OrElse Not (value Is Nothing OrElse IsDBNull(value) OrElse value.ToString().Trim() = "")
+        End Function
+    End Class
+
+    ''' <summary>Checks the rules set on controls; Validate shows the ErrorText of each broken rule beside its control.</summary>
     Public Class DXValidationProvider
         Inherits Component
         Implements ISupportInitialize
 
+        Private ReadOnly m_rules As New Dictionary(Of Control, ConditionValidationRule)()
+        Private ReadOnly m_provider As New ErrorProvider()
         Public Sub New(container As IContainer)
             container.Add(Me)
         End Sub
         Public Property ValidationMode As ValidationMode
+        Public Sub SetValidationRule(control As Control, rule As ConditionValidationRule)
+            m_rules(control) = rule
+        End Sub
+        Public Function Validate() As Boolean
+            For Each pair In m_rules
+                m_provider.SetError(pair.Key, If(pair.Value.Validate(pair.Key), "", pair.Value.ErrorText))
+            Next
+            Return m_rules.Keys.All(Function(control) m_provider.GetError(control) = "")
+        End Function
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
