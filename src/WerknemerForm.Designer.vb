@@ -591,7 +591,7 @@ Partial Class WerknemerForm
         Me.CheckEdit1.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.WerknemerBindingSource, "NietActief", True))
         Me.CheckEdit1.Location = New System.Drawing.Point(424, 184)
         Me.CheckEdit1.Name = "CheckEdit1"
-        Me.CheckEdit1.Properties.Caption = "Extra uren volgens cao"
+        Me.CheckEdit1.Properties.Caption = "Niet actief"
         Me.CheckEdit1.Size = New System.Drawing.Size(79, 19)
         Me.CheckEdit1.StyleController = Me.DataLayoutControl1
         Me.CheckEdit1.TabIndex = 22
@@ -642,7 +642,7 @@ Partial Class WerknemerForm
         '
         'MemoEdit1
         '
-        Me.MemoEdit1.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.WerknemerBindingSource, "Opmerkingen", True))
+        Me.MemoEdit1.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.WerknemerBindingSource, "Memo", True))
         Me.MemoEdit1.Location = New System.Drawing.Point(24, 478)
         Me.MemoEdit1.Name = "MemoEdit1"
         Me.MemoEdit1.Size = New System.Drawing.Size(582, 32)
@@ -651,7 +651,7 @@ Partial Class WerknemerForm
         '
         'StandaardUrenPerJaarPopupContainerEdit
         '
-        Me.StandaardUrenPerJaarPopupContainerEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.WerknemerBindingSource, "StandaardUrenPerJaar", True))
+        Me.StandaardUrenPerJaarPopupContainerEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.WerknemerBindingSource, "VrijeUrenStandaard", True))
         Me.StandaardUrenPerJaarPopupContainerEdit.Location = New System.Drawing.Point(24, 405)
         Me.StandaardUrenPerJaarPopupContainerEdit.Name = "StandaardUrenPerJaarPopupContainerEdit"
         Me.StandaardUrenPerJaarPopupContainerEdit.Properties.Appearance.Options.UseTextOptions = True
@@ -665,7 +665,7 @@ Partial Class WerknemerForm
         '
         'ExtraUrenPerJaarPopupContainerEdit
         '
-        Me.ExtraUrenPerJaarPopupContainerEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.WerknemerBindingSource, "ExtraUrenPerJaar", True))
+        Me.ExtraUrenPerJaarPopupContainerEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.WerknemerBindingSource, "VrijeUrenExtra", True))
         Me.ExtraUrenPerJaarPopupContainerEdit.Location = New System.Drawing.Point(114, 405)
         Me.ExtraUrenPerJaarPopupContainerEdit.Name = "ExtraUrenPerJaarPopupContainerEdit"
         Me.ExtraUrenPerJaarPopupContainerEdit.Properties.Appearance.Options.UseTextOptions = True
@@ -679,7 +679,7 @@ Partial Class WerknemerForm
         '
         'AdvUrenPerJaarPopupContainerEdit
         '
-        Me.AdvUrenPerJaarPopupContainerEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.WerknemerBindingSource, "AdvUrenPerJaar", True))
+        Me.AdvUrenPerJaarPopupContainerEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.WerknemerBindingSource, "AdvUren", True))
         Me.AdvUrenPerJaarPopupContainerEdit.Location = New System.Drawing.Point(204, 405)
         Me.AdvUrenPerJaarPopupContainerEdit.Name = "AdvUrenPerJaarPopupContainerEdit"
         Me.AdvUrenPerJaarPopupContainerEdit.Properties.Appearance.Options.UseTextOptions = True
@@ -939,7 +939,7 @@ Partial Class WerknemerForm
         Me.LayoutControlItem17.Name = "LayoutControlItem17"
         Me.LayoutControlItem17.Size = New System.Drawing.Size(90, 45)
         Me.LayoutControlItem17.SizeConstraintsType = DevExpress.XtraLayout.SizeConstraintsType.Custom
-        Me.LayoutControlItem17.Text = "Menubalk"
+        Me.LayoutControlItem17.Text = "Standaard uren"
         Me.LayoutControlItem17.TextLocation = DevExpress.Utils.Locations.Top
         Me.LayoutControlItem17.TextSize = New System.Drawing.Size(71, 13)
         '
