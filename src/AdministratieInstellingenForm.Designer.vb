@@ -258,7 +258,7 @@ Partial Class AdministratieInstellingenForm
         '
         'SpinEdit1
         '
-        Me.SpinEdit1.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.AdministratieInstellingenenBindingSource, "PauzeTijd", True))
+        Me.SpinEdit1.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.AdministratieInstellingenenBindingSource, "Id", True))
         Me.SpinEdit1.EditValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.SpinEdit1.Location = New System.Drawing.Point(0, 0)
         Me.SpinEdit1.Name = "SpinEdit1"
@@ -269,7 +269,7 @@ Partial Class AdministratieInstellingenForm
         '
         'TextEdit1
         '
-        Me.TextEdit1.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.AdministratieInstellingenenBindingSource, "Naam", True))
+        Me.TextEdit1.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.AdministratieInstellingenenBindingSource, "Bedrijfsnaam", True))
         Me.TextEdit1.Location = New System.Drawing.Point(90, 44)
         Me.TextEdit1.Name = "TextEdit1"
         Me.TextEdit1.Size = New System.Drawing.Size(766, 20)
@@ -278,7 +278,7 @@ Partial Class AdministratieInstellingenForm
         '
         'LogoPictureEdit
         '
-        Me.LogoPictureEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.AdministratieInstellingenenBindingSource, "Logo", True))
+        Me.LogoPictureEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.AdministratieInstellingenenBindingSource, "BedrijfsLogo", True))
         Me.LogoPictureEdit.Location = New System.Drawing.Point(24, 343)
         Me.LogoPictureEdit.Name = "LogoPictureEdit"
         Me.LogoPictureEdit.Properties.SizeMode = DevExpress.XtraEditors.Controls.PictureSizeMode.Zoom
@@ -288,7 +288,7 @@ Partial Class AdministratieInstellingenForm
         '
         'TextEdit2
         '
-        Me.TextEdit2.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.AdministratieInstellingenenBindingSource, "PauzeTijdInMinuten", True))
+        Me.TextEdit2.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.AdministratieInstellingenenBindingSource, "UrenMaandag", True))
         Me.TextEdit2.Location = New System.Drawing.Point(24, 128)
         Me.TextEdit2.Name = "TextEdit2"
         Me.TextEdit2.Properties.Appearance.Options.UseTextOptions = True
@@ -302,7 +302,7 @@ Partial Class AdministratieInstellingenForm
         '
         'TextEdit3
         '
-        Me.TextEdit3.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.AdministratieInstellingenenBindingSource, "BeginUrenPerDag", True))
+        Me.TextEdit3.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.AdministratieInstellingenenBindingSource, "UrenDinsdag", True))
         Me.TextEdit3.Location = New System.Drawing.Point(99, 128)
         Me.TextEdit3.Name = "TextEdit3"
         Me.TextEdit3.Properties.Appearance.Options.UseTextOptions = True
@@ -316,7 +316,7 @@ Partial Class AdministratieInstellingenForm
         '
         'TextEdit4
         '
-        Me.TextEdit4.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.AdministratieInstellingenenBindingSource, "EindeUrenPerDag", True))
+        Me.TextEdit4.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.AdministratieInstellingenenBindingSource, "UrenWoensdag", True))
         Me.TextEdit4.Location = New System.Drawing.Point(174, 128)
         Me.TextEdit4.Name = "TextEdit4"
         Me.TextEdit4.Properties.Appearance.Options.UseTextOptions = True
@@ -330,7 +330,7 @@ Partial Class AdministratieInstellingenForm
         '
         'TextEdit5
         '
-        Me.TextEdit5.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.AdministratieInstellingenenBindingSource, "KmPrijs", True))
+        Me.TextEdit5.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.AdministratieInstellingenenBindingSource, "UrenDonderdag", True))
         Me.TextEdit5.Location = New System.Drawing.Point(249, 128)
         Me.TextEdit5.Name = "TextEdit5"
         Me.TextEdit5.Properties.Appearance.Options.UseTextOptions = True
@@ -344,7 +344,7 @@ Partial Class AdministratieInstellingenForm
         '
         'TextEdit6
         '
-        Me.TextEdit6.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.AdministratieInstellingenenBindingSource, "UrenPerDag", True))
+        Me.TextEdit6.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.AdministratieInstellingenenBindingSource, "UrenVrijdag", True))
         Me.TextEdit6.Location = New System.Drawing.Point(324, 128)
         Me.TextEdit6.Name = "TextEdit6"
         Me.TextEdit6.Properties.Appearance.Options.UseTextOptions = True
@@ -358,7 +358,7 @@ Partial Class AdministratieInstellingenForm
         '
         'TextEdit7
         '
-        Me.TextEdit7.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.AdministratieInstellingenenBindingSource, "UrenPerWeek", True))
+        Me.TextEdit7.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.AdministratieInstellingenenBindingSource, "UrenZaterdag", True))
         Me.TextEdit7.Location = New System.Drawing.Point(399, 128)
         Me.TextEdit7.Name = "TextEdit7"
         Me.TextEdit7.Properties.Appearance.Options.UseTextOptions = True
@@ -372,7 +372,7 @@ Partial Class AdministratieInstellingenForm
         '
         'TextEdit8
         '
-        Me.TextEdit8.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.AdministratieInstellingenenBindingSource, "WerkdagenPerWeek", True))
+        Me.TextEdit8.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.AdministratieInstellingenenBindingSource, "UrenZondag", True))
         Me.TextEdit8.Location = New System.Drawing.Point(474, 128)
         Me.TextEdit8.Name = "TextEdit8"
         Me.TextEdit8.Properties.Appearance.Options.UseTextOptions = True
@@ -386,7 +386,7 @@ Partial Class AdministratieInstellingenForm
         '
         'VerlofUrenPerJaarPopupContainerEdit
         '
-        Me.VerlofUrenPerJaarPopupContainerEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.AdministratieInstellingenenBindingSource, "VerlofUrenPerJaar", True))
+        Me.VerlofUrenPerJaarPopupContainerEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.AdministratieInstellingenenBindingSource, "VrijeUren", True))
         Me.VerlofUrenPerJaarPopupContainerEdit.Location = New System.Drawing.Point(24, 228)
         Me.VerlofUrenPerJaarPopupContainerEdit.Name = "VerlofUrenPerJaarPopupContainerEdit"
         Me.VerlofUrenPerJaarPopupContainerEdit.Properties.Appearance.Options.UseTextOptions = True
@@ -400,7 +400,7 @@ Partial Class AdministratieInstellingenForm
         '
         'AdvUrenPerJaarPopupContainerEdit
         '
-        Me.AdvUrenPerJaarPopupContainerEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.AdministratieInstellingenenBindingSource, "AdvUrenPerJaar", True))
+        Me.AdvUrenPerJaarPopupContainerEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.AdministratieInstellingenenBindingSource, "AdvUren", True))
         Me.AdvUrenPerJaarPopupContainerEdit.Location = New System.Drawing.Point(114, 228)
         Me.AdvUrenPerJaarPopupContainerEdit.Name = "AdvUrenPerJaarPopupContainerEdit"
         Me.AdvUrenPerJaarPopupContainerEdit.Properties.Appearance.Options.UseTextOptions = True
@@ -440,7 +440,7 @@ Partial Class AdministratieInstellingenForm
         Me.LayoutControlGroup2.Location = New System.Drawing.Point(0, 68)
         Me.LayoutControlGroup2.Name = "LayoutControlGroup2"
         Me.LayoutControlGroup2.Size = New System.Drawing.Size(860, 100)
-        Me.LayoutControlGroup2.Text = "Pauzetijden en begin/-einde uren"
+        Me.LayoutControlGroup2.Text = "Uren per week"
         '
         'LayoutControlItem5
         '
@@ -452,7 +452,7 @@ Partial Class AdministratieInstellingenForm
         Me.LayoutControlItem5.Name = "LayoutControlItem5"
         Me.LayoutControlItem5.Size = New System.Drawing.Size(75, 56)
         Me.LayoutControlItem5.SizeConstraintsType = DevExpress.XtraLayout.SizeConstraintsType.Custom
-        Me.LayoutControlItem5.Text = "&Pauzetijd:"
+        Me.LayoutControlItem5.Text = "Maandag"
         Me.LayoutControlItem5.TextLocation = DevExpress.Utils.Locations.Top
         Me.LayoutControlItem5.TextSize = New System.Drawing.Size(62, 13)
         '
@@ -466,7 +466,7 @@ Partial Class AdministratieInstellingenForm
         Me.LayoutControlItem6.Name = "LayoutControlItem6"
         Me.LayoutControlItem6.Size = New System.Drawing.Size(75, 56)
         Me.LayoutControlItem6.SizeConstraintsType = DevExpress.XtraLayout.SizeConstraintsType.Custom
-        Me.LayoutControlItem6.Text = "&Begin uren per dag:"
+        Me.LayoutControlItem6.Text = "Dinsdag"
         Me.LayoutControlItem6.TextLocation = DevExpress.Utils.Locations.Top
         Me.LayoutControlItem6.TextSize = New System.Drawing.Size(62, 13)
         '
@@ -480,7 +480,7 @@ Partial Class AdministratieInstellingenForm
         Me.LayoutControlItem7.Name = "LayoutControlItem7"
         Me.LayoutControlItem7.Size = New System.Drawing.Size(75, 56)
         Me.LayoutControlItem7.SizeConstraintsType = DevExpress.XtraLayout.SizeConstraintsType.Custom
-        Me.LayoutControlItem7.Text = "E&inde uren per dag:"
+        Me.LayoutControlItem7.Text = "Woensdag"
         Me.LayoutControlItem7.TextLocation = DevExpress.Utils.Locations.Top
         Me.LayoutControlItem7.TextSize = New System.Drawing.Size(62, 13)
         '
@@ -494,7 +494,7 @@ Partial Class AdministratieInstellingenForm
         Me.LayoutControlItem8.Name = "LayoutControlItem8"
         Me.LayoutControlItem8.Size = New System.Drawing.Size(75, 56)
         Me.LayoutControlItem8.SizeConstraintsType = DevExpress.XtraLayout.SizeConstraintsType.Custom
-        Me.LayoutControlItem8.Text = "&Kilometerprijs: "
+        Me.LayoutControlItem8.Text = "Donderdag"
         Me.LayoutControlItem8.TextLocation = DevExpress.Utils.Locations.Top
         Me.LayoutControlItem8.TextSize = New System.Drawing.Size(62, 13)
         '
@@ -508,7 +508,7 @@ Partial Class AdministratieInstellingenForm
         Me.LayoutControlItem9.Name = "LayoutControlItem9"
         Me.LayoutControlItem9.Size = New System.Drawing.Size(75, 56)
         Me.LayoutControlItem9.SizeConstraintsType = DevExpress.XtraLayout.SizeConstraintsType.Custom
-        Me.LayoutControlItem9.Text = "Uren per dag:"
+        Me.LayoutControlItem9.Text = "Vrijdag"
         Me.LayoutControlItem9.TextLocation = DevExpress.Utils.Locations.Top
         Me.LayoutControlItem9.TextSize = New System.Drawing.Size(62, 13)
         '
@@ -522,7 +522,7 @@ Partial Class AdministratieInstellingenForm
         Me.LayoutControlItem10.Name = "LayoutControlItem10"
         Me.LayoutControlItem10.Size = New System.Drawing.Size(75, 56)
         Me.LayoutControlItem10.SizeConstraintsType = DevExpress.XtraLayout.SizeConstraintsType.Custom
-        Me.LayoutControlItem10.Text = "Uren per week:"
+        Me.LayoutControlItem10.Text = "Zaterdag"
         Me.LayoutControlItem10.TextLocation = DevExpress.Utils.Locations.Top
         Me.LayoutControlItem10.TextSize = New System.Drawing.Size(62, 13)
         '
@@ -536,7 +536,7 @@ Partial Class AdministratieInstellingenForm
         Me.LayoutControlItem11.Name = "LayoutControlItem11"
         Me.LayoutControlItem11.Size = New System.Drawing.Size(75, 56)
         Me.LayoutControlItem11.SizeConstraintsType = DevExpress.XtraLayout.SizeConstraintsType.Custom
-        Me.LayoutControlItem11.Text = "Werkdagen:"
+        Me.LayoutControlItem11.Text = "Zondag"
         Me.LayoutControlItem11.TextLocation = DevExpress.Utils.Locations.Top
         Me.LayoutControlItem11.TextSize = New System.Drawing.Size(62, 13)
         '
