@@ -66,4 +66,12 @@ Partial Public Class MainForm
     Private Sub RapportageVakantieplannerNavBarItem_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles RapportageVakantieplannerNavBarItem.LinkClicked
         ShowChild(Of VakantieplannerForm)()
     End Sub
+
+    Private Sub VestigingenNavBarItem_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles VestigingenNavBarItem.LinkClicked
+        ShowChild(Of VestigingenForm)()
+    End Sub
+
+    Private Sub AfdelingenNavBarItem_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles AfdelingenNavBarItem.LinkClicked
+        ShowChild(Of AfdelingenForm)()
+    End Sub
 End Class
