@@ -95,4 +95,12 @@ Partial Public Class MainForm
         DAL.DatabaseSpecific.DataAccessAdapter.VoorbeeldDatabaseGebruiken = voorbeeld
         Return True
     End Function
+
+    Private Sub VestigingenNavBarItem_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles VestigingenNavBarItem.LinkClicked
+        ShowChild(Of VestigingenForm)()
+    End Sub
+
+    Private Sub AfdelingenNavBarItem_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles AfdelingenNavBarItem.LinkClicked
+        ShowChild(Of AfdelingenForm)()
+    End Sub
 End Class
