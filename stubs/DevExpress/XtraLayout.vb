@@ -77,34 +77,42 @@ Namespace DevExpress.XtraLayout
             For Each hidden In HiddenItems.OfType(Of LayoutControlItem)()
                 If hidden.Control IsNot Nothing Then hidden.Control.Visible = False
             Next
-            If Root IsNot Nothing Then Arrange(Root, New Point(10, 10))
+            If Root IsNot Nothing Then Arrange(Root)
         End Sub
 
-        ''' <summary>Adds the captions of the group's items; origin is where the group's items start.</summary>
-        Private Sub Arrange(group As LayoutControlGroup, origin As Point)
+        ''' <summary>Adds the captions of the group's items and frames its captioned groups; returns the area they cover.</summary>
+        Private Function Arrange(group As LayoutControlGroup) As Rectangle
+            Dim area = Rectangle.Empty
             For Each item In group.Items
-                Dim at As New Point(origin.X + item.Location.X, origin.Y + item.Location.Y)
                 Dim inner = TryCast(item, LayoutControlGroup)
                 Dim control = If(TypeOf item Is LayoutControlItem, CType(item, LayoutControlItem).Control, Nothing)
-                If inner IsNot Nothing AndAlso inner.TextVisible Then
-                    Dim frame As New GroupBox With {.Text = inner.Text, .Bounds = New Rectangle(at, inner.Size)}
-                    Controls.Add(frame)
-                    frame.SendToBack()
-                    Arrange(inner, New Point(at.X + 11, at.Y + 32))
-                ElseIf inner IsNot Nothing Then
-                    Arrange(inner, at)
-                ElseIf control IsNot Nothing AndAlso item.TextVisible Then
-                    Dim caption As New Label With {.Text = item.Text, .AutoSize = True}
-                    Controls.Add(caption)
-                    If item.TextLocation = DevExpress.Utils.Locations.Top Then
-                        caption.Location = New Point(control.Left, control.Top - caption.PreferredHeight - 2)
-                    Else
-                        caption.Location = New Point(control.Left - caption.PreferredWidth - 4, control.Top + 3)
+                Dim covered = Rectangle.Empty
+                If inner IsNot Nothing Then
+                    covered = Arrange(inner)
+                    If inner.TextVisible AndAlso Not covered.IsEmpty Then
+                        covered = Rectangle.FromLTRB(covered.Left - 8, covered.Top - 20, covered.Right + 8, covered.Bottom + 6)
+                        Dim frame As New GroupBox With {.Text = inner.Text, .Bounds = covered}
+                        Controls.Add(frame)
+                        frame.SendToBack()
                     End If
-                    caption.BringToFront()
+                ElseIf control IsNot Nothing AndAlso control.Visible Then
+                    covered = control.Bounds
+                    If item.TextVisible Then
+                        Dim caption As New Label With {.Text = item.Text, .AutoSize = True}
+                        Controls.Add(caption)
+                        If item.TextLocation = DevExpress.Utils.Locations.Top Then
+                            caption.Location = New Point(control.Left, control.Top - caption.PreferredHeight - 2)
+                        Else
+                            caption.Location = New Point(control.Left - caption.PreferredWidth - 4, control.Top + 3)
+                        End If
+                        caption.BringToFront()
+                        covered = Rectangle.Union(covered, caption.Bounds)
+                    End If
                 End If
+                If Not covered.IsEmpty Then area = If(area.IsEmpty, covered, Rectangle.Union(area, covered))
             Next
-        End Sub
+            Return area
+        End Function
     End Class
 End Namespace
 
