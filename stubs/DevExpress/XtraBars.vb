@@ -166,6 +166,7 @@ Namespace DevExpress.XtraBars
                 lookup.Properties.DisplayMember = source.DisplayMember
                 lookup.Properties.ValueMember = source.ValueMember
                 lookup.Properties.DataSource = source.DataSource
+                lookup.Properties.Columns.AddRange(source.Columns)
                 Return lookup
             End If
             If TypeOf Edit Is DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox Then Return New ImageComboBoxEdit(CType(Edit, DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox))

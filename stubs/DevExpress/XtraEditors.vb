@@ -151,6 +151,7 @@ Namespace DevExpress.XtraEditors
 
         Public Sub New()
             DropDownStyle = ComboBoxStyle.DropDownList
+            FormattingEnabled = True
             AddHandler Properties.Changed, AddressOf ApplyProperties
         End Sub
 
@@ -190,6 +191,14 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnBindingContextChanged(e As EventArgs)
             MyBase.OnBindingContextChanged(e)
             ShowValue()
+        End Sub
+
+        ''' <summary>Shows an item as its visible Columns, when more than one is set and all are its properties.</summary>
+        Protected Overrides Sub OnFormat(e As ListControlConvertEventArgs)
+            MyBase.OnFormat(e)
+            Dim props = ListBindingHelper.GetListItemProperties(DataSource)
+            Dim shown = Properties.Columns.Where(Function(c) c.Visible).Select(Function(c) props.Find(c.FieldName, False)).ToList()
+            If shown.Count > 1 AndAlso Not shown.Contains(Nothing) Then e.Value = String.Join(" ", shown.Select(Function(p) p.GetValue(e.ListItem)))
         End Sub
 
         Protected Overrides Sub OnSelectedIndexChanged(e As EventArgs)
@@ -320,6 +329,16 @@ Namespace DevExpress.XtraEditors.Controls
         Public Property Caption As String = ""
     End Class
 
+    Public Class ButtonPressedEventArgs
+        Inherits EventArgs
+        Public Sub New(button As EditorButton)
+            Me.Button = button
+        End Sub
+        Public ReadOnly Property Button As EditorButton
+    End Class
+
+    Public Delegate Sub ButtonPressedEventHandler(sender As Object, e As ButtonPressedEventArgs)
+
     Public Class LookUpColumnInfo
         Public Sub New(fieldName As String, caption As String)
             Me.FieldName = fieldName
@@ -381,6 +400,11 @@ Namespace DevExpress.XtraEditors.Repository
 
     Public Class RepositoryItemButtonEdit
         Inherits RepositoryItemTextEdit
+        Public Event ButtonClick As DevExpress.XtraEditors.Controls.ButtonPressedEventHandler
+        ''' <summary>Raises ButtonClick, as a click on the button does.</summary>
+        Public Sub PerformClick(button As DevExpress.XtraEditors.Controls.EditorButton)
+            RaiseEvent ButtonClick(Me, New DevExpress.XtraEditors.Controls.ButtonPressedEventArgs(button))
+        End Sub
     End Class
 
     Public Class RepositoryItemDateEdit

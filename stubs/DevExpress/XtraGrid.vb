@@ -1,5 +1,5 @@
 ' Stand-in for DevExpress XtraGrid: the grid control is a DataGridView that shows the visible columns of its MainView
-' over its DataSource, sorted by the view's SortInfo.
+' over its DataSource, sorted by the view's SortInfo; lookup and button editors of columns show as combo box and button cells.
 Imports DevExpress.XtraGrid.Columns
 Imports DevExpress.XtraGrid.Views.Base
 
@@ -75,6 +75,12 @@ Namespace DevExpress.XtraGrid
 
         Private Function CreateColumn(view As ColumnView, column As GridColumn) As DataGridViewColumn
             Dim result As DataGridViewColumn = New DataGridViewTextBoxColumn()
+            Dim lookup = TryCast(column.ColumnEdit, DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit)
+            If lookup IsNot Nothing Then result = New DataGridViewComboBoxColumn With {.CellTemplate = New LookUpCell(), .DataSource = lookup.DataSource, .DisplayMember = lookup.DisplayMember, .ValueMember = lookup.ValueMember}
+            If TypeOf column.ColumnEdit Is DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit AndAlso lookup Is Nothing Then
+                Dim button = CType(column.ColumnEdit, DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit).Buttons.FirstOrDefault()
+                result = New DataGridViewButtonColumn With {.Text = If(button Is Nothing, "", If(button.Caption <> "", button.Caption, button.Kind.ToString())), .UseColumnTextForButtonValue = True}
+            End If
             result.DataPropertyName = column.FieldName
             result.HeaderText = If(String.IsNullOrEmpty(column.Caption), column.FieldName, column.Caption)
             result.Name = column.Name
@@ -83,6 +89,35 @@ Namespace DevExpress.XtraGrid
             result.DefaultCellStyle.Format = column.DisplayFormat.FormatString
             Return result
         End Function
+
+        ''' <summary>A view with a new item row gets a button below the grid that adds a row.</summary>
+        Protected Overrides Sub OnCreateControl()
+            MyBase.OnCreateControl()
+            Dim view = TryCast(m_view, ColumnView)
+            If view Is Nothing OrElse view.OptionsView.NewItemRowPosition = DevExpress.XtraGrid.Views.Grid.NewItemRowPosition.None OrElse Parent Is Nothing Then Return
+            Height -= 24
+            Dim newRow As New Button With {.Text = "Klik hier om een nieuwe rij toe te voegen", .Bounds = New Rectangle(Left, Bottom, Width, 24)}
+            AddHandler newRow.Click, Sub() view.AddNewRow()
+            AddHandler EnabledChanged, Sub() newRow.Enabled = Enabled
+            Parent.Controls.Add(newRow)
+        End Sub
+
+        Private Function ViewColumn(index As Integer) As GridColumn
+            Return CType(m_view, ColumnView).Columns.FirstOrDefault(Function(c) c.Name = Columns(index).Name)
+        End Function
+
+        Protected Overrides Sub OnCellValueChanged(e As DataGridViewCellEventArgs)
+            MyBase.OnCellValueChanged(e)
+            If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 AndAlso TypeOf m_view Is ColumnView Then CType(m_view, ColumnView).OnCellValueChanged(New CellValueChangedEventArgs(e.RowIndex, ViewColumn(e.ColumnIndex), Rows(e.RowIndex).Cells(e.ColumnIndex).Value))
+        End Sub
+
+        ''' <summary>A click on a button cell raises the ButtonClick of its column's button editor.</summary>
+        Protected Overrides Sub OnCellContentClick(e As DataGridViewCellEventArgs)
+            MyBase.OnCellContentClick(e)
+            If e.RowIndex < 0 OrElse Not TypeOf Columns(e.ColumnIndex) Is DataGridViewButtonColumn Then Return
+            Dim edit = CType(ViewColumn(e.ColumnIndex).ColumnEdit, DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit)
+            edit.PerformClick(edit.Buttons.FirstOrDefault())
+        End Sub
 
         Private Sub SourceListChanged(sender As Object, e As ListChangedEventArgs)
             If e.ListChangedType = ListChangedType.Reset Then ApplySortInfo()
@@ -98,6 +133,35 @@ Namespace DevExpress.XtraGrid
             m_sorting = True
             list.ApplySort(prop, If(info.SortOrder = DevExpress.Data.ColumnSortOrder.Descending, ListSortDirection.Descending, ListSortDirection.Ascending))
             m_sorting = False
+        End Sub
+    End Class
+
+    ''' <summary>A combo box cell that shows the display member of its value's item and takes the value member of the chosen item.</summary>
+    Friend Class LookUpCell
+        Inherits DataGridViewComboBoxCell
+
+        Private Function Lookup(value As Object, toDisplay As Boolean) As Object
+            If DataSource Is Nothing Then Return Nothing
+            Dim props = ListBindingHelper.GetListItemProperties(DataSource)
+            Dim fromProp = props(If(toDisplay, ValueMember, DisplayMember))
+            Dim toProp = props(If(toDisplay, DisplayMember, ValueMember))
+            Dim item = CType(DataSource, IList).Cast(Of Object)().FirstOrDefault(Function(i) Equals(fromProp.GetValue(i), value))
+            Return If(item Is Nothing, Nothing, toProp.GetValue(item))
+        End Function
+
+        Protected Overrides Function GetFormattedValue(value As Object, rowIndex As Integer, ByRef cellStyle As DataGridViewCellStyle, valueTypeConverter As TypeConverter,
+                                                       formattedValueTypeConverter As TypeConverter, context As DataGridViewDataErrorContexts) As Object
+            Return If(Lookup(value, True), "")
+        End Function
+
+        Public Overrides Function ParseFormattedValue(formattedValue As Object, cellStyle As DataGridViewCellStyle, formattedValueTypeConverter As TypeConverter, valueTypeConverter As TypeConverter) As Object
+            Return Lookup(formattedValue, False)
+        End Function
+
+        Public Overrides Sub InitializeEditingControl(rowIndex As Integer, initialFormattedValue As Object, dataGridViewCellStyle As DataGridViewCellStyle)
+            MyBase.InitializeEditingControl(rowIndex, initialFormattedValue, dataGridViewCellStyle)
+            Dim combo = CType(DataGridView.EditingControl, ComboBox)
+            combo.SelectedIndex = combo.FindStringExact(CStr(initialFormattedValue))
         End Sub
     End Class
 End Namespace
@@ -166,7 +230,22 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Property ColumnAutoWidth As Boolean
         Public Property ShowGroupPanel As Boolean
         Public Property ShowFilterPanelMode As ShowFilterPanelMode
+        Public Property NewItemRowPosition As DevExpress.XtraGrid.Views.Grid.NewItemRowPosition
     End Class
+
+    Public Class CellValueChangedEventArgs
+        Inherits EventArgs
+        Public Sub New(rowHandle As Integer, column As GridColumn, value As Object)
+            Me.RowHandle = rowHandle
+            Me.Column = column
+            Me.Value = value
+        End Sub
+        Public ReadOnly Property RowHandle As Integer
+        Public ReadOnly Property Column As GridColumn
+        Public ReadOnly Property Value As Object
+    End Class
+
+    Public Delegate Sub CellValueChangedEventHandler(sender As Object, e As CellValueChangedEventArgs)
 
     Public Class OptionsDetail
         Public Property EnableMasterViewMode As Boolean
@@ -202,6 +281,31 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public ReadOnly Property OptionsDetail As New OptionsDetail()
         Public ReadOnly Property OptionsNavigation As New OptionsNavigation()
         Public ReadOnly Property OptionsSelection As New OptionsSelection()
+
+        Public Event CellValueChanged As CellValueChangedEventHandler
+        Public Event InitNewRow As DevExpress.XtraGrid.Views.Grid.InitNewRowEventHandler
+        Friend Sub OnCellValueChanged(e As CellValueChangedEventArgs)
+            RaiseEvent CellValueChanged(Me, e)
+        End Sub
+
+        ''' <summary>The list item shown in the row (row handle = row index), or Nothing.</summary>
+        Public Function GetRow(rowHandle As Integer) As Object
+            If rowHandle < 0 OrElse rowHandle >= GridControl.Rows.Count Then Return Nothing
+            Return GridControl.Rows(rowHandle).DataBoundItem
+        End Function
+
+        Public Function GetFocusedRow() As Object
+            Return If(GridControl.CurrentRow Is Nothing, Nothing, GridControl.CurrentRow.DataBoundItem)
+        End Function
+
+        ''' <summary>Adds an item to the bound list, raises InitNewRow for it and focuses its row.</summary>
+        Public Sub AddNewRow()
+            Dim list = CType(ListBindingHelper.GetList(GridControl.DataSource, GridControl.DataMember), IBindingList)
+            Dim handle = list.IndexOf(list.AddNew())
+            CType(list, ICancelAddNew).EndNew(handle)
+            RaiseEvent InitNewRow(Me, New DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs(handle))
+            GridControl.CurrentCell = GridControl.Rows(handle).Cells(0)
+        End Sub
     End Class
 End Namespace
 
@@ -210,6 +314,21 @@ Namespace DevExpress.XtraGrid.Views.Grid
         [Default]
         None
     End Enum
+
+    Public Enum NewItemRowPosition
+        None
+        Bottom
+    End Enum
+
+    Public Class InitNewRowEventArgs
+        Inherits EventArgs
+        Public Sub New(rowHandle As Integer)
+            Me.RowHandle = rowHandle
+        End Sub
+        Public ReadOnly Property RowHandle As Integer
+    End Class
+
+    Public Delegate Sub InitNewRowEventHandler(sender As Object, e As InitNewRowEventArgs)
 
     Public Class GridView
         Inherits DevExpress.XtraGrid.Views.Base.ColumnView
