@@ -66,4 +66,12 @@ Partial Public Class MainForm
     Private Sub RapportageVakantieplannerNavBarItem_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles RapportageVakantieplannerNavBarItem.LinkClicked
         ShowChild(Of VakantieplannerForm)()
     End Sub
+
+    Private Sub TotaaloverzichtVakantiedagenNavBarItem_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles TotaaloverzichtVakantiedagenNavBarItem.LinkClicked
+        Call New TotaaloverzichtVakantiedagenReport().ShowPreview()
+    End Sub
+
+    Private Sub RapportageVerlofkaartenNavBarItem_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles RapportageVerlofkaartenNavBarItem.LinkClicked
+        Call New VerlofkaartReport().ShowPreview()
+    End Sub
 End Class

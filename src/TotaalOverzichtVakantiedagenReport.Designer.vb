@@ -32,7 +32,93 @@ Partial Public Class TotaaloverzichtVakantiedagenReport
     'NOTE: The following procedure is required by the Designer
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.components = New System.ComponentModel.Container()
+        components = New System.ComponentModel.Container()
+        Dim XrSummary1 As XRSummary = New XRSummary()
+        Dim XrSummary2 As XRSummary = New XRSummary()
+        Dim XrSummary3 As XRSummary = New XRSummary()
+        Dim XrSummary4 As XRSummary = New XRSummary()
+        TopMarginBand1 = New TopMarginBand()
+        Detail1 = New DetailBand()
+        GroupFooter1 = New GroupFooterBand()
+        PageFooter = New PageFooterBand()
+        BottomMarginBand1 = New BottomMarginBand()
+        UrenDagen = New XRLabel()
+        XrTable1 = New XRTable()
+        XrTable2 = New XRTable()
+        XrTable3 = New XRTable()
+        XrTableRow8 = New XRTableRow()
+        XrTableRow9 = New XRTableRow()
+        XrTableRow10 = New XRTableRow()
+        XrTableCell128 = New XRTableCell()
+        XrTableCell129 = New XRTableCell()
+        XrTableCell130 = New XRTableCell()
+        XrTableCell131 = New XRTableCell()
+        XrTableCell132 = New XRTableCell()
+        XrTableCell133 = New XRTableCell()
+        XrTableCell134 = New XRTableCell()
+        XrTableCell135 = New XRTableCell()
+        XrTableCell136 = New XRTableCell()
+        XrTableCell137 = New XRTableCell()
+        XrTableCell138 = New XRTableCell()
+        XrTableCell139 = New XRTableCell()
+        XrPageInfo1 = New XRPageInfo()
+        ds = New Verlofregistratie.Business.TotaaloverzichtVakantiedagenDataSet()
+        BoekjaarId = New DevExpress.XtraReports.Parameters.Parameter()
+        VestigingId = New DevExpress.XtraReports.Parameters.Parameter()
+        AfdelingId = New DevExpress.XtraReports.Parameters.Parameter()
+        TopMarginBand1.Controls.AddRange(New XRControl() {UrenDagen, XrTable1})
+        UrenDagen.Text = "Totaaloverzicht vakantiedagen, in dagen"
+        XrTable1.Rows.AddRange(New XRTableRow() {XrTableRow8})
+        XrTableRow8.Cells.AddRange(New XRTableCell() {XrTableCell128})
+        XrTableCell128.Text = "Code   Naam                           Beginsaldo     Opbouw  Opgenomen      Saldo"
+        Detail1.Controls.AddRange(New XRControl() {XrTable2})
+        XrTable2.Rows.AddRange(New XRTableRow() {XrTableRow9})
+        XrTableRow9.Cells.AddRange(New XRTableCell() {XrTableCell129, XrTableCell130, XrTableCell131, XrTableCell132, XrTableCell133, XrTableCell134})
+        XrTableCell129.DataBindings.Add(New XRBinding("Text", Nothing, "Totaaloverzicht.Code", "{0,-6}"))
+        XrTableCell130.DataBindings.Add(New XRBinding("Text", Nothing, "Totaaloverzicht.Naam", "{0,-30}"))
+        XrTableCell131.DataBindings.Add(New XRBinding("Text", Nothing, "Totaaloverzicht.Beginsaldo", "{0,10:n2}"))
+        XrTableCell132.DataBindings.Add(New XRBinding("Text", Nothing, "Totaaloverzicht.Opbouw", "{0,10:n2}"))
+        XrTableCell133.DataBindings.Add(New XRBinding("Text", Nothing, "Totaaloverzicht.Opgenomen", "{0,10:n2}"))
+        XrTableCell134.DataBindings.Add(New XRBinding("Text", Nothing, "Totaaloverzicht.Saldo", "{0,10:n2}"))
+        GroupFooter1.Controls.AddRange(New XRControl() {XrTable3})
+        XrTable3.Rows.AddRange(New XRTableRow() {XrTableRow10})
+        XrTableRow10.Cells.AddRange(New XRTableCell() {XrTableCell135, XrTableCell136, XrTableCell137, XrTableCell138, XrTableCell139})
+        XrTableCell135.Text = "Totaal"
+        XrTableCell136.DataBindings.Add(New XRBinding("Text", Nothing, "Totaaloverzicht.Beginsaldo"))
+        XrSummary1.FormatString = "{0,41:n2}"
+        XrSummary1.Running = SummaryRunning.Report
+        XrTableCell136.Summary = XrSummary1
+        XrTableCell137.DataBindings.Add(New XRBinding("Text", Nothing, "Totaaloverzicht.Opbouw"))
+        XrSummary2.FormatString = "{0,10:n2}"
+        XrSummary2.Running = SummaryRunning.Report
+        XrTableCell137.Summary = XrSummary2
+        XrTableCell138.DataBindings.Add(New XRBinding("Text", Nothing, "Totaaloverzicht.Opgenomen"))
+        XrSummary3.FormatString = "{0,10:n2}"
+        XrSummary3.Running = SummaryRunning.Report
+        XrTableCell138.Summary = XrSummary3
+        XrTableCell139.DataBindings.Add(New XRBinding("Text", Nothing, "Totaaloverzicht.Saldo"))
+        XrSummary4.FormatString = "{0,10:n2}"
+        XrSummary4.Running = SummaryRunning.Report
+        XrTableCell139.Summary = XrSummary4
+        PageFooter.Controls.AddRange(New XRControl() {XrPageInfo1})
+        XrPageInfo1.Format = "Pagina {0} van {1}"
+        BoekjaarId.Description = "Boekjaar"
+        BoekjaarId.Name = "BoekjaarId"
+        BoekjaarId.Value = 0
+        VestigingId.Description = "Vestiging"
+        VestigingId.Name = "VestigingId"
+        VestigingId.Value = 0
+        AfdelingId.Description = "Afdeling"
+        AfdelingId.Name = "AfdelingId"
+        AfdelingId.Value = 0
+        '
+        'TotaaloverzichtVakantiedagenReport
+        '
+        Bands.AddRange(New Band() {TopMarginBand1, Detail1, GroupFooter1, PageFooter, BottomMarginBand1})
+        DataMember = "Totaaloverzicht"
+        DataSource = ds
+        DisplayName = "Totaaloverzicht vakantiedagen"
+        Parameters.AddRange(New DevExpress.XtraReports.Parameters.Parameter() {BoekjaarId, VestigingId, AfdelingId})
     End Sub
 
 #Region "Class Member Declarations"
@@ -114,6 +200,9 @@ Partial Public Class TotaaloverzichtVakantiedagenReport
     Private WithEvents XrTableCell186 As XRTableCell
     Private m_vestigingLookupEdit As LookUpEdit
     Private m_afdelingLookupEdit As LookUpEdit
+    Private WithEvents XrTable1 As XRTable
+    Private WithEvents XrTable2 As XRTable
+    Private WithEvents XrTable3 As XRTable
 
 #End Region
 

@@ -10,6 +10,12 @@ Partial Public Class VerlofkaartReportDataSet
     
     Private tableMonthView As MonthViewDataTable
     
+    Private tableKaart As KaartDataTable
+    
+    Private tableMutatie As MutatieDataTable
+    
+    Private tableVervaldatum As VervaldatumDataTable
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Public Sub New()
         MyBase.New
@@ -26,10 +32,40 @@ Partial Public Class VerlofkaartReportDataSet
     End Property
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Public ReadOnly Property Kaart() As KaartDataTable
+        Get
+            Return Me.tableKaart
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Public ReadOnly Property Mutatie() As MutatieDataTable
+        Get
+            Return Me.tableMutatie
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Public ReadOnly Property Vervaldatum() As VervaldatumDataTable
+        Get
+            Return Me.tableVervaldatum
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Sub InitClass()
         Me.DataSetName = "VerlofkaartReportDataSet"
         Me.tableMonthView = New MonthViewDataTable()
         MyBase.Tables.Add(Me.tableMonthView)
+        Me.tableKaart = New KaartDataTable()
+        MyBase.Tables.Add(Me.tableKaart)
+        Me.tableMutatie = New MutatieDataTable()
+        MyBase.Tables.Add(Me.tableMutatie)
+        Me.tableVervaldatum = New VervaldatumDataTable()
+        MyBase.Tables.Add(Me.tableVervaldatum)
+        Me.Relations.Add("Kaart_MonthView", Me.tableKaart.Columns("WerknemerId"), Me.tableMonthView.Columns("WerknemerId"), false)
+        Me.Relations.Add("Kaart_Mutatie", Me.tableKaart.Columns("WerknemerId"), Me.tableMutatie.Columns("WerknemerId"), false)
+        Me.Relations.Add("Kaart_Vervaldatum", Me.tableKaart.Columns("WerknemerId"), Me.tableVervaldatum.Columns("WerknemerId"), false)
     End Sub
     
     <Global.System.Serializable(),  _
@@ -198,6 +234,133 @@ Partial Public Class VerlofkaartReportDataSet
         Inherits Global.System.Data.DataRow
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+    
+    Partial Public Class KaartDataTable
+        Inherits Global.System.Data.TypedTableBase(Of KaartRow)
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Kaart"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        Public Function NewKaartRow() As KaartRow
+            Return CType(Me.NewRow,KaartRow)
+        End Function
+        
+        Public Sub AddKaartRow(ByVal row As KaartRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New KaartRow(builder)
+        End Function
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("WerknemerId", GetType(Integer))
+            MyBase.Columns.Add("Code", GetType(String))
+            MyBase.Columns.Add("Naam", GetType(String))
+            MyBase.Columns.Add("Boekjaar", GetType(String))
+            MyBase.Columns.Add("Soort", GetType(String))
+            MyBase.Columns.Add("UrenPerDag", GetType(Decimal))
+            MyBase.Columns.Add("EindsaldoVorigJaar", GetType(Decimal)).DefaultValue = CType(0,Decimal)
+            MyBase.Columns.Add("Opbouw", GetType(Decimal)).DefaultValue = CType(0,Decimal)
+            MyBase.Columns.Add("OpbouwExtra", GetType(Decimal)).DefaultValue = CType(0,Decimal)
+            MyBase.Columns.Add("Opgenomen", GetType(Decimal)).DefaultValue = CType(0,Decimal)
+            MyBase.Columns.Add("Overig", GetType(Decimal)).DefaultValue = CType(0,Decimal)
+            MyBase.Columns.Add("Saldo", GetType(Decimal))
+        End Sub
+    End Class
+    
+    Partial Public Class KaartRow
+        Inherits Global.System.Data.DataRow
+        
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+    
+    Partial Public Class MutatieDataTable
+        Inherits Global.System.Data.TypedTableBase(Of MutatieRow)
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Mutatie"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        Public Function NewMutatieRow() As MutatieRow
+            Return CType(Me.NewRow,MutatieRow)
+        End Function
+        
+        Public Sub AddMutatieRow(ByVal row As MutatieRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New MutatieRow(builder)
+        End Function
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("WerknemerId", GetType(Integer))
+            MyBase.Columns.Add("Datum", GetType(Date))
+            MyBase.Columns.Add("Soort", GetType(String))
+            MyBase.Columns.Add("Omschrijving", GetType(String))
+            MyBase.Columns.Add("Uren", GetType(Decimal))
+            MyBase.Columns.Add("Dagen", GetType(Decimal))
+        End Sub
+    End Class
+    
+    Partial Public Class MutatieRow
+        Inherits Global.System.Data.DataRow
+        
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+    
+    Partial Public Class VervaldatumDataTable
+        Inherits Global.System.Data.TypedTableBase(Of VervaldatumRow)
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Vervaldatum"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        Public Function NewVervaldatumRow() As VervaldatumRow
+            Return CType(Me.NewRow,VervaldatumRow)
+        End Function
+        
+        Public Sub AddVervaldatumRow(ByVal row As VervaldatumRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New VervaldatumRow(builder)
+        End Function
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("WerknemerId", GetType(Integer))
+            MyBase.Columns.Add("Vervaldatum", GetType(Date))
+            MyBase.Columns.Add("Uren", GetType(Decimal))
+            MyBase.Columns.Add("Dagen", GetType(Decimal))
+        End Sub
+    End Class
+    
+    Partial Public Class VervaldatumRow
+        Inherits Global.System.Data.DataRow
+        
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
