@@ -102,5 +102,12 @@ Partial Public Class MainForm
 
     Private Sub AfdelingenNavBarItem_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles AfdelingenNavBarItem.LinkClicked
         ShowChild(Of AfdelingenForm)()
+
+    Private Sub TotaaloverzichtVakantiedagenNavBarItem_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles TotaaloverzichtVakantiedagenNavBarItem.LinkClicked
+        Call New TotaaloverzichtVakantiedagenReport().ShowPreview()
+    End Sub
+
+    Private Sub RapportageVerlofkaartenNavBarItem_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles RapportageVerlofkaartenNavBarItem.LinkClicked
+        Call New VerlofkaartReport().ShowPreview()
     End Sub
 End Class
