@@ -102,6 +102,7 @@ Partial Public Class MainForm
 
     Private Sub AfdelingenNavBarItem_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles AfdelingenNavBarItem.LinkClicked
         ShowChild(Of AfdelingenForm)()
+    End Sub
 
     Private Sub TotaaloverzichtVakantiedagenNavBarItem_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles TotaaloverzichtVakantiedagenNavBarItem.LinkClicked
         Call New TotaaloverzichtVakantiedagenReport().ShowPreview()
