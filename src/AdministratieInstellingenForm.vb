@@ -89,6 +89,7 @@ Partial Public Class AdministratieInstellingenForm
         End Using
         AdministratieInstellingenenBindingSource.ResetBindings(False)
         InEditMode = False
+        If TypeOf MdiParent Is MainForm Then CType(MdiParent, MainForm).LicentiehouderTonen()
         Return True
     End Function
 

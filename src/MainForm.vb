@@ -47,6 +47,17 @@ Partial Public Class MainForm
         Return child
     End Function
 
+    Private Sub MainForm_Load(sender As Object, e As EventArgs) Handles Me.Load
+        LicentiehouderTonen()
+    End Sub
+
+    ''' <summary>
+    ''' Shows the licence holder of the database in use on the bar.
+    ''' </summary>
+    Friend Sub LicentiehouderTonen()
+        LicenseOwnerBarStaticItem.Caption = "Licentie voor: " & Business.Licentiehouder()
+    End Sub
+
     Private Sub RegistratieNavBarItem_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles RegistratieNavBarItem.LinkClicked
         ShowChild(Of VerlofregistratieForm)()
     End Sub
@@ -93,6 +104,7 @@ Partial Public Class MainForm
         If MdiChildren.Length > 0 Then Return False
         If livePad IsNot Nothing Then DAL.DatabaseSpecific.DataAccessAdapter.LiveDatabasePad = livePad
         DAL.DatabaseSpecific.DataAccessAdapter.VoorbeeldDatabaseGebruiken = voorbeeld
+        LicentiehouderTonen()
         Return True
     End Function
 
@@ -110,5 +122,15 @@ Partial Public Class MainForm
 
     Private Sub RapportageVerlofkaartenNavBarItem_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles RapportageVerlofkaartenNavBarItem.LinkClicked
         Call New VerlofkaartReport().ShowPreview()
+    End Sub
+
+    Private Sub LicentieNavBarItem_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles LicentieNavBarItem.LinkClicked
+        DevExpress.XtraEditors.XtraMessageBox.Show("Licentie voor: " & Business.Licentiehouder(), LicentieNavBarItem.Hint, MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+
+    Private Sub HelpNavBarItem_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles HelpNavBarItem.LinkClicked
+        With My.Application.Info
+            DevExpress.XtraEditors.XtraMessageBox.Show(.Title & " " & .Version.ToString() & vbCrLf & .Description, HelpNavBarItem.Caption, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End With
     End Sub
 End Class

@@ -30,6 +30,7 @@ Partial Public Class VerlofkaartReport
     Private Sub VerlofkaartReport_DataSourceDemanded(sender As Object, e As EventArgs) Handles Me.DataSourceDemanded
         Dim ds = VerlofkaartReportDataSet1
         ds.Clear()
+        LicentiehouderXrLabel.Text = Licentiehouder()
         Dim boekjaar = Ophalen(Of BoekjaarEntity)(New BoekjaarEntityFactory()).FirstOrDefault(Function(b) b.Id = CInt(BoekjaarId.Value))
         If boekjaar Is Nothing Then Return
         Dim adv = String.Equals(CStr(Type.Value), "Adv", StringComparison.OrdinalIgnoreCase)

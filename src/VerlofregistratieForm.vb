@@ -102,10 +102,35 @@ Partial Public Class VerlofregistratieForm
         Dim boekjaar = GekozenBoekjaar()
         Using adapter As New DataAccessAdapter()
             For Each mutatie As MutatieEntity In MutatiesEntityCollection
+                If mutatie.Omschrijving = SaldoVorigJaar Then Continue For
                 mutatie.Vervaldatum = Vervaldatum(CType(mutatie.MutatieTypeId, MutatieSoort), boekjaar)
                 adapter.SaveEntity(mutatie)
             Next
         End Using
         VernieuwOverzicht()
+    End Sub
+
+    Private Sub VerlofPrintVoorbeeldBarButtonItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles VerlofPrintVoorbeeldBarButtonItem.ItemClick
+        VerlofkaartReport.Maken(BoekjaarBarEditItem.EditValue, FindWerknemerBarEditItem.EditValue, "Verlof").ShowPreview()
+    End Sub
+
+    Private Sub VerlofPrintBarButtonItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles VerlofPrintBarButtonItem.ItemClick, PrintVerlofkaartBarButtonItem.ItemClick
+        VerlofkaartReport.Maken(BoekjaarBarEditItem.EditValue, FindWerknemerBarEditItem.EditValue, "Verlof").Print()
+    End Sub
+
+    Private Sub AdvPrintVoorbeeldBarButtonItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles AdvPrintVoorbeeldBarButtonItem.ItemClick
+        VerlofkaartReport.Maken(BoekjaarBarEditItem.EditValue, FindWerknemerBarEditItem.EditValue, "Adv").ShowPreview()
+    End Sub
+
+    Private Sub AdvPrintBarButtonItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles AdvPrintBarButtonItem.ItemClick, PrintAdvKaartBarButtonItem.ItemClick
+        VerlofkaartReport.Maken(BoekjaarBarEditItem.EditValue, FindWerknemerBarEditItem.EditValue, "Adv").Print()
+    End Sub
+
+    Private Sub TotaalPrintVoorbeeldBarButtonItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles TotaalPrintVoorbeeldBarButtonItem.ItemClick
+        TotaaloverzichtVakantiedagenReport.Maken(BoekjaarBarEditItem.EditValue).ShowPreview()
+    End Sub
+
+    Private Sub TotaalPrintBarButtonItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles TotaalPrintBarButtonItem.ItemClick, PrintTotaalBarButtonItem.ItemClick
+        TotaaloverzichtVakantiedagenReport.Maken(BoekjaarBarEditItem.EditValue).Print()
     End Sub
 End Class

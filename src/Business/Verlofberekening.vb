@@ -37,6 +37,13 @@ Namespace Business
         End Function
 
         ''' <summary>
+        ''' The licence holder: the administration the program runs for (AdministratieInstellingen.Bedrijfsnaam).
+        ''' </summary>
+        Public Function Licentiehouder() As String
+            Return Ophalen(Of AdministratieInstellingenEntity)(New DAL.FactoryClasses.AdministratieInstellingenEntityFactory()).Select(Function(a) a.Bedrijfsnaam).FirstOrDefault()
+        End Function
+
+        ''' <summary>
         ''' The werknemer's hours on the weekday of the date.
         ''' </summary>
         Public Function UrenOpDag(werknemer As WerknemerEntity, datum As Date) As Decimal

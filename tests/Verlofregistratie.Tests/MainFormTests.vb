@@ -1,3 +1,5 @@
+Imports DevExpress.XtraEditors
+
 Public Class MainFormTests
     <Fact>
     Public Sub MainFormShowsItsNavigationGroupsAndItems()
@@ -7,5 +9,32 @@ Public Class MainFormTests
             Assert.Equal(15, form.NavigatieBarControl.Items.Count)
             Assert.Equal(15, form.NavigatieBarControl.Groups.Sum(Function(g) g.ItemLinks.Count))
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub LicenceHolderIsTheSavedBedrijfsnaamAndHelpNamesTheProgram()
+        TestDatabase.Voorbeeld()
+        XtraMessageBox.Answer = DialogResult.OK
+        Try
+            Using form As New MainForm()
+                form.Show()
+                Assert.Equal("Licentie voor: Voorbeeld B.V.", form.LicenseOwnerBarStaticItem.Caption)
+                form.AdministratieInstellingenNavBarItem.PerformClick()
+                Dim instellingen = form.MdiChildren.OfType(Of AdministratieInstellingenForm)().Single()
+                instellingen.TextEdit1.EditValue = "Bakkerij Jansen"
+                instellingen.SaveBarButtonItem.PerformClick()
+                Assert.Equal("Licentie voor: Bakkerij Jansen", form.LicenseOwnerBarStaticItem.Caption)
+                form.LicentieNavBarItem.PerformClick()
+                Assert.Equal("Licentie voor: Bakkerij Jansen", XtraMessageBox.LastText)
+                Using kaart = VerlofkaartReport.Maken(1, 1, "Verlof")
+                    kaart.CreateDocument()
+                    Assert.Contains("Bakkerij Jansen", kaart.PrintingSystem.Pages(0))
+                End Using
+                form.HelpNavBarItem.PerformClick()
+                Assert.StartsWith("Verlofregistratie 1.0.0.0" & vbCrLf & "Registratie van verlof", XtraMessageBox.LastText)
+            End Using
+        Finally
+            XtraMessageBox.Answer = Nothing
+        End Try
     End Sub
 End Class

@@ -93,6 +93,24 @@ Public Class ReportTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub VerlofregistratieFormPrintItemsShowTheCardsOfTheChosenWerknemerAndBoekjaar()
+        Dim werknemerId = Gegevens()
+        Using form As New VerlofregistratieForm()
+            form.Show()
+            form.FindWerknemerBarEditItem.EditValue = werknemerId
+            form.AdvPrintVoorbeeldBarButtonItem.PerformClick()
+            Dim kaart = Application.OpenForms.OfType(Of PrintPreviewWindow)().Single()
+            Assert.StartsWith("ADV-kaart boekjaar 2024" & vbCrLf & "A01 Anna Jansen", kaart.PagesText)
+            Assert.DoesNotContain("B02", kaart.PagesText)
+            kaart.Close()
+            form.PrintTotaalBarButtonItem.PerformClick()
+            Dim melding = Application.OpenForms.OfType(Of Form)().Single(Function(f) f.Text = "Afdrukken").Controls(0).Text
+            Assert.Equal({"B02", "Bert", "Jansen", N(20), N(20), N(1), N(19)}, Regel(IO.File.ReadAllText(melding.Substring(melding.IndexOf("/"))), "B02"))
+        End Using
+        SluitVensters()
+    End Sub
+
     Private Shared Function Editors(window As Form) As List(Of LookUpEdit)
         Return window.Controls.OfType(Of FlowLayoutPanel)().Single().Controls.OfType(Of LookUpEdit)().ToList()
     End Function
