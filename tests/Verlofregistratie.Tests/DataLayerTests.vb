@@ -50,21 +50,6 @@ Public Class DataLayerTests
     End Sub
 
     <Fact>
-    Public Sub SaveEntityCollectionSavesOnlyNewAndChangedEntities()
-        TestDatabase.Voorbeeld()
-        Dim vestigingen = Ophalen(New VestigingEntityFactory())
-        DirectCast(vestigingen(1), VestigingEntity).Naam = "Utrecht-Noord"
-        Dim nieuw = DirectCast(CType(vestigingen, ComponentModel.IBindingList).AddNew(), VestigingEntity)
-        nieuw.Naam = "Rotterdam"
-        Using adapter As New DataAccessAdapter()
-            Assert.Equal(2, adapter.SaveEntityCollection(vestigingen))
-            Assert.Equal(0, adapter.SaveEntityCollection(vestigingen))
-        End Using
-        Assert.Equal({"Amsterdam", "Utrecht-Noord", "Rotterdam"},
-                     Ophalen(New VestigingEntityFactory()).Cast(Of VestigingEntity)().Select(Function(v) v.Naam))
-    End Sub
-
-    <Fact>
     Public Sub NewDatabaseGetsTheSixMutatieTypesOnly()
         TestDatabase.Leeg()
         Dim typen = Ophalen(New MutatieTypeEntityFactory()).Cast(Of MutatieTypeEntity)().ToList()

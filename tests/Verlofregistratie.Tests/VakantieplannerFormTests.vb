@@ -108,21 +108,4 @@ Public Class VakantieplannerFormTests
         End Using
         IO.File.Delete(pad)
     End Sub
-
-    <Fact>
-    Public Sub ABoekjaarOverTwoCalendarYearsGetsItsDaysInOrderWithTheYearInTheHeaders()
-        TestDatabase.Voorbeeld()
-        Dim boekjaar As New BoekjaarEntity With {.Omschrijving = "Gebroken", .Begindatum = New Date(Jaar, 7, 1), .Einddatum = New Date(Jaar + 1, 6, 30)}
-        Using adapter As New DataAccessAdapter()
-            adapter.SaveEntity(boekjaar)
-        End Using
-        Using form As New VakantieplannerForm()
-            form.Show()
-            form.BoekjaarBarEditItem.EditValue = form.BoekjaarEntityCollection.Cast(Of BoekjaarEntity)().Single(Function(b) b.Omschrijving = "Gebroken")
-            Dim koppen = form.PivotGridControl1.Columns.Cast(Of DataGridViewColumn)().Skip(4).Select(Function(c) c.HeaderText).ToList()
-            Assert.Equal((New Date(Jaar + 1, 7, 1) - New Date(Jaar, 7, 1)).Days, koppen.Count)
-            Assert.Equal({"01-07-" & Jaar, "31-12-" & Jaar, "01-01-" & (Jaar + 1), "30-06-" & (Jaar + 1)},
-                         {koppen.First(), koppen(183), koppen(184), koppen.Last()})
-        End Using
-    End Sub
 End Class

@@ -126,6 +126,7 @@ Public Class VerlofregistratieFormTests
         Dim adv = Mutatie(werknemer.Id, MutatieSoort.OpbouwAdv, #1/1/2024#, 40, #1/1/2025#)
         Dim opgenomen = Mutatie(werknemer.Id, MutatieSoort.Opgenomen, #3/4/2024#, 8, #1/1/2025#)
         Dim vorigJaar = Mutatie(werknemer.Id, MutatieSoort.OpbouwStandaard, #12/31/2023#, 160, #7/1/2024#)
+        Dim overgenomen = Opslaan(New MutatieEntity With {.WerknemerId = werknemer.Id, .MutatieTypeId = MutatieSoort.OpbouwStandaard, .Datum = #1/1/2024#, .Uren = 24, .Omschrijving = SaldoVorigJaar})
         Using form As New VerlofregistratieForm()
             form.Show()
             form.FindWerknemerBarEditItem.EditValue = werknemer.Id
@@ -139,5 +140,6 @@ Public Class VerlofregistratieFormTests
         Assert.Null(vervaldata(adv.Id))
         Assert.Null(vervaldata(opgenomen.Id))
         Assert.Equal(#7/1/2024#, vervaldata(vorigJaar.Id).Value)
+        Assert.Null(vervaldata(overgenomen.Id))
     End Sub
 End Class
