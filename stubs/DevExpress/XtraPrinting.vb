@@ -11,6 +11,7 @@ Namespace DevExpress.XtraPrinting
             Text = title
             Size = New Size(900, 700)
             Controls.Add(m_text)
+            AddHandler Shown, Sub() m_text.Select(0, 0)
             If header IsNot Nothing Then
                 header.Dock = DockStyle.Top
                 Controls.Add(header)
