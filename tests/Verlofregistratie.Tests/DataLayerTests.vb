@@ -1,17 +1,9 @@
 Imports Verlofregistratie.DAL.DatabaseSpecific
 Imports Verlofregistratie.DAL.EntityClasses
 Imports Verlofregistratie.DAL.FactoryClasses
-Imports Verlofregistratie.DAL.HelperClasses
+Imports Verlofregistratie.Business
 
 Public Class DataLayerTests
-    Private Shared Function Ophalen(factory As SD.LLBLGen.Pro.ORMSupportClasses.IEntityFactory2) As EntityCollection
-        Dim collection As New EntityCollection(factory)
-        Using adapter As New DataAccessAdapter()
-            adapter.FetchEntityCollection(collection)
-        End Using
-        Return collection
-    End Function
-
     <Fact>
     Public Sub EntityIsSavedFetchedChangedAndDeletedInTheDatabaseFile()
         TestDatabase.Leeg()
@@ -41,7 +33,7 @@ Public Class DataLayerTests
         Using adapter As New DataAccessAdapter()
             adapter.SaveEntity(gelezen)
         End Using
-        Assert.Equal("Smits", Ophalen(New WerknemerEntityFactory()).Cast(Of WerknemerEntity)().Single().Achternaam)
+        Assert.Equal("Smits", Ophalen(Of WerknemerEntity)(New WerknemerEntityFactory()).Single().Achternaam)
 
         Using adapter As New DataAccessAdapter()
             Assert.True(adapter.DeleteEntity(gelezen))
@@ -52,18 +44,18 @@ Public Class DataLayerTests
     <Fact>
     Public Sub NewDatabaseGetsTheSixMutatieTypesOnly()
         TestDatabase.Leeg()
-        Dim typen = Ophalen(New MutatieTypeEntityFactory()).Cast(Of MutatieTypeEntity)().ToList()
+        Dim typen = Ophalen(Of MutatieTypeEntity)(New MutatieTypeEntityFactory()).ToList()
         Assert.True(IO.File.Exists(DataAccessAdapter.LiveDatabasePad))
         Assert.Equal({1, 2, 3, 4, 5, 6}, typen.Select(Function(t) t.Id))
         Assert.Equal({1, 2, 3, 5}, typen.Where(Function(t) t.Opbouw).Select(Function(t) t.Id))
         Assert.Equal({5, 6}, typen.Where(Function(t) t.Adv).Select(Function(t) t.Id))
-        Assert.Empty(Ophalen(New WerknemerEntityFactory()))
+        Assert.Empty(Ophalen(Of WerknemerEntity)(New WerknemerEntityFactory()))
     End Sub
 
     <Fact>
     Public Sub SampleDatabaseGetsItsWerknemers()
         TestDatabase.Voorbeeld()
-        Dim werknemers = Ophalen(New WerknemerEntityFactory()).Cast(Of WerknemerEntity)().ToList()
+        Dim werknemers = Ophalen(Of WerknemerEntity)(New WerknemerEntityFactory()).ToList()
         Assert.Equal(DataAccessAdapter.VoorbeeldDatabasePad, DataAccessAdapter.DatabasePad)
         Assert.Equal({"W001", "W002", "W003", "W004"}, werknemers.Select(Function(w) w.Code))
         Assert.Equal({"W004"}, werknemers.Where(Function(w) w.NietActief).Select(Function(w) w.Code))
@@ -81,14 +73,14 @@ Public Class DataLayerTests
             main.DbVoorbeeldNavBarItem.PerformClick()
             Assert.True(scherm.IsDisposed)
             Assert.True(DataAccessAdapter.VoorbeeldDatabaseGebruiken)
-            Assert.Equal(4, Ophalen(New WerknemerEntityFactory()).Count)
+            Assert.Equal(4, Ophalen(Of WerknemerEntity)(New WerknemerEntityFactory()).Count)
 
             scherm = New Form With {.MdiParent = main}
             scherm.Show()
             main.DbLiveNavBarItem.PerformClick()
             Assert.Empty(main.MdiChildren)
             Assert.False(DataAccessAdapter.VoorbeeldDatabaseGebruiken)
-            Assert.Empty(Ophalen(New WerknemerEntityFactory()))
+            Assert.Empty(Ophalen(Of WerknemerEntity)(New WerknemerEntityFactory()))
         End Using
     End Sub
 
@@ -119,7 +111,7 @@ Public Class DataLayerTests
             Assert.True(main.DatabaseGebruiken(False, pad))
         End Using
         Assert.Equal(pad, DataAccessAdapter.DatabasePad)
-        Assert.Equal(6, Ophalen(New MutatieTypeEntityFactory()).Count)
+        Assert.Equal(6, Ophalen(Of MutatieTypeEntity)(New MutatieTypeEntityFactory()).Count)
         Assert.True(IO.File.Exists(pad))
     End Sub
 End Class
