@@ -1,5 +1,3 @@
-Imports DevExpress.XtraReports.UI
-
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class VerlofkaartReport
     Inherits DevExpress.XtraReports.UI.XtraReport

@@ -297,14 +297,6 @@ Partial Public Class VerlofkaartReportDataSet
             Me.EndInit
         End Sub
         
-        Public Function NewMutatieRow() As MutatieRow
-            Return CType(Me.NewRow,MutatieRow)
-        End Function
-        
-        Public Sub AddMutatieRow(ByVal row As MutatieRow)
-            Me.Rows.Add(row)
-        End Sub
-        
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New MutatieRow(builder)
         End Function
@@ -336,14 +328,6 @@ Partial Public Class VerlofkaartReportDataSet
             Me.BeginInit
             Me.InitClass
             Me.EndInit
-        End Sub
-        
-        Public Function NewVervaldatumRow() As VervaldatumRow
-            Return CType(Me.NewRow,VervaldatumRow)
-        End Function
-        
-        Public Sub AddVervaldatumRow(ByVal row As VervaldatumRow)
-            Me.Rows.Add(row)
         End Sub
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow

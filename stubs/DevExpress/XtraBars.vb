@@ -93,13 +93,10 @@ Namespace DevExpress.XtraBars
         Public ReadOnly Property ImageOptions As New BarItemImageOptions()
         Public Property PaintStyle As BarItemPaintStyle
         Public Property Alignment As BarItemLinkAlignment
-        Public Property Manager As BarManager
 
-        ''' <summary>Raises ItemClick on this item and on its manager, as a click on its link does.</summary>
+        ''' <summary>Raises ItemClick, as a click on its link does.</summary>
         Public Sub PerformClick()
-            Dim e As New ItemClickEventArgs(Me)
-            RaiseEvent ItemClick(Me, e)
-            If Manager IsNot Nothing Then Manager.OnItemClick(e)
+            RaiseEvent ItemClick(Me, New ItemClickEventArgs(Me))
         End Sub
 
         Friend Overridable Function CreateToolItem() As ToolStripItem
@@ -249,11 +246,6 @@ Namespace DevExpress.XtraBars
             container.Add(Me)
         End Sub
 
-        Public Event ItemClick As ItemClickEventHandler
-        Friend Sub OnItemClick(e As ItemClickEventArgs)
-            RaiseEvent ItemClick(Me, e)
-        End Sub
-
         Public ReadOnly Property Bars As New DevExpress.Utils.ItemCollection(Of Bar)()
         Public ReadOnly Property DockControls As New DevExpress.Utils.ItemCollection(Of BarDockControl)()
         Public ReadOnly Property Items As New DevExpress.Utils.ItemCollection(Of BarItem)()
@@ -271,9 +263,6 @@ Namespace DevExpress.XtraBars
 
         ''' <summary>Builds a ToolStrip per bar in the dock control of its dock style.</summary>
         Public Sub EndInit() Implements ISupportInitialize.EndInit
-            For Each item In Items
-                item.Manager = Me
-            Next
             For Each bar In Bars
                 Dim host As BarDockControl = bar.StandaloneBarDockControl
                 If host Is Nothing Then host = DockControls.FirstOrDefault(Function(d) d.Dock = If(bar.DockStyle = BarDockStyle.Bottom, DockStyle.Bottom, DockStyle.Top))
@@ -282,7 +271,6 @@ Namespace DevExpress.XtraBars
                 For Each link In bar.LinksPersistInfo
                     Dim tool = link.Item.CreateToolItem()
                     link.Item.ToolItem = tool
-                    link.Item.Manager = Me
                     tool.Visible = link.Item.Visibility <> BarItemVisibility.Never
                     tool.Enabled = link.Item.Enabled
                     If link.Item.Alignment = BarItemLinkAlignment.Right Then tool.Alignment = ToolStripItemAlignment.Right

@@ -480,12 +480,11 @@ Namespace DevExpress.XtraEditors.DXErrorProvider
         Manual
     End Enum
 
-    ''' <summary>Shows error texts beside controls, through a Windows Forms ErrorProvider.</summary>
+    ''' <summary>The designers' error provider: it holds its settings; the program sets no errors on it.</summary>
     Public Class DXErrorProvider
         Inherits Component
         Implements ISupportInitialize
 
-        Private ReadOnly m_provider As New ErrorProvider()
         Public Sub New(container As IContainer)
             container.Add(Me)
         End Sub

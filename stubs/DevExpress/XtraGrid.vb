@@ -198,15 +198,6 @@ Namespace DevExpress.XtraGrid.Columns
         Public ReadOnly Property Column As GridColumn
         Public ReadOnly Property SortOrder As DevExpress.Data.ColumnSortOrder
     End Class
-
-    Public Class GridColumnCollection
-        Inherits DevExpress.Utils.ItemCollection(Of GridColumn)
-        Default Public Overloads ReadOnly Property Item(fieldName As String) As GridColumn
-            Get
-                Return Me.FirstOrDefault(Function(c) c.FieldName = fieldName)
-            End Get
-        End Property
-    End Class
 End Namespace
 
 Namespace DevExpress.XtraGrid.Views.Base
@@ -280,7 +271,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             GridControl.BindingContext(GridControl.DataSource).EndCurrentEdit()
         End Sub
 
-        Public ReadOnly Property Columns As New GridColumnCollection()
+        Public ReadOnly Property Columns As New DevExpress.Utils.ItemCollection(Of GridColumn)()
         Public ReadOnly Property SortInfo As New DevExpress.Utils.ItemCollection(Of GridColumnSortInfo)()
         Public ReadOnly Property OptionsBehavior As New OptionsBehavior()
         Public ReadOnly Property OptionsCustomization As New OptionsCustomization()

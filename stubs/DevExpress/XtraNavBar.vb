@@ -32,13 +32,10 @@ Namespace DevExpress.XtraNavBar
         Public ReadOnly Property AppearanceDisabled As New DevExpress.Utils.AppearanceObject()
         Public ReadOnly Property AppearanceHotTracked As New DevExpress.Utils.AppearanceObject()
         Public ReadOnly Property AppearancePressed As New DevExpress.Utils.AppearanceObject()
-        Friend NavBar As NavBarControl
 
-        ''' <summary>Raises LinkClicked on this item and on its NavBarControl, as a click on its link does.</summary>
+        ''' <summary>Raises LinkClicked, as a click on its link does.</summary>
         Public Sub PerformClick()
-            Dim e As New NavBarLinkEventArgs(New NavBarItemLink(Me))
-            RaiseEvent LinkClicked(Me, e)
-            If NavBar IsNot Nothing Then NavBar.OnLinkClicked(e)
+            RaiseEvent LinkClicked(Me, New NavBarLinkEventArgs(New NavBarItemLink(Me)))
         End Sub
     End Class
 
@@ -66,11 +63,6 @@ Namespace DevExpress.XtraNavBar
         Inherits FlowLayoutPanel
         Implements ISupportInitialize
 
-        Public Event LinkClicked As NavBarLinkEventHandler
-        Friend Sub OnLinkClicked(e As NavBarLinkEventArgs)
-            RaiseEvent LinkClicked(Me, e)
-        End Sub
-
         Public Sub New()
             FlowDirection = System.Windows.Forms.FlowDirection.TopDown
             WrapContents = False
@@ -92,9 +84,6 @@ Namespace DevExpress.XtraNavBar
         ''' <summary>Shows each group's caption with a link per item.</summary>
         Public Sub EndInit() Implements ISupportInitialize.EndInit
             Dim tips As New ToolTip()
-            For Each item In Items
-                item.NavBar = Me
-            Next
             For Each group In Groups
                 Controls.Add(New Label With {.Text = group.Caption, .AutoSize = True, .Font = New Font(Font, FontStyle.Bold), .Margin = New Padding(4, 10, 4, 2)})
                 For Each link In group.ItemLinks

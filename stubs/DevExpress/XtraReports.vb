@@ -162,12 +162,6 @@ Namespace DevExpress.XtraReports.UI
             Return window
         End Function
 
-        Public Sub ShowPreviewDialog()
-            Using window = Preview()
-                window.ShowDialog()
-            End Using
-        End Sub
-
         ''' <summary>Prints the document through the printing stand-in; returns the file it wrote.</summary>
         Public Function Print() As String
             CreateDocument()

@@ -17,14 +17,6 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
             _connection.Open()
         End Sub
 
-        Public Function FetchEntity(entity As EntityBase2) As Boolean
-            Using reader = Command("SELECT " & String.Join(", ", entity.FieldNames) & " FROM " & TableName(entity) & " WHERE Id = @Id", entity).ExecuteReader()
-                If Not reader.Read() Then Return False
-                Load(entity, reader)
-            End Using
-            Return True
-        End Function
-
         ' Replaces the collection's contents by all rows of its entity type, ordered by Id.
         Public Sub FetchEntityCollection(collectionToFill As IEntityCollection2)
             Dim prototype = collectionToFill.EntityFactoryToUse.Create()

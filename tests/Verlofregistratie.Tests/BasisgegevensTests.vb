@@ -9,11 +9,18 @@ Public Class BasisgegevensTests
         Return Ophalen(Of WerknemerEntity)(New WerknemerEntityFactory())
     End Function
 
+    ''' <summary>Opens Werknemers through MainForm's item, as the program does.</summary>
+    Private Shared Function WerknemerScherm(main As MainForm) As WerknemerForm
+        main.Show()
+        main.WerknemersNavBarItem.PerformClick()
+        Return main.MdiChildren.OfType(Of WerknemerForm)().Single()
+    End Function
+
     <Fact>
     Public Sub WerknemerIsMadeSavedFoundAgainAndDeleted()
         TestDatabase.Voorbeeld()
-        Using form As New WerknemerForm()
-            form.Show()
+        Using main As New MainForm()
+            Dim form = WerknemerScherm(main)
             form.NewBarButtonItem.PerformClick()
             form.CodeTextEdit.Text = "W010"
             form.AchternaamTextEdit.Text = "Smit"
@@ -25,8 +32,8 @@ Public Class BasisgegevensTests
         End Using
         Dim opgeslagen = Werknemers().Single(Function(w) w.Code = "W010")
         Assert.Equal({"Smit", "Nieuw", "2", "1"}, {opgeslagen.Achternaam, opgeslagen.Memo, CStr(opgeslagen.VestigingId), CStr(opgeslagen.AfdelingId)})
-        Using form As New WerknemerForm()
-            form.Show()
+        Using main As New MainForm()
+            Dim form = WerknemerScherm(main)
             form.FindBarEditItem.EditValue = "smit"
             Assert.Equal(1, form.WerknemerBindingSource.Count)
             Assert.Equal("W010", form.CodeTextEdit.Text)

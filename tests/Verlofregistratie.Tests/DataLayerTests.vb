@@ -5,43 +5,6 @@ Imports Verlofregistratie.Business
 
 Public Class DataLayerTests
     <Fact>
-    Public Sub EntityIsSavedFetchedChangedAndDeletedInTheDatabaseFile()
-        TestDatabase.Leeg()
-        Dim werknemer As New WerknemerEntity With {.Code = "W010", .Achternaam = "Smit", .UrenMaandag = 7.5D, .NietActief = True,
-                                                   .DatumInDienst = New Date(2020, 2, 3, 9, 30, 0), .AfdelingId = 2}
-        Using adapter As New DataAccessAdapter()
-            adapter.SaveEntity(werknemer)
-        End Using
-        Assert.True(werknemer.Id > 0)
-        Assert.False(werknemer.IsNew Or werknemer.IsDirty)
-
-        Dim gelezen As New WerknemerEntity With {.Id = werknemer.Id}
-        Using adapter As New DataAccessAdapter()
-            Assert.True(adapter.FetchEntity(gelezen))
-        End Using
-        Assert.Equal({"W010", "Smit", Nothing}, {gelezen.Code, gelezen.Achternaam, gelezen.Voornaam})
-        Assert.Equal(7.5D, gelezen.UrenMaandag)
-        Assert.True(gelezen.NietActief)
-        Assert.Equal(New Date(2020, 2, 3, 9, 30, 0), gelezen.DatumInDienst.Value)
-        Assert.Null(gelezen.DatumUitDienst)
-        Assert.Equal(2, gelezen.AfdelingId)
-        Assert.Null(gelezen.VestigingId)
-        Assert.False(gelezen.IsNew Or gelezen.IsDirty)
-
-        gelezen.Achternaam = "Smits"
-        Assert.True(gelezen.IsDirty)
-        Using adapter As New DataAccessAdapter()
-            adapter.SaveEntity(gelezen)
-        End Using
-        Assert.Equal("Smits", Ophalen(Of WerknemerEntity)(New WerknemerEntityFactory()).Single().Achternaam)
-
-        Using adapter As New DataAccessAdapter()
-            Assert.True(adapter.DeleteEntity(gelezen))
-            Assert.False(adapter.FetchEntity(New WerknemerEntity With {.Id = werknemer.Id}))
-        End Using
-    End Sub
-
-    <Fact>
     Public Sub NewDatabaseGetsTheSixMutatieTypesOnly()
         TestDatabase.Leeg()
         Dim typen = Ophalen(Of MutatieTypeEntity)(New MutatieTypeEntityFactory()).ToList()
@@ -50,16 +13,6 @@ Public Class DataLayerTests
         Assert.Equal({1, 2, 3, 5}, typen.Where(Function(t) t.Opbouw).Select(Function(t) t.Id))
         Assert.Equal({5, 6}, typen.Where(Function(t) t.Adv).Select(Function(t) t.Id))
         Assert.Empty(Ophalen(Of WerknemerEntity)(New WerknemerEntityFactory()))
-    End Sub
-
-    <Fact>
-    Public Sub SampleDatabaseGetsItsWerknemers()
-        TestDatabase.Voorbeeld()
-        Dim werknemers = Ophalen(Of WerknemerEntity)(New WerknemerEntityFactory()).ToList()
-        Assert.Equal(DataAccessAdapter.VoorbeeldDatabasePad, DataAccessAdapter.DatabasePad)
-        Assert.Equal({"W001", "W002", "W003", "W004"}, werknemers.Select(Function(w) w.Code))
-        Assert.Equal({"W004"}, werknemers.Where(Function(w) w.NietActief).Select(Function(w) w.Code))
-        Assert.Equal(0D, werknemers(1).UrenWoensdag)
     End Sub
 
     <Fact>

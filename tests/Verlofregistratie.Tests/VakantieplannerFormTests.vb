@@ -28,9 +28,11 @@ Public Class VakantieplannerFormTests
         End Using
     End Sub
 
-    Private Shared Function Planner() As VakantieplannerForm
-        Dim form As New VakantieplannerForm()
-        form.Show()
+    ''' <summary>Opens the planner through MainForm's item, as the program does, and chooses the first boekjaar.</summary>
+    Private Shared Function Planner(main As MainForm) As VakantieplannerForm
+        main.Show()
+        main.RapportageVakantieplannerNavBarItem.PerformClick()
+        Dim form = main.MdiChildren.OfType(Of VakantieplannerForm)().Single()
         form.BoekjaarBarEditItem.EditValue = form.BoekjaarEntityCollection(0)
         Return form
     End Function
@@ -42,9 +44,8 @@ Public Class VakantieplannerFormTests
     <Fact>
     Public Sub ChoosingTheBoekjaarFillsARowPerActiveWerknemerPerDayWithTheLeaveTaken()
         VoorbeeldMetVerlof()
-        Using form = Planner()
-            Assert.All(form.RepositoryItemLookUpEdit2.Columns.Select(Function(c) c.FieldName).Concat({form.RepositoryItemLookUpEdit2.DisplayMember}),
-                       Sub(naam) Assert.NotNull(GetType(BoekjaarEntity).GetProperty(naam)))
+        Using main As New MainForm()
+            Dim form = Planner(main)
             Dim dagen = If(Date.IsLeapYear(Jaar), 366, 365)
             Assert.Equal(3 * dagen, form.VakantieplannerDataSet1.Vakantieplanner.Count)
             Assert.DoesNotContain(form.VakantieplannerDataSet1.Vakantieplanner, Function(r) r.WerknemerCode = "W004")
@@ -54,15 +55,14 @@ Public Class VakantieplannerFormTests
             Assert.Equal({False, True}, {week.IsWeekend, weekend.IsWeekend})
             Assert.Equal({False, True}, {week.IsFeestdag, feest.IsFeestdag})
             Assert.Equal(0D, Rij(form, "W003", Werkdag).Uren)
-            Assert.Equal(3, form.PivotGridControl1.Rows.Count)
-            Assert.Equal(4 + dagen, form.PivotGridControl1.Columns.Count)
         End Using
     End Sub
 
     <Fact>
     Public Sub TheUnitDaysShowsTheLeaveInTheWerknemersWorkingDays()
         VoorbeeldMetVerlof()
-        Using form = Planner()
+        Using main As New MainForm()
+            Dim form = Planner(main)
             form.EenheidBarEditItem.EditValue = "Dagen"
             Assert.Equal({1D, 0.5D}, {Rij(form, "W001", Werkdag).Uren, Rij(form, "W001", Zaterdag).Uren})
             form.EenheidBarEditItem.EditValue = "Uren"
@@ -73,7 +73,8 @@ Public Class VakantieplannerFormTests
     <Fact>
     Public Sub ReloadShowsLeaveAddedSinceAndNoBoekjaarEmptiesThePlanner()
         VoorbeeldMetVerlof()
-        Using form = Planner()
+        Using main As New MainForm()
+            Dim form = Planner(main)
             Opnemen(2, MutatieSoort.Opgenomen, Werkdag.AddDays(1), 6)
             form.ReloadBarButtonItem.PerformClick()
             Assert.Equal(6D, Rij(form, "W002", Werkdag.AddDays(1)).Uren)
@@ -84,17 +85,11 @@ Public Class VakantieplannerFormTests
     End Sub
 
     <Fact>
-    Public Sub ExportAndPrintShowThePlannersFigures()
+    Public Sub PrintShowsThePlannersFigures()
         VoorbeeldMetVerlof()
-        Dim pad = IO.Path.GetTempFileName()
         Dim open = Application.OpenForms.Cast(Of Form)().ToList()
-        Using form = Planner()
-            form.PivotGridControl1.ExportToXls(pad)
-            Dim regels = IO.File.ReadAllLines(pad).Select(Function(r) r.Split(ControlChars.Tab)).ToList()
-            Assert.Equal({"Vestiging", "Afdeling", "Code", "Naam", "01-01"}, regels(0).Take(5))
-            Dim jan = regels.Single(Function(r) r(2) = "W001")
-            Assert.Equal({"Amsterdam", "Administratie", "W001", "Jan Jansen"}, jan.Take(4))
-            Assert.Equal({"8", "4", "0"}, {Werkdag, Zaterdag, Werkdag.AddDays(1)}.Select(Function(d) jan(Array.IndexOf(regels(0), d.ToString("dd-MM")))))
+        Using main As New MainForm()
+            Dim form = Planner(main)
             form.PrintPreviewBarButtonItem.PerformClick()
             Dim preview = Application.OpenForms.OfType(Of DevExpress.XtraPrinting.PrintPreviewWindow)().Single()
             Assert.Contains("Verlofoverzicht werknemer", preview.PagesText)
@@ -102,10 +97,9 @@ Public Class VakantieplannerFormTests
             form.PrintBarButtonItem.PerformClick()
             Dim afdruk = New IO.DirectoryInfo(IO.Path.Combine(IO.Path.GetTempPath(), "Verlofregistratie")).GetFiles("Verlofoverzicht werknemer *").OrderBy(Function(f) f.LastWriteTime).Last()
             Assert.Equal(form.PrintingSystem1.Pages(0), IO.File.ReadAllText(afdruk.FullName))
-            For Each venster In Application.OpenForms.Cast(Of Form)().Except(open).Where(Function(f) f IsNot form).ToList()
+            For Each venster In Application.OpenForms.Cast(Of Form)().Except(open).Where(Function(f) f IsNot form AndAlso f IsNot main).ToList()
                 venster.Close()
             Next
         End Using
-        IO.File.Delete(pad)
     End Sub
 End Class

@@ -24,7 +24,14 @@ Public Class VerlofregistratieFormTests
         Return CType(form.OverzichtGridControl.DataSource, TotalsDataset).Totals.Single(Function(r) r.Soort = soort)
     End Function
 
-    ''' <summary>Issue 5's check: a leave day entered for W002 on the sample database is saved, changed, shown and deleted.</summary>
+    ''' <summary>Opens Vakantie-instellingen through MainForm's item, as the program does.</summary>
+    Private Shared Function Registratie(main As MainForm) As VerlofregistratieForm
+        main.Show()
+        main.RegistratieNavBarItem.PerformClick()
+        Return main.MdiChildren.OfType(Of VerlofregistratieForm)().Single()
+    End Function
+
+    ''' <summary>A leave day entered for W002 on the sample database is saved, changed, shown and deleted.</summary>
     <Fact>
     Public Sub MutatieToevoegenWijzigenEnVerwijderen()
         TestDatabase.Voorbeeld()
@@ -33,8 +40,8 @@ Public Class VerlofregistratieFormTests
             woensdag = woensdag.AddDays(1)
         Loop
         Dim id As Integer
-        Using form As New VerlofregistratieForm()
-            form.Show()
+        Using main As New MainForm()
+            Dim form = Registratie(main)
             form.FindWerknemerBarEditItem.EditValue = 2
             Dim grid = form.MutatiesGridControl
             form.MutatiesGridView.AddNewRow()
@@ -62,8 +69,8 @@ Public Class VerlofregistratieFormTests
         Assert.Equal(woensdag, opgeslagen.Datum)
         Assert.Equal(5D, opgeslagen.Uren)
 
-        Using form As New VerlofregistratieForm()
-            form.Show()
+        Using main As New MainForm()
+            Dim form = Registratie(main)
             form.FindWerknemerBarEditItem.EditValue = 2
             Dim grid = form.MutatiesGridControl
             Dim row = grid.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CType(r.DataBoundItem, MutatieEntity).Id = id)
