@@ -4,6 +4,9 @@ Imports Verlofregistratie.DAL.EntityClasses
 Imports Verlofregistratie.DAL.FactoryClasses
 
 Partial Public Class JaarovergangForm
+    ''' <summary>Per werknemer of the rows the leave hours that remain per vervaldatum at the end of the latest boekjaar.</summary>
+    Private m_resten As New Dictionary(Of Integer, List(Of (Vervaldatum As Date?, Uren As Decimal)))
+
     Private Sub JaarovergangForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Vullen()
     End Sub
@@ -32,6 +35,7 @@ Partial Public Class JaarovergangForm
             rij.Vestiging = vestigingen.Where(Function(v) werknemer.VestigingId.Equals(v.Id)).Select(Function(v) v.Naam).FirstOrDefault()
             rij.Afdeling = afdelingen.Where(Function(a) werknemer.AfdelingId.Equals(a.Id)).Select(Function(a) a.Naam).FirstOrDefault()
             rij.VerlofEindSaldo = Saldo(eigen, typen, False)
+            m_resten(werknemer.Id) = UrenPerVervaldatum(eigen, typen, False, boekjaar)
             rij.VerlofStamOpbouwStandaard = werknemer.VrijeUrenStandaard
             rij.VerlofStamOpbouwExtra = werknemer.VrijeUrenExtra
             rij.VerlofOpbouwStandaard = werknemer.VrijeUrenStandaard
@@ -58,7 +62,7 @@ Partial Public Class JaarovergangForm
 
     ''' <summary>
     ''' Makes the boekjaar after the latest one (from BoekjaarBeginmaand, a year long) and the mutations that give each
-    ''' row's werknemer the row's begin balances in it.
+    ''' row's werknemer the row's begin balances in it; the leave balance carried keeps its vervaldata.
     ''' </summary>
     Private Sub Verwerken()
         Dim vorig = LaatsteBoekjaar()
@@ -71,13 +75,19 @@ Partial Public Class JaarovergangForm
         Using adapter As New DataAccessAdapter()
             adapter.SaveEntity(boekjaar)
             For Each rij In JaarovergangDataSet1.Jaarovergang
-                Boeken(adapter, rij.WerknemerId, MutatieSoort.OpbouwStandaard, begin, rij.VerlofEindSaldo, SaldoVorigJaar, Nothing)
+                If rij.VerlofEindSaldo < 0 Then
+                    Boeken(adapter, rij.WerknemerId, MutatieSoort.OpbouwStandaard, begin, rij.VerlofEindSaldo, SaldoVorigJaar, Nothing)
+                Else
+                    For Each rest In m_resten(rij.WerknemerId)
+                        Boeken(adapter, rij.WerknemerId, MutatieSoort.OpbouwStandaard, begin, rest.Uren, SaldoVorigJaar, Nothing, rest.Vervaldatum)
+                    Next
+                End If
                 Boeken(adapter, rij.WerknemerId, MutatieSoort.OpbouwAdv, begin, rij.AdvEindsaldo, SaldoVorigJaar, Nothing)
                 Boeken(adapter, rij.WerknemerId, MutatieSoort.OpbouwStandaard, begin, rij.VerlofOpbouwStandaard, "Opbouw wettelijk", boekjaar)
                 Boeken(adapter, rij.WerknemerId, MutatieSoort.OpbouwBovenwettelijk, begin, rij.VerlofOpbouwStandaardBovenwettelijk, "Opbouw bovenwettelijk", boekjaar)
                 Boeken(adapter, rij.WerknemerId, MutatieSoort.OpbouwExtra, begin, rij.VerlofOpbouwExtra, "Opbouw extra", boekjaar)
                 Boeken(adapter, rij.WerknemerId, MutatieSoort.OpbouwAdv, begin, rij.AdvOpbouw, "Opbouw ADV", boekjaar)
-                If rij.vAdvieskaartAfboekingen > 0 AndAlso vorig IsNot Nothing Then
+                If vorig IsNot Nothing Then
                     Boeken(adapter, rij.WerknemerId, MutatieSoort.OpgenomenAdv, vorig.Einddatum, rij.vAdvieskaartAfboekingen, "Afboeking ADV", Nothing)
                 End If
             Next
@@ -85,11 +95,12 @@ Partial Public Class JaarovergangForm
     End Sub
 
     ''' <summary>
-    ''' Saves a mutation of the hours (none for 0 hours), lapsing as the rule says for the accruals of the boekjaar given.
+    ''' Saves a mutation of the hours (none for 0 hours), lapsing as the rule says for the accruals of the boekjaar given,
+    ''' else on the date given.
     ''' </summary>
-    Private Shared Sub Boeken(adapter As DataAccessAdapter, werknemerId As Integer, soort As MutatieSoort, datum As Date, uren As Decimal, omschrijving As String, boekjaar As BoekjaarEntity)
+    Private Shared Sub Boeken(adapter As DataAccessAdapter, werknemerId As Integer, soort As MutatieSoort, datum As Date, uren As Decimal, omschrijving As String, boekjaar As BoekjaarEntity, Optional verval As Date? = Nothing)
         If uren = 0 Then Return
         adapter.SaveEntity(New MutatieEntity() With {.WerknemerId = werknemerId, .MutatieTypeId = soort, .Datum = datum, .Uren = uren,
-            .Omschrijving = omschrijving, .Vervaldatum = If(boekjaar Is Nothing, Nothing, Vervaldatum(soort, boekjaar))})
+            .Omschrijving = omschrijving, .Vervaldatum = If(boekjaar Is Nothing, verval, Vervaldatum(soort, boekjaar))})
     End Sub
 End Class

@@ -84,15 +84,8 @@ Partial Public Class VerlofkaartReport
                 maand = volgende
             End While
 
-            ' The accruals per vervaldatum, less what was taken, the earliest vervaldatum first.
-            Dim afgeboekt = eigen.Where(Function(m) Not typen(m.MutatieTypeId).Opbouw).Sum(Function(m) m.Uren)
-            For Each groep In eigen.Where(Function(m) typen(m.MutatieTypeId).Opbouw).
-                                    GroupBy(Function(m) If(m.Vervaldatum, Vervaldatum(CType(m.MutatieTypeId, MutatieSoort), boekjaar))).
-                                    OrderBy(Function(g) If(g.Key, Date.MaxValue))
-                Dim uren = groep.Sum(Function(m) m.Uren)
-                Dim af = Math.Min(uren, afgeboekt)
-                afgeboekt -= af
-                ds.Vervaldatum.Rows.Add(werknemer.Id, If(groep.Key, CObj(DBNull.Value)), uren - af, Dagen(uren - af, werknemer))
+            For Each rest In UrenPerVervaldatum(eigen, typen.Values, adv, boekjaar)
+                ds.Vervaldatum.Rows.Add(werknemer.Id, If(rest.Vervaldatum, CObj(DBNull.Value)), rest.Uren, Dagen(rest.Uren, werknemer))
             Next
         Next
     End Sub

@@ -86,6 +86,26 @@ Namespace Business
         End Function
 
         ''' <summary>
+        ''' The hours that remain per vervaldatum (the mutation's, else the rule's for the boekjaar) of the accruals of
+        ''' ADV types (adv True) or of leave types (adv False), less what was taken, the earliest vervaldatum first.
+        ''' </summary>
+        Public Function UrenPerVervaldatum(mutaties As IEnumerable(Of MutatieEntity), typen As IEnumerable(Of MutatieTypeEntity), adv As Boolean, boekjaar As BoekjaarEntity) As List(Of (Vervaldatum As Date?, Uren As Decimal))
+            Dim opbouw = typen.Where(Function(t) t.Adv = adv).ToDictionary(Function(t) t.Id, Function(t) t.Opbouw)
+            Dim eigen = mutaties.Where(Function(m) opbouw.ContainsKey(m.MutatieTypeId)).ToList()
+            Dim afgeboekt = eigen.Where(Function(m) Not opbouw(m.MutatieTypeId)).Sum(Function(m) m.Uren)
+            Dim resten As New List(Of (Vervaldatum As Date?, Uren As Decimal))
+            For Each groep In eigen.Where(Function(m) opbouw(m.MutatieTypeId)).
+                                    GroupBy(Function(m) If(m.Vervaldatum, Vervaldatum(CType(m.MutatieTypeId, MutatieSoort), boekjaar))).
+                                    OrderBy(Function(g) If(g.Key, Date.MaxValue))
+                Dim uren = groep.Sum(Function(m) m.Uren)
+                Dim af = Math.Min(uren, afgeboekt)
+                afgeboekt -= af
+                resten.Add((groep.Key, uren - af))
+            Next
+            Return resten
+        End Function
+
+        ''' <summary>
         ''' When an accrual of the boekjaar lapses: the statutory standard accrual six months after the end of the
         ''' boekjaar, the other leave accruals five years after it; ADV and taken leave have none.
         ''' </summary>

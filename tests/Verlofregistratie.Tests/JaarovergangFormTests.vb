@@ -79,6 +79,41 @@ Public Class JaarovergangFormTests
     End Sub
 
     <Fact>
+    Public Sub VerwerkenCarriesTheLeaveBalanceWithItsVervaldata()
+        TestDatabase.Voorbeeld()
+        Using main As New MainForm()
+            main.Show()
+            main.JaaropbouwNavBarItem.PerformClick()
+            main.MdiChildren.OfType(Of JaarovergangForm)().Single().VerwerkenBarButtonItem.PerformClick()
+            Dim nieuw = Ophalen(Of BoekjaarEntity)(New BoekjaarEntityFactory()).OrderBy(Function(b) b.Begindatum).Last()
+            Using report = VerlofkaartReport.Maken(nieuw.Id, 1, "Verlof")
+                report.CreateDocument()
+                Dim j = Today.Year
+                Assert.Equal({(New Date(j + 1, 7, 1), 144D), (New Date(j + 2, 7, 1), 160D), (New Date(j + 6, 1, 1), 40D), (New Date(j + 7, 1, 1), 16D)},
+                             report.VerlofkaartReportDataSet1.Vervaldatum.Select(Function(r) (CDate(r("Vervaldatum")), CDec(r("Uren")))))
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub VerwerkenWritesOffANegativeAdvBalance()
+        TestDatabase.Voorbeeld()
+        Using adapter As New DataAccessAdapter()
+            adapter.SaveEntity(New MutatieEntity() With {.WerknemerId = 3, .MutatieTypeId = MutatieSoort.OpgenomenAdv, .Datum = New Date(Today.Year, 12, 1), .Uren = 160D})
+        End Using
+        Using main As New MainForm()
+            main.Show()
+            main.JaaropbouwNavBarItem.PerformClick()
+            Dim form = main.MdiChildren.OfType(Of JaarovergangForm)().Single()
+            form.SaldoAdvAfboekenBarButtonItem.PerformClick()
+            Assert.Equal({-128D, 0D}, {Rij(form, "W003").vAdvieskaartAfboekingen, Rij(form, "W003").AdvEindsaldo})
+            form.VerwerkenBarButtonItem.PerformClick()
+            Dim oud = Ophalen(Of BoekjaarEntity)(New BoekjaarEntityFactory()).OrderBy(Function(b) b.Begindatum).First()
+            Assert.Equal(0D, Saldo(Mutaties(3, oud), Ophalen(Of MutatieTypeEntity)(New MutatieTypeEntityFactory()), True))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub VerwerkenStartsInTheBeginmaandAndSkipsZeroHours()
         TestDatabase.Leeg()
         Using adapter As New DataAccessAdapter()
