@@ -95,16 +95,24 @@ Partial Public Class MainForm
 
     ''' <summary>
     ''' Closes the child screens, then uses the sample database or the live one (at livePad when given).
-    ''' False, and no switch, when a screen stays open.
+    ''' False, and no switch, when a screen stays open or the file is no database of the program (with a message).
     ''' </summary>
     Friend Function DatabaseGebruiken(voorbeeld As Boolean, Optional livePad As String = Nothing) As Boolean
         For Each child In MdiChildren
             child.Close()
         Next
         If MdiChildren.Length > 0 Then Return False
+        Dim vorigPad = My.Settings.LiveDatabasePad, vorigVoorbeeld = My.Settings.VoorbeeldDatabaseGebruiken
         If livePad IsNot Nothing Then DAL.DatabaseSpecific.DataAccessAdapter.LiveDatabasePad = livePad
         DAL.DatabaseSpecific.DataAccessAdapter.VoorbeeldDatabaseGebruiken = voorbeeld
-        LicentiehouderTonen()
+        Try
+            LicentiehouderTonen()
+        Catch ex As Mono.Data.Sqlite.SqliteException
+            DevExpress.XtraEditors.XtraMessageBox.Show(DAL.DatabaseSpecific.DataAccessAdapter.DatabasePad & " is geen database van dit programma." & vbCrLf & ex.Message, DatabaseNavBarItem.Caption, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            My.Settings.LiveDatabasePad = vorigPad
+            My.Settings.VoorbeeldDatabaseGebruiken = vorigVoorbeeld
+            Return False
+        End Try
         Return True
     End Function
 

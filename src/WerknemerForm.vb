@@ -78,13 +78,21 @@ Partial Public Class WerknemerForm
         InEditMode = False
     End Sub
 
+    ''' <summary>
+    ''' Saves all werknemers when each new or changed one has its required fields; else shows the first that has not.
+    ''' </summary>
     Public Function MenuSave() As Boolean Implements IEditableForm.MenuSave
         ValidateChildren()
-        If Not ValidationProvider.Validate() Then Return False
+        Dim getoond = Huidige
+        For Each werknemer In m_alle.Cast(Of WerknemerEntity)().Where(Function(w) w.IsNew OrElse w.IsDirty)
+            If Not m_werknemers.Contains(werknemer) Then FindBarEditItem.EditValue = Nothing : FilterActiefCheckButton.Checked = False
+            Tonen(werknemer)
+            If Not ValidationProvider.Validate() Then Return False
+        Next
         Using adapter As New DataAccessAdapter()
             adapter.SaveEntityCollection(m_alle)
         End Using
-        Tonen(Huidige)
+        Tonen(getoond)
         InEditMode = False
         Return True
     End Function

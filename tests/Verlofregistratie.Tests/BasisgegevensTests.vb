@@ -67,6 +67,10 @@ Public Class BasisgegevensTests
             Assert.True(form.InEditMode)
             form.CodeTextEdit.Text = "  "
             Assert.False(form.MenuSave())
+            Dim nieuw = form.WerknemerBindingSource.Current
+            form.FindBarEditItem.EditValue = "vries"
+            Assert.False(form.MenuSave())
+            Assert.Same(nieuw, form.WerknemerBindingSource.Current)
         End Using
         Assert.Equal(4, Werknemers().Count)
     End Sub

@@ -1,3 +1,4 @@
+Imports DevExpress.XtraEditors
 Imports Verlofregistratie.DAL.DatabaseSpecific
 Imports Verlofregistratie.DAL.EntityClasses
 Imports Verlofregistratie.DAL.FactoryClasses
@@ -82,6 +83,27 @@ Public Class DataLayerTests
             Assert.False(DataAccessAdapter.VoorbeeldDatabaseGebruiken)
             Assert.Empty(Ophalen(Of WerknemerEntity)(New WerknemerEntityFactory()))
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub FileThatIsNoDatabaseLeavesTheDatabaseInUse()
+        TestDatabase.Voorbeeld()
+        Dim tekst = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(tekst, "Geen database, alleen tekst.")
+        Dim live = DataAccessAdapter.LiveDatabasePad
+        Using main As New MainForm()
+            main.Show()
+            XtraMessageBox.Answer = DialogResult.OK
+            Try
+                Assert.False(main.DatabaseGebruiken(False, tekst))
+                Assert.Contains(tekst, XtraMessageBox.LastText)
+            Finally
+                XtraMessageBox.Answer = Nothing
+            End Try
+        End Using
+        Assert.True(DataAccessAdapter.VoorbeeldDatabaseGebruiken)
+        Assert.Equal(live, DataAccessAdapter.LiveDatabasePad)
+        Assert.Equal(4, Ophalen(Of WerknemerEntity)(New WerknemerEntityFactory()).Count)
     End Sub
 
     <Fact>
