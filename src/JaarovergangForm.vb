@@ -5,7 +5,7 @@ Imports Verlofregistratie.DAL.FactoryClasses
 
 Partial Public Class JaarovergangForm
     ''' <summary>Per werknemer of the rows the leave hours that remain per vervaldatum at the end of the latest boekjaar.</summary>
-    Private m_resten As New Dictionary(Of Integer, List(Of (Vervaldatum As Date?, Uren As Decimal)))
+    Private ReadOnly m_resten As New Dictionary(Of Integer, List(Of (Vervaldatum As Date?, Uren As Decimal)))
 
     Private Sub JaarovergangForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Vullen()
