@@ -137,7 +137,7 @@ Namespace DevExpress.XtraEditors
         End Function
         Protected Overrides Function ParseText(text As String) As Object
             Dim d As Date
-            Return If(Date.TryParse(text, d), CObj(d), Nothing)
+            Return If(Date.TryParseExact(text, "dd-MM-yyyy", Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, d), CObj(d), Nothing)
         End Function
     End Class
 
@@ -193,6 +193,12 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnBindingContextChanged(e As EventArgs)
             MyBase.OnBindingContextChanged(e)
             ShowValue()
+        End Sub
+
+        ''' <summary>Rebuilding the items on a change of the list (items added, sorted) clears the selection: show the value again.</summary>
+        Protected Overrides Sub SetItemsCore(items As IList)
+            MyBase.SetItemsCore(items)
+            If Not m_showing Then ShowValue()
         End Sub
 
         ''' <summary>Shows an item as its visible Columns, when more than one is set and all are its properties.</summary>

@@ -74,7 +74,7 @@ Namespace DevExpress.XtraGrid
         End Sub
 
         Private Function CreateColumn(view As ColumnView, column As GridColumn) As DataGridViewColumn
-            Dim result As DataGridViewColumn = New DataGridViewTextBoxColumn()
+            Dim result As DataGridViewColumn = New DataGridViewTextBoxColumn With {.CellTemplate = New TextCell()}
             Dim lookup = TryCast(column.ColumnEdit, DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit)
             If lookup IsNot Nothing Then result = New DataGridViewComboBoxColumn With {.CellTemplate = New LookUpCell(), .DataSource = lookup.DataSource, .DisplayMember = lookup.DisplayMember, .ValueMember = lookup.ValueMember}
             If TypeOf column.ColumnEdit Is DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit AndAlso lookup Is Nothing Then
@@ -134,6 +134,17 @@ Namespace DevExpress.XtraGrid
             list.ApplySort(prop, If(info.SortOrder = DevExpress.Data.ColumnSortOrder.Descending, ListSortDirection.Descending, ListSortDirection.Ascending))
             m_sorting = False
         End Sub
+    End Class
+
+    ''' <summary>A text cell that reads a date typed as it shows it (in its format) back as that date.</summary>
+    Friend Class TextCell
+        Inherits DataGridViewTextBoxCell
+
+        Public Overrides Function ParseFormattedValue(formattedValue As Object, cellStyle As DataGridViewCellStyle, formattedValueTypeConverter As TypeConverter, valueTypeConverter As TypeConverter) As Object
+            Dim d As Date
+            If Date.TryParseExact(CStr(formattedValue), cellStyle.Format, Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, d) Then Return d
+            Return MyBase.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter)
+        End Function
     End Class
 
     ''' <summary>A combo box cell that shows the display member of its value's item and takes the value member of the chosen item.</summary>

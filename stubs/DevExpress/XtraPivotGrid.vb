@@ -187,7 +187,14 @@ Namespace DevExpress.XtraPivotGrid
             Next
             For Each rij In rijLijst
                 Dim sleutelRij = Sleutel(rij)
-                Rows.Add(rij.Concat(kolomLijst.Select(Function(k) If(sommen.ContainsKey(sleutelRij & vbLf & Sleutel(k)), CObj(sommen(sleutelRij & vbLf & Sleutel(k))), Nothing))).ToArray())
+                Dim index = Rows.Add(rij.Concat(kolomLijst.Select(Function(k) If(sommen.ContainsKey(sleutelRij & vbLf & Sleutel(k)), CObj(sommen(sleutelRij & vbLf & Sleutel(k))), Nothing))).ToArray())
+                ' A data cell takes the appearance of the format conditions on the data field that its value meets.
+                For Each cel In Rows(index).Cells.Cast(Of DataGridViewCell)().Skip(rijVelden.Count)
+                    For Each voorwaarde In FormatConditions.Where(Function(c) c.Field Is dataVeld AndAlso c.Condition = If(cel.Value = c.Value1, DevExpress.XtraGrid.FormatConditionEnum.Equal, DevExpress.XtraGrid.FormatConditionEnum.NotEqual))
+                        cel.Style.BackColor = voorwaarde.Appearance.BackColor
+                        cel.Style.ForeColor = voorwaarde.Appearance.ForeColor
+                    Next
+                Next
             Next
             AutoResizeColumns(DataGridViewAutoSizeColumnsMode.AllCells)
         End Sub

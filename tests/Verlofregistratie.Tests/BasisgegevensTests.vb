@@ -18,6 +18,7 @@ Public Class BasisgegevensTests
             form.CodeTextEdit.Text = "W010"
             form.AchternaamTextEdit.Text = "Smit"
             form.MemoEdit1.Text = "Nieuw"
+            form.DatumInDienstDateEdit.Text = "15-04-2024"
             form.VestigingLookUpEdit.EditValue = 2
             form.AfdelingLookUpEdit.EditValue = 1
             form.SaveBarButtonItem.PerformClick()
@@ -25,6 +26,7 @@ Public Class BasisgegevensTests
         End Using
         Dim opgeslagen = Werknemers().Single(Function(w) w.Code = "W010")
         Assert.Equal({"Smit", "Nieuw", "2", "1"}, {opgeslagen.Achternaam, opgeslagen.Memo, CStr(opgeslagen.VestigingId), CStr(opgeslagen.AfdelingId)})
+        Assert.Equal(#4/15/2024#, opgeslagen.DatumInDienst.GetValueOrDefault())
         Using form As New WerknemerForm()
             form.Show()
             form.FindBarEditItem.EditValue = "smit"

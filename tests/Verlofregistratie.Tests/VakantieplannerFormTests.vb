@@ -39,10 +39,22 @@ Public Class VakantieplannerFormTests
         Return form.VakantieplannerDataSet1.Vakantieplanner.Single(Function(r) r.WerknemerCode = code AndAlso r.ArgumentAsDate = datum)
     End Function
 
+    ''' <summary>The planner's cell of a werknemer's day.</summary>
+    Private Shared Function Cel(form As VakantieplannerForm, code As String, datum As Date) As DataGridViewCell
+        Dim grid = form.PivotGridControl1
+        Dim kolom = grid.Columns.Cast(Of DataGridViewColumn)().Single(Function(c) c.HeaderText = datum.ToString("dd-MM"))
+        Return grid.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells("fieldWerknemerCode").Value) = code).Cells(kolom.Index)
+    End Function
+
     <Fact>
     Public Sub ChoosingTheBoekjaarFillsARowPerActiveWerknemerPerDayWithTheLeaveTaken()
         VoorbeeldMetVerlof()
+        Using adapter As New DataAccessAdapter()
+            adapter.SaveEntity(New BoekjaarEntity With {.Omschrijving = CStr(Jaar + 1), .Begindatum = New Date(Jaar + 1, 1, 1), .Einddatum = New Date(Jaar + 1, 12, 31)})
+        End Using
         Using form = Planner()
+            Dim box = VerlofregistratieFormTests.Boekjaarbox(form)
+            Assert.StartsWith(CStr(Jaar), box.Text)
             Assert.All(form.RepositoryItemLookUpEdit2.Columns.Select(Function(c) c.FieldName).Concat({form.RepositoryItemLookUpEdit2.DisplayMember}),
                        Sub(naam) Assert.NotNull(GetType(BoekjaarEntity).GetProperty(naam)))
             Dim dagen = If(Date.IsLeapYear(Jaar), 366, 365)
@@ -56,6 +68,11 @@ Public Class VakantieplannerFormTests
             Assert.Equal(0D, Rij(form, "W003", Werkdag).Uren)
             Assert.Equal(3, form.PivotGridControl1.Rows.Count)
             Assert.Equal(4 + dagen, form.PivotGridControl1.Columns.Count)
+            Dim verlof = Cel(form, "W001", Werkdag).InheritedStyle, geen = Cel(form, "W003", Werkdag).InheritedStyle
+            Assert.Equal({Drawing.Color.Red, Drawing.Color.Red, Drawing.Color.White, Drawing.Color.White}, {verlof.BackColor, verlof.ForeColor, geen.BackColor, geen.ForeColor})
+            box.SelectedIndex = 1
+            Assert.StartsWith(CStr(Jaar + 1), box.Text)
+            Assert.Equal(3 * If(Date.IsLeapYear(Jaar + 1), 366, 365), form.VakantieplannerDataSet1.Vakantieplanner.Count)
         End Using
     End Sub
 

@@ -24,6 +24,22 @@ Public Class VerlofregistratieFormTests
         Return CType(form.OverzichtGridControl.DataSource, TotalsDataset).Totals.Single(Function(r) r.Soort = soort)
     End Function
 
+    ''' <summary>Types text into a grid cell's editor, as a user does.</summary>
+    Private Shared Sub Typen(cell As DataGridViewCell, tekst As String)
+        Dim grid = cell.DataGridView
+        grid.CurrentCell = cell
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = tekst
+        grid.EndEdit()
+    End Sub
+
+    ''' <summary>The Boekjaar box on a form's bar.</summary>
+    Friend Shared Function Boekjaarbox(control As Control) As DevExpress.XtraEditors.LookUpEdit
+        Dim box = TryCast(control, DevExpress.XtraEditors.LookUpEdit)
+        If box IsNot Nothing AndAlso box.Properties.DisplayMember = "Omschrijving" Then Return box
+        Return control.Controls.Cast(Of Control)().Select(AddressOf Boekjaarbox).FirstOrDefault(Function(b) b IsNot Nothing)
+    End Function
+
     ''' <summary>Issue 5's check: a leave day entered for W002 on the sample database is saved, changed, shown and deleted.</summary>
     <Fact>
     Public Sub MutatieToevoegenWijzigenEnVerwijderen()
@@ -39,14 +55,14 @@ Public Class VerlofregistratieFormTests
             Dim grid = form.MutatiesGridControl
             form.MutatiesGridView.AddNewRow()
             Dim row = grid.Rows(grid.Rows.Count - 1)
-            row.Cells("colDatum").Value = woensdag.AddDays(-2)
+            Typen(row.Cells("colDatum"), woensdag.AddDays(-2).ToString("dd-MM-yyyy"))
             Dim nieuw = CType(row.DataBoundItem, MutatieEntity)
             Assert.False(nieuw.IsNew)
             Assert.Equal(2, nieuw.WerknemerId)
             Assert.Equal(8D, nieuw.Uren)
             id = nieuw.Id
             row.Cells("colUren").Value = 5D
-            row.Cells("colDatum").Value = woensdag
+            Typen(row.Cells("colDatum"), woensdag.ToString("dd-MM-yyyy"))
             Assert.Equal(5D, nieuw.Uren)
             Assert.Equal(21D, Totaal(form, "Opgenomen verlof").Afgeboekt)
             Assert.StartsWith("Saldo verlof: 139 uur", Saldotekst(form))
@@ -94,6 +110,8 @@ Public Class VerlofregistratieFormTests
         Using form As New VerlofregistratieForm()
             form.Show()
             Assert.Equal(nieuw.Id, form.BoekjaarBarEditItem.EditValue)
+            Dim box = Boekjaarbox(form)
+            Assert.Equal("2024", box.Text)
             form.FindWerknemerBarEditItem.EditValue = werknemer.Id
             Assert.Equal(6, form.MutatiesGridControl.Rows.Count)
             Assert.Equal("8", form.UrenMaandagTextEdit.Text)
@@ -109,7 +127,8 @@ Public Class VerlofregistratieFormTests
             Assert.True(Totaal(form, "Opbouw ADV").SoortAdv)
             Assert.Equal(String.Format("Saldo verlof: {0:0.##} uur = {1:0.##} dagen" & vbCrLf & "Saldo ADV: {2:0.##} uur = {3:0.##} dagen", 121.2D, 121.2D / 6.8D, 34D, 5D), Saldotekst(form))
 
-            form.BoekjaarBarEditItem.EditValue = oud.Id
+            box.SelectedIndex = box.FindStringExact("2023")
+            Assert.Equal("2023", box.Text)
             Assert.Equal(1, form.MutatiesGridControl.Rows.Count)
             Assert.StartsWith("Saldo verlof: -8 uur", Saldotekst(form))
         End Using
