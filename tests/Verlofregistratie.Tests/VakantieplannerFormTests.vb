@@ -41,11 +41,23 @@ Public Class VakantieplannerFormTests
         Return form.VakantieplannerDataSet1.Vakantieplanner.Single(Function(r) r.WerknemerCode = code AndAlso r.ArgumentAsDate = datum)
     End Function
 
+    ''' <summary>The planner's cell of a werknemer's day.</summary>
+    Private Shared Function Cel(form As VakantieplannerForm, code As String, datum As Date) As DataGridViewCell
+        Dim grid = form.PivotGridControl1
+        Dim kolom = grid.Columns.Cast(Of DataGridViewColumn)().Single(Function(c) c.HeaderText = datum.ToString("dd-MM"))
+        Return grid.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells("fieldWerknemerCode").Value) = code).Cells(kolom.Index)
+    End Function
+
     <Fact>
     Public Sub ChoosingTheBoekjaarFillsARowPerActiveWerknemerPerDayWithTheLeaveTaken()
         VoorbeeldMetVerlof()
+        Using adapter As New DataAccessAdapter()
+            adapter.SaveEntity(New BoekjaarEntity With {.Omschrijving = CStr(Jaar + 1), .Begindatum = New Date(Jaar + 1, 1, 1), .Einddatum = New Date(Jaar + 1, 12, 31)})
+        End Using
         Using main As New MainForm()
             Dim form = Planner(main)
+            Dim box = VerlofregistratieFormTests.Boekjaarbox(form)
+            Assert.StartsWith(CStr(Jaar), box.Text)
             Dim dagen = If(Date.IsLeapYear(Jaar), 366, 365)
             Assert.Equal(3 * dagen, form.VakantieplannerDataSet1.Vakantieplanner.Count)
             Assert.DoesNotContain(form.VakantieplannerDataSet1.Vakantieplanner, Function(r) r.WerknemerCode = "W004")
@@ -55,6 +67,11 @@ Public Class VakantieplannerFormTests
             Assert.Equal({False, True}, {week.IsWeekend, weekend.IsWeekend})
             Assert.Equal({False, True}, {week.IsFeestdag, feest.IsFeestdag})
             Assert.Equal(0D, Rij(form, "W003", Werkdag).Uren)
+            Dim verlof = Cel(form, "W001", Werkdag).InheritedStyle, geen = Cel(form, "W003", Werkdag).InheritedStyle
+            Assert.Equal({Drawing.Color.Red, Drawing.Color.Red, Drawing.Color.White, Drawing.Color.White}, {verlof.BackColor, verlof.ForeColor, geen.BackColor, geen.ForeColor})
+            box.SelectedIndex = 1
+            Assert.StartsWith(CStr(Jaar + 1), box.Text)
+            Assert.Equal(3 * If(Date.IsLeapYear(Jaar + 1), 366, 365), form.VakantieplannerDataSet1.Vakantieplanner.Count)
         End Using
     End Sub
 
