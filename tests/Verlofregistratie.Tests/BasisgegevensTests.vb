@@ -9,18 +9,11 @@ Public Class BasisgegevensTests
         Return Ophalen(Of WerknemerEntity)(New WerknemerEntityFactory())
     End Function
 
-    ''' <summary>Opens Werknemers through MainForm's item, as the program does.</summary>
-    Private Shared Function WerknemerScherm(main As MainForm) As WerknemerForm
-        main.Show()
-        main.WerknemersNavBarItem.PerformClick()
-        Return main.MdiChildren.OfType(Of WerknemerForm)().Single()
-    End Function
-
     <Fact>
     Public Sub WerknemerIsMadeSavedFoundAgainAndDeleted()
         TestDatabase.Voorbeeld()
         Using main As New MainForm()
-            Dim form = WerknemerScherm(main)
+            Dim form = MainFormTests.Openen(Of WerknemerForm)(main, main.WerknemersNavBarItem)
             form.NewBarButtonItem.PerformClick()
             form.CodeTextEdit.Text = "W010"
             form.AchternaamTextEdit.Text = "Smit"
@@ -35,7 +28,7 @@ Public Class BasisgegevensTests
         Assert.Equal({"Smit", "Nieuw", "2", "1"}, {opgeslagen.Achternaam, opgeslagen.Memo, CStr(opgeslagen.VestigingId), CStr(opgeslagen.AfdelingId)})
         Assert.Equal(#4/15/2024#, opgeslagen.DatumInDienst.GetValueOrDefault())
         Using main As New MainForm()
-            Dim form = WerknemerScherm(main)
+            Dim form = MainFormTests.Openen(Of WerknemerForm)(main, main.WerknemersNavBarItem)
             form.FindBarEditItem.EditValue = "smit"
             Assert.Equal(1, form.WerknemerBindingSource.Count)
             Assert.Equal("W010", form.CodeTextEdit.Text)

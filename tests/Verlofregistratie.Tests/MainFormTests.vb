@@ -1,6 +1,13 @@
 Imports DevExpress.XtraEditors
 
 Public Class MainFormTests
+    ''' <summary>Shows MainForm and opens a screen through its item, as the program does.</summary>
+    Friend Shared Function Openen(Of T As Form)(main As MainForm, item As DevExpress.XtraNavBar.NavBarItem) As T
+        main.Show()
+        item.PerformClick()
+        Return main.MdiChildren.OfType(Of T)().Single()
+    End Function
+
     <Fact>
     Public Sub MainFormShowsItsNavigationGroupsAndItems()
         Using form As New MainForm()

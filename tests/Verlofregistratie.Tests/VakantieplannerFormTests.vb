@@ -30,9 +30,7 @@ Public Class VakantieplannerFormTests
 
     ''' <summary>Opens the planner through MainForm's item, as the program does, and chooses the first boekjaar.</summary>
     Private Shared Function Planner(main As MainForm) As VakantieplannerForm
-        main.Show()
-        main.RapportageVakantieplannerNavBarItem.PerformClick()
-        Dim form = main.MdiChildren.OfType(Of VakantieplannerForm)().Single()
+        Dim form = MainFormTests.Openen(Of VakantieplannerForm)(main, main.RapportageVakantieplannerNavBarItem)
         form.BoekjaarBarEditItem.EditValue = form.BoekjaarEntityCollection(0)
         Return form
     End Function

@@ -40,13 +40,6 @@ Public Class VerlofregistratieFormTests
         Return control.Controls.Cast(Of Control)().Select(AddressOf Boekjaarbox).FirstOrDefault(Function(b) b IsNot Nothing)
     End Function
 
-    ''' <summary>Opens Vakantie-instellingen through MainForm's item, as the program does.</summary>
-    Private Shared Function Registratie(main As MainForm) As VerlofregistratieForm
-        main.Show()
-        main.RegistratieNavBarItem.PerformClick()
-        Return main.MdiChildren.OfType(Of VerlofregistratieForm)().Single()
-    End Function
-
     ''' <summary>A leave day entered for W002 on the sample database is saved, changed, shown and deleted.</summary>
     <Fact>
     Public Sub MutatieToevoegenWijzigenEnVerwijderen()
@@ -57,7 +50,7 @@ Public Class VerlofregistratieFormTests
         Loop
         Dim id As Integer
         Using main As New MainForm()
-            Dim form = Registratie(main)
+            Dim form = MainFormTests.Openen(Of VerlofregistratieForm)(main, main.RegistratieNavBarItem)
             form.FindWerknemerBarEditItem.EditValue = 2
             Dim grid = form.MutatiesGridControl
             form.MutatiesGridView.AddNewRow()
@@ -86,7 +79,7 @@ Public Class VerlofregistratieFormTests
         Assert.Equal(5D, opgeslagen.Uren)
 
         Using main As New MainForm()
-            Dim form = Registratie(main)
+            Dim form = MainFormTests.Openen(Of VerlofregistratieForm)(main, main.RegistratieNavBarItem)
             form.FindWerknemerBarEditItem.EditValue = 2
             Dim grid = form.MutatiesGridControl
             Dim row = grid.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CType(r.DataBoundItem, MutatieEntity).Id = id)
