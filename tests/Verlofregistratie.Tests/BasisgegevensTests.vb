@@ -21,12 +21,15 @@ Public Class BasisgegevensTests
             form.DatumInDienstDateEdit.Text = "15-04-2024"
             form.VestigingLookUpEdit.EditValue = 2
             form.AfdelingLookUpEdit.EditValue = 1
+            Assert.Equal("Niet actief", form.CheckEdit1.Text)
+            form.CheckEdit1.Checked = True
             form.SaveBarButtonItem.PerformClick()
             Assert.False(form.InEditMode)
         End Using
         Dim opgeslagen = Werknemers().Single(Function(w) w.Code = "W010")
         Assert.Equal({"Smit", "Nieuw", "2", "1"}, {opgeslagen.Achternaam, opgeslagen.Memo, CStr(opgeslagen.VestigingId), CStr(opgeslagen.AfdelingId)})
         Assert.Equal(#4/15/2024#, opgeslagen.DatumInDienst.GetValueOrDefault())
+        Assert.True(opgeslagen.NietActief)
         Using main As New MainForm()
             Dim form = MainFormTests.Openen(Of WerknemerForm)(main, main.WerknemersNavBarItem)
             form.FindBarEditItem.EditValue = "smit"
