@@ -23,7 +23,7 @@ Partial Class AdministratieInstellingenForm
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
-        Me.AdministratieInstellingenenBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.AdministratieInstellingenBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.BarManager1 = New DevExpress.XtraBars.BarManager(Me.components)
         Me.StandaardBar = New DevExpress.XtraBars.Bar()
         Me.SaveBarButtonItem = New DevExpress.XtraBars.BarButtonItem()
@@ -49,8 +49,8 @@ Partial Class AdministratieInstellingenForm
         Me.TextEdit6 = New DevExpress.XtraEditors.TextEdit()
         Me.TextEdit7 = New DevExpress.XtraEditors.TextEdit()
         Me.TextEdit8 = New DevExpress.XtraEditors.TextEdit()
-        Me.VerlofUrenPerJaarPopupContainerEdit = New DevExpress.XtraEditors.CalcEdit()
-        Me.AdvUrenPerJaarPopupContainerEdit = New DevExpress.XtraEditors.CalcEdit()
+        Me.VerlofUrenPerJaarCalcEdit = New DevExpress.XtraEditors.CalcEdit()
+        Me.AdvUrenPerJaarCalcEdit = New DevExpress.XtraEditors.CalcEdit()
         Me.LayoutControlItem1 = New DevExpress.XtraLayout.LayoutControlItem()
         Me.LayoutControlGroup1 = New DevExpress.XtraLayout.LayoutControlGroup()
         Me.LayoutControlGroup2 = New DevExpress.XtraLayout.LayoutControlGroup()
@@ -73,7 +73,7 @@ Partial Class AdministratieInstellingenForm
         Me.LayoutControlItem2 = New DevExpress.XtraLayout.LayoutControlItem()
         Me.LayoutControlGroup6 = New DevExpress.XtraLayout.LayoutControlGroup()
         Me.LayoutControlItem3 = New DevExpress.XtraLayout.LayoutControlItem()
-        CType(Me.AdministratieInstellingenenBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.AdministratieInstellingenBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DxErrorProvider, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ValidationProvider, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -89,8 +89,8 @@ Partial Class AdministratieInstellingenForm
         CType(Me.TextEdit6.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TextEdit7.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TextEdit8.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.VerlofUrenPerJaarPopupContainerEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.AdvUrenPerJaarPopupContainerEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.VerlofUrenPerJaarCalcEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.AdvUrenPerJaarCalcEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.LayoutControlItem1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.LayoutControlGroup1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.LayoutControlGroup2, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -115,9 +115,9 @@ Partial Class AdministratieInstellingenForm
         CType(Me.LayoutControlItem3, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
-        'AdministratieInstellingenenBindingSource
+        'AdministratieInstellingenBindingSource
         '
-        Me.AdministratieInstellingenenBindingSource.DataSource = GetType(Verlofregistratie.DAL.EntityClasses.AdministratieInstellingenEntity)
+        Me.AdministratieInstellingenBindingSource.DataSource = GetType(Verlofregistratie.DAL.EntityClasses.AdministratieInstellingenEntity)
         '
         'BarManager1
         '
@@ -224,7 +224,7 @@ Partial Class AdministratieInstellingenForm
         'DxErrorProvider
         '
         Me.DxErrorProvider.ContainerControl = Me
-        Me.DxErrorProvider.DataSource = Me.AdministratieInstellingenenBindingSource
+        Me.DxErrorProvider.DataSource = Me.AdministratieInstellingenBindingSource
         '
         'ValidationProvider
         '
@@ -243,9 +243,9 @@ Partial Class AdministratieInstellingenForm
         Me.DataLayoutControl1.Controls.Add(Me.TextEdit6)
         Me.DataLayoutControl1.Controls.Add(Me.TextEdit7)
         Me.DataLayoutControl1.Controls.Add(Me.TextEdit8)
-        Me.DataLayoutControl1.Controls.Add(Me.VerlofUrenPerJaarPopupContainerEdit)
-        Me.DataLayoutControl1.Controls.Add(Me.AdvUrenPerJaarPopupContainerEdit)
-        Me.DataLayoutControl1.DataSource = Me.AdministratieInstellingenenBindingSource
+        Me.DataLayoutControl1.Controls.Add(Me.VerlofUrenPerJaarCalcEdit)
+        Me.DataLayoutControl1.Controls.Add(Me.AdvUrenPerJaarCalcEdit)
+        Me.DataLayoutControl1.DataSource = Me.AdministratieInstellingenBindingSource
         Me.DataLayoutControl1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DataLayoutControl1.HiddenItems.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.LayoutControlItem1})
         Me.DataLayoutControl1.Location = New System.Drawing.Point(0, 26)
@@ -258,7 +258,7 @@ Partial Class AdministratieInstellingenForm
         '
         'SpinEdit1
         '
-        Me.SpinEdit1.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.AdministratieInstellingenenBindingSource, "Id", True))
+        Me.SpinEdit1.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.AdministratieInstellingenBindingSource, "Id", True))
         Me.SpinEdit1.EditValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.SpinEdit1.Location = New System.Drawing.Point(0, 0)
         Me.SpinEdit1.Name = "SpinEdit1"
@@ -269,7 +269,7 @@ Partial Class AdministratieInstellingenForm
         '
         'TextEdit1
         '
-        Me.TextEdit1.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.AdministratieInstellingenenBindingSource, "Bedrijfsnaam", True))
+        Me.TextEdit1.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.AdministratieInstellingenBindingSource, "Bedrijfsnaam", True))
         Me.TextEdit1.Location = New System.Drawing.Point(90, 44)
         Me.TextEdit1.Name = "TextEdit1"
         Me.TextEdit1.Size = New System.Drawing.Size(766, 20)
@@ -278,7 +278,7 @@ Partial Class AdministratieInstellingenForm
         '
         'LogoPictureEdit
         '
-        Me.LogoPictureEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.AdministratieInstellingenenBindingSource, "BedrijfsLogo", True))
+        Me.LogoPictureEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.AdministratieInstellingenBindingSource, "BedrijfsLogo", True))
         Me.LogoPictureEdit.Location = New System.Drawing.Point(24, 343)
         Me.LogoPictureEdit.Name = "LogoPictureEdit"
         Me.LogoPictureEdit.Properties.SizeMode = DevExpress.XtraEditors.Controls.PictureSizeMode.Zoom
@@ -288,7 +288,7 @@ Partial Class AdministratieInstellingenForm
         '
         'TextEdit2
         '
-        Me.TextEdit2.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.AdministratieInstellingenenBindingSource, "UrenMaandag", True))
+        Me.TextEdit2.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.AdministratieInstellingenBindingSource, "UrenMaandag", True))
         Me.TextEdit2.Location = New System.Drawing.Point(24, 128)
         Me.TextEdit2.Name = "TextEdit2"
         Me.TextEdit2.Properties.Appearance.Options.UseTextOptions = True
@@ -302,7 +302,7 @@ Partial Class AdministratieInstellingenForm
         '
         'TextEdit3
         '
-        Me.TextEdit3.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.AdministratieInstellingenenBindingSource, "UrenDinsdag", True))
+        Me.TextEdit3.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.AdministratieInstellingenBindingSource, "UrenDinsdag", True))
         Me.TextEdit3.Location = New System.Drawing.Point(99, 128)
         Me.TextEdit3.Name = "TextEdit3"
         Me.TextEdit3.Properties.Appearance.Options.UseTextOptions = True
@@ -316,7 +316,7 @@ Partial Class AdministratieInstellingenForm
         '
         'TextEdit4
         '
-        Me.TextEdit4.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.AdministratieInstellingenenBindingSource, "UrenWoensdag", True))
+        Me.TextEdit4.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.AdministratieInstellingenBindingSource, "UrenWoensdag", True))
         Me.TextEdit4.Location = New System.Drawing.Point(174, 128)
         Me.TextEdit4.Name = "TextEdit4"
         Me.TextEdit4.Properties.Appearance.Options.UseTextOptions = True
@@ -330,7 +330,7 @@ Partial Class AdministratieInstellingenForm
         '
         'TextEdit5
         '
-        Me.TextEdit5.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.AdministratieInstellingenenBindingSource, "UrenDonderdag", True))
+        Me.TextEdit5.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.AdministratieInstellingenBindingSource, "UrenDonderdag", True))
         Me.TextEdit5.Location = New System.Drawing.Point(249, 128)
         Me.TextEdit5.Name = "TextEdit5"
         Me.TextEdit5.Properties.Appearance.Options.UseTextOptions = True
@@ -344,7 +344,7 @@ Partial Class AdministratieInstellingenForm
         '
         'TextEdit6
         '
-        Me.TextEdit6.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.AdministratieInstellingenenBindingSource, "UrenVrijdag", True))
+        Me.TextEdit6.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.AdministratieInstellingenBindingSource, "UrenVrijdag", True))
         Me.TextEdit6.Location = New System.Drawing.Point(324, 128)
         Me.TextEdit6.Name = "TextEdit6"
         Me.TextEdit6.Properties.Appearance.Options.UseTextOptions = True
@@ -358,7 +358,7 @@ Partial Class AdministratieInstellingenForm
         '
         'TextEdit7
         '
-        Me.TextEdit7.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.AdministratieInstellingenenBindingSource, "UrenZaterdag", True))
+        Me.TextEdit7.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.AdministratieInstellingenBindingSource, "UrenZaterdag", True))
         Me.TextEdit7.Location = New System.Drawing.Point(399, 128)
         Me.TextEdit7.Name = "TextEdit7"
         Me.TextEdit7.Properties.Appearance.Options.UseTextOptions = True
@@ -372,7 +372,7 @@ Partial Class AdministratieInstellingenForm
         '
         'TextEdit8
         '
-        Me.TextEdit8.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.AdministratieInstellingenenBindingSource, "UrenZondag", True))
+        Me.TextEdit8.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.AdministratieInstellingenBindingSource, "UrenZondag", True))
         Me.TextEdit8.Location = New System.Drawing.Point(474, 128)
         Me.TextEdit8.Name = "TextEdit8"
         Me.TextEdit8.Properties.Appearance.Options.UseTextOptions = True
@@ -384,33 +384,33 @@ Partial Class AdministratieInstellingenForm
         Me.TextEdit8.StyleController = Me.DataLayoutControl1
         Me.TextEdit8.TabIndex = 14
         '
-        'VerlofUrenPerJaarPopupContainerEdit
+        'VerlofUrenPerJaarCalcEdit
         '
-        Me.VerlofUrenPerJaarPopupContainerEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.AdministratieInstellingenenBindingSource, "VrijeUren", True))
-        Me.VerlofUrenPerJaarPopupContainerEdit.Location = New System.Drawing.Point(24, 228)
-        Me.VerlofUrenPerJaarPopupContainerEdit.Name = "VerlofUrenPerJaarPopupContainerEdit"
-        Me.VerlofUrenPerJaarPopupContainerEdit.Properties.Appearance.Options.UseTextOptions = True
-        Me.VerlofUrenPerJaarPopupContainerEdit.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.VerlofUrenPerJaarPopupContainerEdit.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
-        Me.VerlofUrenPerJaarPopupContainerEdit.Properties.Mask.EditMask = "P"
-        Me.VerlofUrenPerJaarPopupContainerEdit.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.VerlofUrenPerJaarPopupContainerEdit.Size = New System.Drawing.Size(86, 20)
-        Me.VerlofUrenPerJaarPopupContainerEdit.StyleController = Me.DataLayoutControl1
-        Me.VerlofUrenPerJaarPopupContainerEdit.TabIndex = 17
+        Me.VerlofUrenPerJaarCalcEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.AdministratieInstellingenBindingSource, "VrijeUren", True))
+        Me.VerlofUrenPerJaarCalcEdit.Location = New System.Drawing.Point(24, 228)
+        Me.VerlofUrenPerJaarCalcEdit.Name = "VerlofUrenPerJaarCalcEdit"
+        Me.VerlofUrenPerJaarCalcEdit.Properties.Appearance.Options.UseTextOptions = True
+        Me.VerlofUrenPerJaarCalcEdit.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.VerlofUrenPerJaarCalcEdit.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.VerlofUrenPerJaarCalcEdit.Properties.Mask.EditMask = "P"
+        Me.VerlofUrenPerJaarCalcEdit.Properties.Mask.UseMaskAsDisplayFormat = True
+        Me.VerlofUrenPerJaarCalcEdit.Size = New System.Drawing.Size(86, 20)
+        Me.VerlofUrenPerJaarCalcEdit.StyleController = Me.DataLayoutControl1
+        Me.VerlofUrenPerJaarCalcEdit.TabIndex = 17
         '
-        'AdvUrenPerJaarPopupContainerEdit
+        'AdvUrenPerJaarCalcEdit
         '
-        Me.AdvUrenPerJaarPopupContainerEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.AdministratieInstellingenenBindingSource, "AdvUren", True))
-        Me.AdvUrenPerJaarPopupContainerEdit.Location = New System.Drawing.Point(114, 228)
-        Me.AdvUrenPerJaarPopupContainerEdit.Name = "AdvUrenPerJaarPopupContainerEdit"
-        Me.AdvUrenPerJaarPopupContainerEdit.Properties.Appearance.Options.UseTextOptions = True
-        Me.AdvUrenPerJaarPopupContainerEdit.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.AdvUrenPerJaarPopupContainerEdit.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
-        Me.AdvUrenPerJaarPopupContainerEdit.Properties.Mask.EditMask = "P"
-        Me.AdvUrenPerJaarPopupContainerEdit.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.AdvUrenPerJaarPopupContainerEdit.Size = New System.Drawing.Size(86, 20)
-        Me.AdvUrenPerJaarPopupContainerEdit.StyleController = Me.DataLayoutControl1
-        Me.AdvUrenPerJaarPopupContainerEdit.TabIndex = 20
+        Me.AdvUrenPerJaarCalcEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.AdministratieInstellingenBindingSource, "AdvUren", True))
+        Me.AdvUrenPerJaarCalcEdit.Location = New System.Drawing.Point(114, 228)
+        Me.AdvUrenPerJaarCalcEdit.Name = "AdvUrenPerJaarCalcEdit"
+        Me.AdvUrenPerJaarCalcEdit.Properties.Appearance.Options.UseTextOptions = True
+        Me.AdvUrenPerJaarCalcEdit.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.AdvUrenPerJaarCalcEdit.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.AdvUrenPerJaarCalcEdit.Properties.Mask.EditMask = "P"
+        Me.AdvUrenPerJaarCalcEdit.Properties.Mask.UseMaskAsDisplayFormat = True
+        Me.AdvUrenPerJaarCalcEdit.Size = New System.Drawing.Size(86, 20)
+        Me.AdvUrenPerJaarCalcEdit.StyleController = Me.DataLayoutControl1
+        Me.AdvUrenPerJaarCalcEdit.TabIndex = 20
         '
         'LayoutControlItem1
         '
@@ -617,7 +617,7 @@ Partial Class AdministratieInstellingenForm
         '
         'LayoutControlItem12
         '
-        Me.LayoutControlItem12.Control = Me.VerlofUrenPerJaarPopupContainerEdit
+        Me.LayoutControlItem12.Control = Me.VerlofUrenPerJaarCalcEdit
         Me.LayoutControlItem12.CustomizationFormText = "Verlofuren per jaar:"
         Me.LayoutControlItem12.Location = New System.Drawing.Point(0, 0)
         Me.LayoutControlItem12.MaxSize = New System.Drawing.Size(90, 56)
@@ -640,7 +640,7 @@ Partial Class AdministratieInstellingenForm
         '
         'LayoutControlItem2
         '
-        Me.LayoutControlItem2.Control = Me.AdvUrenPerJaarPopupContainerEdit
+        Me.LayoutControlItem2.Control = Me.AdvUrenPerJaarCalcEdit
         Me.LayoutControlItem2.CustomizationFormText = "ADV uren per jaar:"
         Me.LayoutControlItem2.Location = New System.Drawing.Point(90, 0)
         Me.LayoutControlItem2.MaxSize = New System.Drawing.Size(90, 56)
@@ -683,7 +683,7 @@ Partial Class AdministratieInstellingenForm
         Me.Controls.Add(Me.barDockControlTop)
         Me.Name = "AdministratieInstellingenForm"
         Me.Text = "Administratie gegevens"
-        CType(Me.AdministratieInstellingenenBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.AdministratieInstellingenBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DxErrorProvider, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ValidationProvider, System.ComponentModel.ISupportInitialize).EndInit()
@@ -699,8 +699,8 @@ Partial Class AdministratieInstellingenForm
         CType(Me.TextEdit6.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TextEdit7.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TextEdit8.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.VerlofUrenPerJaarPopupContainerEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.AdvUrenPerJaarPopupContainerEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.VerlofUrenPerJaarCalcEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.AdvUrenPerJaarCalcEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.LayoutControlItem1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.LayoutControlGroup1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.LayoutControlGroup2, System.ComponentModel.ISupportInitialize).EndInit()
@@ -727,7 +727,7 @@ Partial Class AdministratieInstellingenForm
 
     End Sub
 
-    Friend WithEvents AdministratieInstellingenenBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents AdministratieInstellingenBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
     Friend WithEvents StandaardBar As DevExpress.XtraBars.Bar
     Friend WithEvents SaveBarButtonItem As DevExpress.XtraBars.BarButtonItem
@@ -753,8 +753,8 @@ Partial Class AdministratieInstellingenForm
     Friend WithEvents TextEdit6 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents TextEdit7 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents TextEdit8 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents VerlofUrenPerJaarPopupContainerEdit As DevExpress.XtraEditors.CalcEdit
-    Friend WithEvents AdvUrenPerJaarPopupContainerEdit As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents VerlofUrenPerJaarCalcEdit As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents AdvUrenPerJaarCalcEdit As DevExpress.XtraEditors.CalcEdit
     Friend WithEvents LayoutControlItem1 As DevExpress.XtraLayout.LayoutControlItem
     Friend WithEvents LayoutControlGroup1 As DevExpress.XtraLayout.LayoutControlGroup
     Friend WithEvents LayoutControlGroup2 As DevExpress.XtraLayout.LayoutControlGroup

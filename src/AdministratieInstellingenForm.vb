@@ -13,7 +13,7 @@ Partial Public Class AdministratieInstellingenForm
 
     Private ReadOnly Property Huidige As AdministratieInstellingenEntity
         Get
-            Return CType(AdministratieInstellingenenBindingSource.Current, AdministratieInstellingenEntity)
+            Return CType(AdministratieInstellingenBindingSource.Current, AdministratieInstellingenEntity)
         End Get
     End Property
 
@@ -71,9 +71,9 @@ Partial Public Class AdministratieInstellingenForm
     ''' Makes the settings row when there is none.
     ''' </summary>
     Public Sub MenuNew() Implements IEditableForm.MenuNew
-        AdministratieInstellingenenBindingSource.AddNew()
+        AdministratieInstellingenBindingSource.AddNew()
         PopulateDefaults()
-        AdministratieInstellingenenBindingSource.ResetBindings(False)
+        AdministratieInstellingenBindingSource.ResetBindings(False)
     End Sub
 
     Public Sub MenuCancel() Implements IEditableForm.MenuCancel
@@ -87,7 +87,7 @@ Partial Public Class AdministratieInstellingenForm
         Using adapter As New DataAccessAdapter()
             adapter.SaveEntityCollection(m_instellingen)
         End Using
-        AdministratieInstellingenenBindingSource.ResetBindings(False)
+        AdministratieInstellingenBindingSource.ResetBindings(False)
         InEditMode = False
         If TypeOf MdiParent Is MainForm Then CType(MdiParent, MainForm).LicentiehouderTonen()
         Return True
@@ -104,7 +104,7 @@ Partial Public Class AdministratieInstellingenForm
         Using adapter As New DataAccessAdapter()
             adapter.FetchEntityCollection(m_instellingen)
         End Using
-        AdministratieInstellingenenBindingSource.DataSource = m_instellingen
+        AdministratieInstellingenBindingSource.DataSource = m_instellingen
     End Sub
 
     Public Sub PopulateDefaults() Implements IEditableForm.PopulateDefaults

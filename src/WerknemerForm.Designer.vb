@@ -70,9 +70,9 @@ Partial Class WerknemerForm
         Me.TextEdit16 = New DevExpress.XtraEditors.TextEdit()
         Me.TextEdit17 = New DevExpress.XtraEditors.TextEdit()
         Me.MemoEdit1 = New DevExpress.XtraEditors.MemoEdit()
-        Me.StandaardUrenPerJaarPopupContainerEdit = New DevExpress.XtraEditors.CalcEdit()
-        Me.AdvUrenPerJaarPopupContainerEdit = New DevExpress.XtraEditors.CalcEdit()
-        Me.ExtraUrenPerJaarPopupContainerEdit = New DevExpress.XtraEditors.CalcEdit()
+        Me.StandaardUrenPerJaarCalcEdit = New DevExpress.XtraEditors.CalcEdit()
+        Me.AdvUrenPerJaarCalcEdit = New DevExpress.XtraEditors.CalcEdit()
+        Me.ExtraUrenPerJaarCalcEdit = New DevExpress.XtraEditors.CalcEdit()
         Me.LayoutControlItem1 = New DevExpress.XtraLayout.LayoutControlItem()
         Me.LayoutControlItem2 = New DevExpress.XtraLayout.LayoutControlItem()
         Me.LayoutControlGroup1 = New DevExpress.XtraLayout.LayoutControlGroup()
@@ -146,9 +146,9 @@ Partial Class WerknemerForm
         CType(Me.TextEdit16.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TextEdit17.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.MemoEdit1.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.StandaardUrenPerJaarPopupContainerEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.ExtraUrenPerJaarPopupContainerEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.AdvUrenPerJaarPopupContainerEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.StandaardUrenPerJaarCalcEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ExtraUrenPerJaarCalcEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.AdvUrenPerJaarCalcEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.LayoutControlItem1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.LayoutControlItem24, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.LayoutControlGroup1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -374,9 +374,9 @@ Partial Class WerknemerForm
         Me.DataLayoutControl1.Controls.Add(Me.TextEdit16)
         Me.DataLayoutControl1.Controls.Add(Me.TextEdit17)
         Me.DataLayoutControl1.Controls.Add(Me.MemoEdit1)
-        Me.DataLayoutControl1.Controls.Add(Me.StandaardUrenPerJaarPopupContainerEdit)
-        Me.DataLayoutControl1.Controls.Add(Me.ExtraUrenPerJaarPopupContainerEdit)
-        Me.DataLayoutControl1.Controls.Add(Me.AdvUrenPerJaarPopupContainerEdit)
+        Me.DataLayoutControl1.Controls.Add(Me.StandaardUrenPerJaarCalcEdit)
+        Me.DataLayoutControl1.Controls.Add(Me.ExtraUrenPerJaarCalcEdit)
+        Me.DataLayoutControl1.Controls.Add(Me.AdvUrenPerJaarCalcEdit)
         Me.DataLayoutControl1.DataSource = Me.WerknemerBindingSource
         Me.DataLayoutControl1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DataLayoutControl1.HiddenItems.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.LayoutControlItem1, Me.LayoutControlItem24})
@@ -649,47 +649,47 @@ Partial Class WerknemerForm
         Me.MemoEdit1.StyleController = Me.DataLayoutControl1
         Me.MemoEdit1.TabIndex = 28
         '
-        'StandaardUrenPerJaarPopupContainerEdit
+        'StandaardUrenPerJaarCalcEdit
         '
-        Me.StandaardUrenPerJaarPopupContainerEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.WerknemerBindingSource, "VrijeUrenStandaard", True))
-        Me.StandaardUrenPerJaarPopupContainerEdit.Location = New System.Drawing.Point(24, 405)
-        Me.StandaardUrenPerJaarPopupContainerEdit.Name = "StandaardUrenPerJaarPopupContainerEdit"
-        Me.StandaardUrenPerJaarPopupContainerEdit.Properties.Appearance.Options.UseTextOptions = True
-        Me.StandaardUrenPerJaarPopupContainerEdit.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.StandaardUrenPerJaarPopupContainerEdit.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
-        Me.StandaardUrenPerJaarPopupContainerEdit.Properties.Mask.EditMask = "n2"
-        Me.StandaardUrenPerJaarPopupContainerEdit.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.StandaardUrenPerJaarPopupContainerEdit.Size = New System.Drawing.Size(86, 20)
-        Me.StandaardUrenPerJaarPopupContainerEdit.StyleController = Me.DataLayoutControl1
-        Me.StandaardUrenPerJaarPopupContainerEdit.TabIndex = 29
+        Me.StandaardUrenPerJaarCalcEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.WerknemerBindingSource, "VrijeUrenStandaard", True))
+        Me.StandaardUrenPerJaarCalcEdit.Location = New System.Drawing.Point(24, 405)
+        Me.StandaardUrenPerJaarCalcEdit.Name = "StandaardUrenPerJaarCalcEdit"
+        Me.StandaardUrenPerJaarCalcEdit.Properties.Appearance.Options.UseTextOptions = True
+        Me.StandaardUrenPerJaarCalcEdit.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.StandaardUrenPerJaarCalcEdit.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.StandaardUrenPerJaarCalcEdit.Properties.Mask.EditMask = "n2"
+        Me.StandaardUrenPerJaarCalcEdit.Properties.Mask.UseMaskAsDisplayFormat = True
+        Me.StandaardUrenPerJaarCalcEdit.Size = New System.Drawing.Size(86, 20)
+        Me.StandaardUrenPerJaarCalcEdit.StyleController = Me.DataLayoutControl1
+        Me.StandaardUrenPerJaarCalcEdit.TabIndex = 29
         '
-        'ExtraUrenPerJaarPopupContainerEdit
+        'ExtraUrenPerJaarCalcEdit
         '
-        Me.ExtraUrenPerJaarPopupContainerEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.WerknemerBindingSource, "VrijeUrenExtra", True))
-        Me.ExtraUrenPerJaarPopupContainerEdit.Location = New System.Drawing.Point(114, 405)
-        Me.ExtraUrenPerJaarPopupContainerEdit.Name = "ExtraUrenPerJaarPopupContainerEdit"
-        Me.ExtraUrenPerJaarPopupContainerEdit.Properties.Appearance.Options.UseTextOptions = True
-        Me.ExtraUrenPerJaarPopupContainerEdit.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.ExtraUrenPerJaarPopupContainerEdit.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
-        Me.ExtraUrenPerJaarPopupContainerEdit.Properties.Mask.EditMask = "n2"
-        Me.ExtraUrenPerJaarPopupContainerEdit.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.ExtraUrenPerJaarPopupContainerEdit.Size = New System.Drawing.Size(86, 20)
-        Me.ExtraUrenPerJaarPopupContainerEdit.StyleController = Me.DataLayoutControl1
-        Me.ExtraUrenPerJaarPopupContainerEdit.TabIndex = 30
+        Me.ExtraUrenPerJaarCalcEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.WerknemerBindingSource, "VrijeUrenExtra", True))
+        Me.ExtraUrenPerJaarCalcEdit.Location = New System.Drawing.Point(114, 405)
+        Me.ExtraUrenPerJaarCalcEdit.Name = "ExtraUrenPerJaarCalcEdit"
+        Me.ExtraUrenPerJaarCalcEdit.Properties.Appearance.Options.UseTextOptions = True
+        Me.ExtraUrenPerJaarCalcEdit.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.ExtraUrenPerJaarCalcEdit.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.ExtraUrenPerJaarCalcEdit.Properties.Mask.EditMask = "n2"
+        Me.ExtraUrenPerJaarCalcEdit.Properties.Mask.UseMaskAsDisplayFormat = True
+        Me.ExtraUrenPerJaarCalcEdit.Size = New System.Drawing.Size(86, 20)
+        Me.ExtraUrenPerJaarCalcEdit.StyleController = Me.DataLayoutControl1
+        Me.ExtraUrenPerJaarCalcEdit.TabIndex = 30
         '
-        'AdvUrenPerJaarPopupContainerEdit
+        'AdvUrenPerJaarCalcEdit
         '
-        Me.AdvUrenPerJaarPopupContainerEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.WerknemerBindingSource, "AdvUren", True))
-        Me.AdvUrenPerJaarPopupContainerEdit.Location = New System.Drawing.Point(204, 405)
-        Me.AdvUrenPerJaarPopupContainerEdit.Name = "AdvUrenPerJaarPopupContainerEdit"
-        Me.AdvUrenPerJaarPopupContainerEdit.Properties.Appearance.Options.UseTextOptions = True
-        Me.AdvUrenPerJaarPopupContainerEdit.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.AdvUrenPerJaarPopupContainerEdit.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
-        Me.AdvUrenPerJaarPopupContainerEdit.Properties.Mask.EditMask = "n2"
-        Me.AdvUrenPerJaarPopupContainerEdit.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.AdvUrenPerJaarPopupContainerEdit.Size = New System.Drawing.Size(86, 20)
-        Me.AdvUrenPerJaarPopupContainerEdit.StyleController = Me.DataLayoutControl1
-        Me.AdvUrenPerJaarPopupContainerEdit.TabIndex = 30
+        Me.AdvUrenPerJaarCalcEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.WerknemerBindingSource, "AdvUren", True))
+        Me.AdvUrenPerJaarCalcEdit.Location = New System.Drawing.Point(204, 405)
+        Me.AdvUrenPerJaarCalcEdit.Name = "AdvUrenPerJaarCalcEdit"
+        Me.AdvUrenPerJaarCalcEdit.Properties.Appearance.Options.UseTextOptions = True
+        Me.AdvUrenPerJaarCalcEdit.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.AdvUrenPerJaarCalcEdit.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.AdvUrenPerJaarCalcEdit.Properties.Mask.EditMask = "n2"
+        Me.AdvUrenPerJaarCalcEdit.Properties.Mask.UseMaskAsDisplayFormat = True
+        Me.AdvUrenPerJaarCalcEdit.Size = New System.Drawing.Size(86, 20)
+        Me.AdvUrenPerJaarCalcEdit.StyleController = Me.DataLayoutControl1
+        Me.AdvUrenPerJaarCalcEdit.TabIndex = 30
         '
         'LayoutControlItem1
         '
@@ -931,7 +931,7 @@ Partial Class WerknemerForm
         '
         'LayoutControlItem17
         '
-        Me.LayoutControlItem17.Control = Me.StandaardUrenPerJaarPopupContainerEdit
+        Me.LayoutControlItem17.Control = Me.StandaardUrenPerJaarCalcEdit
         Me.LayoutControlItem17.CustomizationFormText = "Menubalk"
         Me.LayoutControlItem17.Location = New System.Drawing.Point(0, 0)
         Me.LayoutControlItem17.MaxSize = New System.Drawing.Size(90, 45)
@@ -945,7 +945,7 @@ Partial Class WerknemerForm
         '
         'LayoutControlItem18
         '
-        Me.LayoutControlItem18.Control = Me.ExtraUrenPerJaarPopupContainerEdit
+        Me.LayoutControlItem18.Control = Me.ExtraUrenPerJaarCalcEdit
         Me.LayoutControlItem18.CustomizationFormText = "Extra uren"
         Me.LayoutControlItem18.Location = New System.Drawing.Point(90, 0)
         Me.LayoutControlItem18.MaxSize = New System.Drawing.Size(90, 45)
@@ -968,7 +968,7 @@ Partial Class WerknemerForm
         '
         'LayoutControlItem26
         '
-        Me.LayoutControlItem26.Control = Me.AdvUrenPerJaarPopupContainerEdit
+        Me.LayoutControlItem26.Control = Me.AdvUrenPerJaarCalcEdit
         Me.LayoutControlItem26.CustomizationFormText = "ADV uren"
         Me.LayoutControlItem26.Location = New System.Drawing.Point(180, 0)
         Me.LayoutControlItem26.MaxSize = New System.Drawing.Size(90, 45)
@@ -1184,9 +1184,9 @@ Partial Class WerknemerForm
         CType(Me.TextEdit16.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TextEdit17.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.MemoEdit1.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.StandaardUrenPerJaarPopupContainerEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.ExtraUrenPerJaarPopupContainerEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.AdvUrenPerJaarPopupContainerEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.StandaardUrenPerJaarCalcEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ExtraUrenPerJaarCalcEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.AdvUrenPerJaarCalcEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.LayoutControlItem1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.LayoutControlItem24, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.LayoutControlGroup1, System.ComponentModel.ISupportInitialize).EndInit()
@@ -1274,9 +1274,9 @@ Partial Class WerknemerForm
     Friend WithEvents TextEdit16 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents TextEdit17 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents MemoEdit1 As DevExpress.XtraEditors.MemoEdit
-    Friend WithEvents StandaardUrenPerJaarPopupContainerEdit As DevExpress.XtraEditors.CalcEdit
-    Friend WithEvents AdvUrenPerJaarPopupContainerEdit As DevExpress.XtraEditors.CalcEdit
-    Friend WithEvents ExtraUrenPerJaarPopupContainerEdit As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents StandaardUrenPerJaarCalcEdit As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents AdvUrenPerJaarCalcEdit As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents ExtraUrenPerJaarCalcEdit As DevExpress.XtraEditors.CalcEdit
     Friend WithEvents LayoutControlItem1 As DevExpress.XtraLayout.LayoutControlItem
     Friend WithEvents LayoutControlItem2 As DevExpress.XtraLayout.LayoutControlItem
     Friend WithEvents LayoutControlGroup1 As DevExpress.XtraLayout.LayoutControlGroup

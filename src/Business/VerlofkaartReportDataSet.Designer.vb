@@ -73,83 +73,83 @@ Partial Public Class VerlofkaartReportDataSet
     Partial Public Class MonthViewDataTable
         Inherits Global.System.Data.TypedTableBase(Of MonthViewRow)
         
-        Private columnYear As Global.System.Object
+        Private columnYear As Global.System.Data.DataColumn
         
-        Private columnMonth As Global.System.Object
+        Private columnMonth As Global.System.Data.DataColumn
         
-        Private columnMonthName1 As Global.System.Object
+        Private columnMonthName1 As Global.System.Data.DataColumn
         
-        Private columnMonthName2 As Global.System.Object
+        Private columnMonthName2 As Global.System.Data.DataColumn
         
-        Private column1 As Global.System.Object
+        Private column1 As Global.System.Data.DataColumn
         
-        Private column2 As Global.System.Object
+        Private column2 As Global.System.Data.DataColumn
         
-        Private column3 As Global.System.Object
+        Private column3 As Global.System.Data.DataColumn
         
-        Private column4 As Global.System.Object
+        Private column4 As Global.System.Data.DataColumn
         
-        Private column5 As Global.System.Object
+        Private column5 As Global.System.Data.DataColumn
         
-        Private column6 As Global.System.Object
+        Private column6 As Global.System.Data.DataColumn
         
-        Private column7 As Global.System.Object
+        Private column7 As Global.System.Data.DataColumn
         
-        Private column8 As Global.System.Object
+        Private column8 As Global.System.Data.DataColumn
         
-        Private column9 As Global.System.Object
+        Private column9 As Global.System.Data.DataColumn
         
-        Private column10 As Global.System.Object
+        Private column10 As Global.System.Data.DataColumn
         
-        Private column11 As Global.System.Object
+        Private column11 As Global.System.Data.DataColumn
         
-        Private column12 As Global.System.Object
+        Private column12 As Global.System.Data.DataColumn
         
-        Private column13 As Global.System.Object
+        Private column13 As Global.System.Data.DataColumn
         
-        Private column14 As Global.System.Object
+        Private column14 As Global.System.Data.DataColumn
         
-        Private column15 As Global.System.Object
+        Private column15 As Global.System.Data.DataColumn
         
-        Private column16 As Global.System.Object
+        Private column16 As Global.System.Data.DataColumn
         
-        Private column17 As Global.System.Object
+        Private column17 As Global.System.Data.DataColumn
         
-        Private column18 As Global.System.Object
+        Private column18 As Global.System.Data.DataColumn
         
-        Private column19 As Global.System.Object
+        Private column19 As Global.System.Data.DataColumn
         
-        Private column20 As Global.System.Object
+        Private column20 As Global.System.Data.DataColumn
         
-        Private column21 As Global.System.Object
+        Private column21 As Global.System.Data.DataColumn
         
-        Private column22 As Global.System.Object
+        Private column22 As Global.System.Data.DataColumn
         
-        Private column23 As Global.System.Object
+        Private column23 As Global.System.Data.DataColumn
         
-        Private column24 As Global.System.Object
+        Private column24 As Global.System.Data.DataColumn
         
-        Private column25 As Global.System.Object
+        Private column25 As Global.System.Data.DataColumn
         
-        Private column26 As Global.System.Object
+        Private column26 As Global.System.Data.DataColumn
         
-        Private column27 As Global.System.Object
+        Private column27 As Global.System.Data.DataColumn
         
-        Private column28 As Global.System.Object
+        Private column28 As Global.System.Data.DataColumn
         
-        Private column29 As Global.System.Object
+        Private column29 As Global.System.Data.DataColumn
         
-        Private column30 As Global.System.Object
+        Private column30 As Global.System.Data.DataColumn
         
-        Private column31 As Global.System.Object
+        Private column31 As Global.System.Data.DataColumn
         
-        Private columnTotaalMaand As Global.System.Object
+        Private columnTotaalMaand As Global.System.Data.DataColumn
         
-        Private columnSaldoUren As Global.System.Object
+        Private columnSaldoUren As Global.System.Data.DataColumn
         
-        Private columnSaldoDagen As Global.System.Object
+        Private columnSaldoDagen As Global.System.Data.DataColumn
         
-        Private columnWerknemerId As Global.System.Object
+        Private columnWerknemerId As Global.System.Data.DataColumn
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _

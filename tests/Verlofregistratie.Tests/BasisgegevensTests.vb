@@ -111,7 +111,7 @@ Public Class BasisgegevensTests
             Assert.True(werknemer.IsNew)
             Assert.Equal({7D, 0D, 4D, 0D, 0D, 0D, 1D, 150D, 0D, 24D}, {werknemer.UrenMaandag, werknemer.UrenDinsdag, werknemer.UrenWoensdag, werknemer.UrenDonderdag,
                          werknemer.UrenVrijdag, werknemer.UrenZaterdag, werknemer.UrenZondag, werknemer.VrijeUrenStandaard, werknemer.VrijeUrenExtra, werknemer.AdvUren})
-            Assert.Equal(150D, form.StandaardUrenPerJaarPopupContainerEdit.EditValue)
+            Assert.Equal(150D, form.StandaardUrenPerJaarCalcEdit.EditValue)
             Assert.True(form.DataLayoutControl1.Enabled)
         End Using
     End Sub
@@ -149,7 +149,7 @@ Public Class BasisgegevensTests
             form.TextEdit1.Text = "Test B.V."
             form.TextEdit2.Text = "6"
             form.TextEdit8.Text = "2"
-            form.VerlofUrenPerJaarPopupContainerEdit.Text = "150"
+            form.VerlofUrenPerJaarCalcEdit.Text = "150"
             form.LogoLaden(logo)
             Assert.NotNull(form.LogoPictureEdit.Image)
             form.SaveBarButtonItem.PerformClick()
