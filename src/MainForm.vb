@@ -1,27 +1,15 @@
 Partial Public Class MainForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    ''' <summary>
-    ''' WithEvents lets handlers in this class attach with a Handles clause; assigning a new
-    ''' instance to one of these fields moves those handlers to the new object.
-    ''' </summary>
     Friend WithEvents VestigingenNavBarItem As DevExpress.XtraNavBar.NavBarItem
     Friend WithEvents AfdelingenNavBarItem As DevExpress.XtraNavBar.NavBarItem
     Friend WithEvents AdministratieInstellingenNavBarItem As DevExpress.XtraNavBar.NavBarItem
     Friend WithEvents WerknemersNavBarItem As DevExpress.XtraNavBar.NavBarItem
     Friend WithEvents RegistratieNavBarItem As DevExpress.XtraNavBar.NavBarItem
-    ''' <summary>
-    ''' The groups are Private, so only this class can reach them, while the Friend items are
-    ''' reachable from anywhere in the assembly.
-    ''' </summary>
     Private WithEvents RapportageNavBarGroup As DevExpress.XtraNavBar.NavBarGroup
     Private WithEvents BasisgegevensNavBarGroup As DevExpress.XtraNavBar.NavBarGroup
     Private WithEvents VerlofregistratieNavBarGroup As DevExpress.XtraNavBar.NavBarGroup
     Private WithEvents InstellingenNavBarGroup As DevExpress.XtraNavBar.NavBarGroup
-    ''' <summary>
-    ''' This item is Private, unlike the other report items, so code outside this class cannot reach
-    ''' it.
-    ''' </summary>
     Private WithEvents TotaaloverzichtVakantiedagenNavBarItem As DevExpress.XtraNavBar.NavBarItem
     Friend WithEvents RapportageVerlofkaartenNavBarItem As DevExpress.XtraNavBar.NavBarItem
     Friend WithEvents RapportageVakantieplannerNavBarItem As DevExpress.XtraNavBar.NavBarItem

@@ -15,10 +15,6 @@ Partial Public Class VerlofkaartReport
     Inherits DevExpress.XtraReports.UI.XtraReport
 
 #Region "   Designer   "
-    ''' <summary>
-    ''' Private cells can only be reached from inside this class. The Friend ones can also be read
-    ''' or set by other code in the assembly, so changing their access can break callers.
-    ''' </summary>
     Private WithEvents XrTableCell155 As DevExpress.XtraReports.UI.XRTableCell
     Private WithEvents XrTableCell156 As DevExpress.XtraReports.UI.XRTableCell
     Private WithEvents XrTableCell159 As DevExpress.XtraReports.UI.XRTableCell
@@ -36,10 +32,6 @@ Partial Public Class VerlofkaartReport
     Friend WithEvents XrTableCell91 As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents XrTableCell98 As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents XrTableCell99 As DevExpress.XtraReports.UI.XRTableCell
-    ''' <summary>
-    ''' XRPageInfo fills in the page number when the report is rendered, so it needs no data
-    ''' binding.
-    ''' </summary>
     Private WithEvents XrPageInfo1 As DevExpress.XtraReports.UI.XRPageInfo
 
 #End Region
