@@ -1,8 +1,4 @@
 Namespace DAL
-    ''' <summary>
-    ''' Values are positional, starting at 0, so inserting or reordering members shifts every later
-    ''' value.
-    ''' </summary>
     Public Enum EntityType
         AdministratieInstellingenEntity
         AfdelingEntity
@@ -33,18 +29,12 @@ Namespace DAL
         VrijeUren
         BoekjaarBeginmaand
         AdvUren
-        ''' <summary>
-        ''' This stays last, so its value equals the number of fields before it: 13 here.
-        ''' </summary>
         AmountOfFields
     End Enum
 
     Public Enum AfdelingFieldIndex
         Id
         Naam
-        ''' <summary>
-        ''' Id is 0 and Naam is 1, so this is 2.
-        ''' </summary>
         AmountOfFields
     End Enum
 

@@ -75,9 +75,7 @@ Namespace DevExpress.Utils
     End Class
 
     Public Class ImageCollectionImages
-        Private ReadOnly m_keys As New Dictionary(Of Integer, String)
         Public Sub SetKeyName(index As Integer, name As String)
-            m_keys(index) = name
         End Sub
     End Class
 

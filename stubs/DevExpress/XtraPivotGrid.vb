@@ -170,9 +170,9 @@ Namespace DevExpress.XtraPivotGrid
                 Dim rij = Waarden(rijVelden, element, eigenschappen), kolom = Waarden(kolomVelden, element, eigenschappen)
                 rijen(Sleutel(rij)) = rij
                 kolommen(Sleutel(kolom)) = kolom
-                Dim cel = Sleutel(rij) & vbLf & Sleutel(kolom)
+                Dim celSleutel = Sleutel(rij) & vbLf & Sleutel(kolom)
                 Dim waarde = If(dataVeld Is Nothing, Nothing, eigenschappen(dataVeld.FieldName).GetValue(element))
-                sommen(cel) = If(sommen.ContainsKey(cel), sommen(cel), 0D) + If(waarde Is Nothing OrElse IsDBNull(waarde), 0D, CDec(waarde))
+                sommen(celSleutel) = If(sommen.ContainsKey(celSleutel), sommen(celSleutel), 0D) + If(waarde Is Nothing OrElse IsDBNull(waarde), 0D, CDec(waarde))
             Next
             Dim rijLijst = rijen.Values.ToList(), kolomLijst = kolommen.Values.ToList()
             rijLijst.Sort(AddressOf Vergelijk)
